@@ -1,0 +1,4 @@
+Partial Class frmParam
+    Inherits System.Windows.Forms.Form
+
+End Class
