@@ -1,0 +1,31 @@
+Imports ZenveNo
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+Public Class StartTests
+
+    ' S1: without a dongle CheckKeyPro leaves gHasKeyPro False, and the main window closes in
+    ' its Load instead of going on.
+    <Fact>
+    Public Sub S1_MainWindowEndsWithoutDongle()
+        Dim f As New frmMain
+        f.Show()
+        Application.DoEvents()
+        Assert.False(gHasKeyPro)
+        Assert.True(f.IsDisposed)
+        Assert.False(f.OpsToolStripMenuItem.Visible)
+    End Sub
+
+    ' S1 through the program's own start: ZenveNo.exe under Mono makes frmMain its main form and,
+    ' without a dongle, ends by itself with exit code 0.
+    <Fact>
+    Public Sub S1_ProgramEndsWithoutDongle()
+        Dim exe As String = IO.Path.Combine(IO.Path.GetDirectoryName(GetType(frmMain).Assembly.Location), "ZenveNo.exe")
+        Dim psi As New ProcessStartInfo("mono", """" & exe & """") With {.UseShellExecute = False}
+        psi.EnvironmentVariables("MONO_IOMAP") = "all"
+        Using p As Process = Process.Start(psi)
+            Assert.True(p.WaitForExit(60000), "the program did not end")
+            Assert.Equal(0, p.ExitCode)
+        End Using
+    End Sub
+End Class
