@@ -14,5 +14,11 @@ Public Class frmMain
             Me.Close()
             Exit Sub
         End If
+        InitStart()
+    End Sub
+
+    ' Reads the settings into the program's globals; the settings screens call it after each save.
+    Public Sub InitStart()
+        gConnectString = My.Settings.CDConnectionString
     End Sub
 End Class

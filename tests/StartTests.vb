@@ -20,7 +20,7 @@ Public Class StartTests
     ' without a dongle, ends by itself with exit code 0.
     <Fact>
     Public Sub S1_ProgramEndsWithoutDongle()
-        Dim exe As String = IO.Path.Combine(IO.Path.GetDirectoryName(GetType(frmMain).Assembly.Location), "ZenveNo.exe")
+        Dim exe As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "ZenveNo.exe")
         Dim psi As New ProcessStartInfo("mono", """" & exe & """") With {.UseShellExecute = False}
         psi.EnvironmentVariables("MONO_IOMAP") = "all"
         Using p As Process = Process.Start(psi)
