@@ -76,6 +76,7 @@ Partial Class frmAllowKeySN
         Me.AllowKeySNDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewCheckBoxColumn1})
         Me.AllowKeySNDataGridView.DataSource = Me.AllowKeySNBindingSource
         Me.AllowKeySNDataGridView.Location = New System.Drawing.Point(12, 38)
+        Me.AllowKeySNDataGridView.AllowUserToAddRows = False
         Me.AllowKeySNDataGridView.Name = "AllowKeySNDataGridView"
         Me.AllowKeySNDataGridView.RowTemplate.Height = 24
         Me.AllowKeySNDataGridView.Size = New System.Drawing.Size(523, 285)

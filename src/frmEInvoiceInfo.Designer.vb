@@ -190,6 +190,7 @@ Partial Class frmEInvoiceInfo
         Me.EInvoiceInfo1DataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn5, Me.DataGridViewTextBoxColumn6, Me.DataGridViewCheckBoxColumn1, Me.Reserve1, Me.Reserve2})
         Me.EInvoiceInfo1DataGridView.DataSource = Me.EInvoiceInfo1BindingSource
         Me.EInvoiceInfo1DataGridView.Location = New System.Drawing.Point(12, 66)
+        Me.EInvoiceInfo1DataGridView.AllowUserToAddRows = False
         Me.EInvoiceInfo1DataGridView.Name = "EInvoiceInfo1DataGridView"
         Me.EInvoiceInfo1DataGridView.RowTemplate.Height = 24
         Me.EInvoiceInfo1DataGridView.Size = New System.Drawing.Size(703, 418)

@@ -20,21 +20,77 @@ Partial Class frmMain
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
+        Me.DataToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.MoneyToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.StoreToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.AllowKeySNToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SpecialDayToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ParkInfoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.PlateControlListToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.EInvoiceInfoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.VIPToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.OpsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.TestToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem()
         Me.TestGetBlurryPlateToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.TestToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem()
         Me.StartDlBLToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SqlConnection1 = New System.Data.SqlClient.SqlConnection()
         Me.MenuStrip1.SuspendLayout()
         Me.SuspendLayout()
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.OpsToolStripMenuItem, Me.TestToolStripMenuItem2, Me.TestGetBlurryPlateToolStripMenuItem, Me.TestToolStripMenuItem3, Me.StartDlBLToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DataToolStripMenuItem, Me.OpsToolStripMenuItem, Me.TestToolStripMenuItem2, Me.TestGetBlurryPlateToolStripMenuItem, Me.TestToolStripMenuItem3, Me.StartDlBLToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(1024, 24)
         Me.MenuStrip1.TabIndex = 0
+        '
+        'DataToolStripMenuItem
+        '
+        Me.DataToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MoneyToolStripMenuItem, Me.StoreToolStripMenuItem, Me.AllowKeySNToolStripMenuItem, Me.SpecialDayToolStripMenuItem, Me.ParkInfoToolStripMenuItem, Me.PlateControlListToolStripMenuItem, Me.EInvoiceInfoToolStripMenuItem, Me.VIPToolStripMenuItem})
+        Me.DataToolStripMenuItem.Name = "DataToolStripMenuItem"
+        Me.DataToolStripMenuItem.Text = "資料維護"
+        '
+        'MoneyToolStripMenuItem
+        '
+        Me.MoneyToolStripMenuItem.Name = "MoneyToolStripMenuItem"
+        Me.MoneyToolStripMenuItem.Text = "費率設定"
+        '
+        'StoreToolStripMenuItem
+        '
+        Me.StoreToolStripMenuItem.Name = "StoreToolStripMenuItem"
+        Me.StoreToolStripMenuItem.Text = "特約商店"
+        '
+        'AllowKeySNToolStripMenuItem
+        '
+        Me.AllowKeySNToolStripMenuItem.Name = "AllowKeySNToolStripMenuItem"
+        Me.AllowKeySNToolStripMenuItem.Text = "特約商店權限"
+        '
+        'SpecialDayToolStripMenuItem
+        '
+        Me.SpecialDayToolStripMenuItem.Name = "SpecialDayToolStripMenuItem"
+        Me.SpecialDayToolStripMenuItem.Text = "特殊假日"
+        '
+        'ParkInfoToolStripMenuItem
+        '
+        Me.ParkInfoToolStripMenuItem.Name = "ParkInfoToolStripMenuItem"
+        Me.ParkInfoToolStripMenuItem.Text = "停車場資訊"
+        '
+        'PlateControlListToolStripMenuItem
+        '
+        Me.PlateControlListToolStripMenuItem.Name = "PlateControlListToolStripMenuItem"
+        Me.PlateControlListToolStripMenuItem.Text = "車牌管制名單"
+        '
+        'EInvoiceInfoToolStripMenuItem
+        '
+        Me.EInvoiceInfoToolStripMenuItem.Name = "EInvoiceInfoToolStripMenuItem"
+        Me.EInvoiceInfoToolStripMenuItem.Text = "電子發票字軌"
+        '
+        'VIPToolStripMenuItem
+        '
+        Me.VIPToolStripMenuItem.Name = "VIPToolStripMenuItem"
+        Me.VIPToolStripMenuItem.Text = "會員資料"
         '
         'OpsToolStripMenuItem
         '
@@ -88,4 +144,14 @@ Partial Class frmMain
     Friend WithEvents TestGetBlurryPlateToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TestToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents StartDlBLToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DataToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MoneyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents StoreToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AllowKeySNToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SpecialDayToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ParkInfoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PlateControlListToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EInvoiceInfoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VIPToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SqlConnection1 As System.Data.SqlClient.SqlConnection
 End Class

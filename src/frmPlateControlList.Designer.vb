@@ -196,6 +196,7 @@ Partial Class frmPlateControlList
         Me.PlateControlListDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewCheckBoxColumn1, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4})
         Me.PlateControlListDataGridView.DataSource = Me.PlateControlListBindingSource
         Me.PlateControlListDataGridView.Location = New System.Drawing.Point(12, 123)
+        Me.PlateControlListDataGridView.AllowUserToAddRows = False
         Me.PlateControlListDataGridView.Name = "PlateControlListDataGridView"
         Me.PlateControlListDataGridView.RowTemplate.Height = 24
         Me.PlateControlListDataGridView.Size = New System.Drawing.Size(823, 560)

@@ -188,6 +188,7 @@ Partial Class frmStore
         Me.AllowKeySNDataGridView.DataSource = Me.AllowKeySNBindingSource
         Me.AllowKeySNDataGridView.Location = New System.Drawing.Point(8, 34)
         Me.AllowKeySNDataGridView.Margin = New System.Windows.Forms.Padding(2)
+        Me.AllowKeySNDataGridView.AllowUserToAddRows = False
         Me.AllowKeySNDataGridView.Name = "AllowKeySNDataGridView"
         Me.AllowKeySNDataGridView.RowTemplate.Height = 31
         Me.AllowKeySNDataGridView.Size = New System.Drawing.Size(578, 268)

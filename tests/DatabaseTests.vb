@@ -7,18 +7,6 @@ Public Class DatabaseTests
         TestProgram.Start()
     End Sub
 
-    Private Shared Sub Execute(ByVal sql As String, ByVal ParamArray values() As Object)
-        Using conn As New SqlConnection(gConnectString)
-            conn.Open()
-            Using cmd As New SqlCommand(sql, conn)
-                For i As Integer = 0 To values.Length - 1
-                    cmd.Parameters.AddWithValue("@p" & i, values(i))
-                Next
-                cmd.ExecuteNonQuery()
-            End Using
-        End Using
-    End Sub
-
     ' GetMemberInSpace counts the members logged in whose tenancy ended at most five days ago.
     <Fact>
     Public Sub MOD1_GetMemberInSpace_CountsMembersIn()

@@ -8,12 +8,15 @@ Public Class StartTests
     ' its Load instead of going on.
     <Fact>
     Public Sub S1_MainWindowEndsWithoutDongle()
-        Dim f As New frmMain
-        f.Show()
-        Application.DoEvents()
-        Assert.False(gHasKeyPro)
-        Assert.True(f.IsDisposed)
-        Assert.False(f.OpsToolStripMenuItem.Visible)
+        TestProgram.Start()
+        OnUi(Sub()
+                 Dim f As New frmMain
+                 f.Show()
+                 Application.DoEvents()
+                 Assert.False(gHasKeyPro)
+                 Assert.True(f.IsDisposed)
+                 Assert.False(f.OpsToolStripMenuItem.Visible)
+             End Sub)
     End Sub
 
     ' S1 through the program's own start: ZenveNo.exe under Mono makes frmMain its main form and,

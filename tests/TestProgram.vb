@@ -1,27 +1,38 @@
 Imports System.Net
 Imports System.Net.Sockets
+Imports System.Reflection
 Imports ZenveNo
+Imports Xunit
 
 ' Starts the program as far as the tests need it, once per run: the database stand-in on a free
-' port with a new database file, the program's connection string pointed at it, then frmMain's
-' Load (language, log source, the licence check that ends it without a dongle) and InitStart.
+' port with a new database file, the program's connection string pointed at it, then, on one UI
+' thread that every form test uses, frmMain's Load (language, log source, the licence check that
+' ends it without a dongle) and InitStart.
 Friend Module TestProgram
     Private _server As Process
+    Private _ui As Control
     Friend Repo As String
     Friend DatabaseFile As String
+    Friend Port As Integer
+
+    ' Message boxes shown while a test runs: their text, in order. Each is answered with the
+    ' first of Answers, or with its first button when Answers is empty.
+    Friend ReadOnly Shown As New List(Of String)
+    Friend ReadOnly Answers As New Queue(Of DialogResult)
+    ' A file dialog to answer: the dialog, the file name and the filter index to choose.
+    Friend FileDialogToAnswer As FileDialog
+    Friend FileToChoose As String
+    Friend FilterToChoose As Integer
 
     Friend Sub Start()
         If _server IsNot Nothing Then Return
         Repo = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", ".."))
-        Dim listener As New TcpListener(IPAddress.Loopback, 0)
-        listener.Start()
-        Dim port As Integer = CType(listener.LocalEndpoint, IPEndPoint).Port
-        listener.Stop()
+        Port = FreePort()
         DatabaseFile = IO.Path.Combine(IO.Path.GetTempPath(), "zenveno-" & Guid.NewGuid().ToString("N") & ".db")
 
         Dim dll As String = IO.Path.Combine(Repo, "stubs", "SqlServer", "bin", "Debug", "net10.0", "SqlServer.dll")
         Dim schema As String = IO.Path.Combine(Repo, "src", "Database", "CD.sql")
-        Dim psi As New ProcessStartInfo("dotnet", String.Format("""{0}"" {1} ""{2}"" ""{3}""", dll, port, DatabaseFile, schema))
+        Dim psi As New ProcessStartInfo("dotnet", String.Format("""{0}"" {1} ""{2}"" ""{3}""", dll, Port, DatabaseFile, schema))
         psi.UseShellExecute = False
         psi.RedirectStandardOutput = True
         Dim ready As New Threading.ManualResetEvent(False)
@@ -32,12 +43,146 @@ Friend Module TestProgram
         AddHandler AppDomain.CurrentDomain.DomainUnload, AddressOf StopServer
         AddHandler AppDomain.CurrentDomain.ProcessExit, AddressOf StopServer
         If Not ready.WaitOne(60000) Then Throw New InvalidOperationException("the database stand-in did not start")
+        Global.ZenveNo.My.MySettings.Default("CDConnectionString") = String.Format("Data Source=127.0.0.1,{0};Initial Catalog=CD;User ID=sa;Password=x;Connect Timeout=5", Port)
 
-        Global.ZenveNo.My.MySettings.Default("CDConnectionString") = String.Format("Data Source=127.0.0.1,{0};Initial Catalog=CD;User ID=sa;Password=x;Connect Timeout=5", port)
-        Dim f As New frmMain
+        Dim created As New Threading.ManualResetEvent(False)
+        ' The program runs with LANG=zh_TW.UTF-8 (its "CHT" mode); the UI thread takes that culture.
+        Globalization.CultureInfo.DefaultThreadCurrentCulture = New Globalization.CultureInfo("zh-TW")
+        Dim t As New Threading.Thread(Sub()
+                                          _ui = New Control
+                                          Dim handle As IntPtr = _ui.Handle
+                                          Dim answerer As New Timer With {.Interval = 100}
+                                          AddHandler answerer.Tick, AddressOf AnswerDialogs
+                                          answerer.Start()
+                                          created.Set()
+                                          Application.Run()
+                                      End Sub)
+        t.IsBackground = True
+        t.SetApartmentState(Threading.ApartmentState.STA)
+        t.Start()
+        created.WaitOne()
+        OnUi(Sub()
+                 Dim f As New frmMain
+                 f.Show()
+                 Application.DoEvents()
+                 Global.ZenveNo.My.MyProject.Forms.frmMain.InitStart()
+             End Sub)
+    End Sub
+
+    Friend Function FreePort() As Integer
+        Dim listener As New TcpListener(IPAddress.Loopback, 0)
+        listener.Start()
+        FreePort = CType(listener.LocalEndpoint, IPEndPoint).Port
+        listener.Stop()
+    End Function
+
+    ' Runs the action on the UI thread, where the program's forms live, and passes on its failure.
+    Friend Sub OnUi(ByVal action As Action)
+        Dim err As Exception = Nothing
+        _ui.Invoke(New MethodInvoker(Sub()
+                                         Try
+                                             action()
+                                         Catch ex As Exception
+                                             err = ex
+                                         End Try
+                                     End Sub))
+        If err IsNot Nothing Then Throw New Exception(err.Message, err)
+    End Sub
+
+    ' The main window as the program has it (its default instance), for its menu items.
+    Friend ReadOnly Property Main As frmMain
+        Get
+            Return Global.ZenveNo.My.MyProject.Forms.frmMain
+        End Get
+    End Property
+
+    ' Opens a form from its item on frmMain's menu, as the program does. The main window itself
+    ' is closed by the licence check, so a new instance of the child is then shown on its own.
+    Friend Function OpenFromMenu(Of T As Form)(ByVal item As ToolStripMenuItem, ByVal form As Func(Of T)) As T
+        item.PerformClick()
+        Dim f As T = form()
+        Assert.Same(Main, f.MdiParent)
+        f.Dispose()
+        f = form()
         f.Show()
         Application.DoEvents()
-        Global.ZenveNo.My.MyProject.Forms.frmMain.InitStart()
+        Return f
+    End Function
+
+    ' Types a value into a box as a user does: focus in, text, focus out. Under Mono a bound box
+    ' hands its value to the row when it loses the focus (ContainerControl.Validate, which the
+    ' save buttons call, is not implemented there).
+    Friend Sub Type(ByVal box As Control, ByVal value As Object)
+        box.Focus()
+        If TypeOf box Is CheckBox Then
+            CType(box, CheckBox).Checked = CBool(value)
+        ElseIf TypeOf box Is DateTimePicker Then
+            CType(box, DateTimePicker).Value = CDate(value)
+        Else
+            box.Text = CStr(value)
+        End If
+        box.FindForm().SelectNextControl(box, True, True, True, True)
+        Application.DoEvents()
+    End Sub
+
+    ' Presses a navigator's add button. .NET then makes the new row the current one, which the
+    ' forms' bound boxes rely on; Mono's BindingSource.AddNew leaves the old row current, so the
+    ' test moves to the new (last) row as .NET does.
+    Friend Sub AddNew(ByVal item As ToolStripItem, ByVal source As BindingSource)
+        item.PerformClick()
+        source.Position = source.Count - 1
+        Application.DoEvents()
+    End Sub
+
+    ' Lets the UI thread run its timers and events for a while.
+    Friend Sub Wait(ByVal ms As Integer)
+        Dim until As Date = Now.AddMilliseconds(ms)
+        Do While Now < until
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+    End Sub
+
+    ' Edits a row of a grid's binding source as the grid's cells do: the row being added when
+    ' there is one, else the current row.
+    Friend Sub SetCurrent(ByVal source As BindingSource, ByVal ParamArray columnsAndValues() As Object)
+        Dim row As DataRowView = source.List.Cast(Of DataRowView).FirstOrDefault(Function(r) r.IsNew)
+        If row Is Nothing Then row = CType(source.Current, DataRowView)
+        For i As Integer = 0 To columnsAndValues.Length - 1 Step 2
+            row(CStr(columnsAndValues(i))) = columnsAndValues(i + 1)
+        Next
+    End Sub
+
+    Private Sub AnswerDialogs(ByVal sender As Object, ByVal e As EventArgs)
+        Try
+            AnswerDialogsNow()
+        Catch ex As Exception
+            Shown.Add("! " & ex.ToString())
+        End Try
+    End Sub
+
+    Private Sub AnswerDialogsNow()
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible Then
+                Dim buttons() As Button = CType(f.GetType().GetField("buttons", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), Button())
+                Shown.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
+                ' Mono's Yes/No buttons don't carry their own DialogResult: match the caption first.
+                Dim wanted As DialogResult = If(Answers.Count > 0, Answers.Dequeue(), buttons(0).DialogResult)
+                Dim button As Button = buttons.FirstOrDefault(Function(b) b IsNot Nothing AndAlso b.Text.Replace("&", "") = wanted.ToString())
+                If button Is Nothing Then button = buttons.First(Function(b) b IsNot Nothing AndAlso b.DialogResult = wanted)
+                button.PerformClick()
+            End If
+        Next
+        If FileDialogToAnswer IsNot Nothing Then
+            Dim fd As FileDialog = FileDialogToAnswer
+            Dim name As ComboBox = CType(GetType(FileDialog).GetField("fileNameComboBox", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(fd), ComboBox)
+            If name IsNot Nothing AndAlso name.FindForm() IsNot Nothing AndAlso name.FindForm().Visible Then
+                FileDialogToAnswer = Nothing
+                CType(GetType(FileDialog).GetField("fileTypeComboBox", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(fd), ComboBox).SelectedIndex = FilterToChoose - 1
+                name.Text = FileToChoose
+                CType(GetType(FileDialog).GetField("openSaveButton", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(fd), Button).PerformClick()
+            End If
+        End If
     End Sub
 
     Private Sub StopServer(ByVal sender As Object, ByVal e As EventArgs)
@@ -45,6 +190,19 @@ Friend Module TestProgram
             If Not _server.HasExited Then _server.Kill()
         Catch ex As Exception
         End Try
+    End Sub
+
+    ' Runs a statement on the program's database, values as @p0, @p1, ...
+    Friend Sub Execute(ByVal sql As String, ByVal ParamArray values() As Object)
+        Using conn As New SqlClient.SqlConnection(gConnectString)
+            conn.Open()
+            Using cmd As New SqlClient.SqlCommand(sql, conn)
+                For i As Integer = 0 To values.Length - 1
+                    cmd.Parameters.AddWithValue("@p" & i, values(i))
+                Next
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
     End Sub
 
     ' Runs a query on the program's database and returns the first column of the first row.

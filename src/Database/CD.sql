@@ -250,3 +250,38 @@ CREATE TABLE WaWa_QRCode_Detail (
     QRCode varchar(255) NOT NULL,
     IsUsed bit NOT NULL
 );
+CREATE TABLE AllowKeySN (
+    LogSN decimal(18,0) IDENTITY(1,1) NOT NULL,
+    KeySN varchar(50) NOT NULL,
+    StoreName nvarchar(50) NULL,
+    Description nvarchar(100) NULL,
+    IsDisable bit NOT NULL,
+    PRIMARY KEY (LogSN)
+);
+CREATE TABLE ClientData (
+    ClientIP varchar(50) NOT NULL,
+    ClientName nvarchar(50) NULL,
+    ClientPort int NOT NULL,
+    PRIMARY KEY (ClientIP)
+);
+CREATE TABLE EIDiscount_Store (
+    LogSN decimal(18,0) IDENTITY(1,1) NOT NULL,
+    StoreID varchar(10) NOT NULL,
+    StoreName nvarchar(50) NULL,
+    Telephone varchar(20) NULL,
+    Description nvarchar(100) NULL,
+    PRIMARY KEY (LogSN)
+);
+CREATE TABLE PlateControlList (
+    LogSN decimal(18,0) IDENTITY(1,1) NOT NULL,
+    PlateNum nvarchar(20) NOT NULL,
+    ControlMode bit NOT NULL,
+    UnitName nvarchar(50) NULL,
+    Description nvarchar(100) NULL,
+    PRIMARY KEY (LogSN)
+);
+CREATE TABLE SpecialDay (
+    SpDate datetime NOT NULL,
+    SpTxt nvarchar(50) NULL,
+    PRIMARY KEY (SpDate)
+);
