@@ -43,7 +43,10 @@ Friend Module TestProgram
         AddHandler AppDomain.CurrentDomain.DomainUnload, AddressOf StopServer
         AddHandler AppDomain.CurrentDomain.ProcessExit, AddressOf StopServer
         If Not ready.WaitOne(60000) Then Throw New InvalidOperationException("the database stand-in did not start")
-        Global.ZenveNo.My.MySettings.Default("CDConnectionString") = String.Format("Data Source=127.0.0.1,{0};Initial Catalog=CD;User ID=sa;Password=x;Connect Timeout=5", Port)
+        Dim connection As String = String.Format("Data Source=127.0.0.1,{0};Initial Catalog=CD;User ID=sa;Password=x;Connect Timeout=5", Port)
+        Global.ZenveNo.My.MySettings.Default("CDConnectionString") = connection
+        ' The settings screens call My.Settings.Reload, which goes back to the file's value.
+        AddHandler Global.ZenveNo.My.MySettings.Default.SettingsLoaded, Sub() Global.ZenveNo.My.MySettings.Default("CDConnectionString") = connection
 
         Dim created As New Threading.ManualResetEvent(False)
         ' The program runs with LANG=zh_TW.UTF-8 (its "CHT" mode); the UI thread takes that culture.
@@ -191,6 +194,64 @@ Friend Module TestProgram
         Catch ex As Exception
         End Try
     End Sub
+
+    ' Saves appSettings keys as the settings screens do (Remove, Add, Save, RefreshSection); a
+    ' Nothing value removes the key.
+    Friend Sub SaveSettings(ByVal ParamArray keysAndValues() As String)
+        Dim config As System.Configuration.Configuration = System.Configuration.ConfigurationManager.OpenExeConfiguration(System.Configuration.ConfigurationUserLevel.None)
+        For i As Integer = 0 To keysAndValues.Length - 1 Step 2
+            config.AppSettings.Settings.Remove(keysAndValues(i))
+            If keysAndValues(i + 1) IsNot Nothing Then config.AppSettings.Settings.Add(keysAndValues(i), keysAndValues(i + 1))
+        Next
+        config.Save(System.Configuration.ConfigurationSaveMode.Modified)
+        System.Configuration.ConfigurationManager.RefreshSection("appSettings")
+    End Sub
+
+    ' Accepts one connection on a local port and collects what it receives until it closes or
+    ' goes quiet for a second.
+    Friend Class Listener
+        Private ReadOnly _listener As New TcpListener(IPAddress.Loopback, 0)
+        Private ReadOnly _received As New IO.MemoryStream
+        Private ReadOnly _done As New Threading.ManualResetEvent(False)
+
+        Public Sub New()
+            _listener.Start()
+            Dim t As New Threading.Thread(Sub()
+                                              Using client As TcpClient = _listener.AcceptTcpClient()
+                                                  client.ReceiveTimeout = 1000
+                                                  Dim buffer(4095) As Byte
+                                                  Try
+                                                      Do
+                                                          Dim n As Integer = client.GetStream().Read(buffer, 0, buffer.Length)
+                                                          If n = 0 Then Exit Do
+                                                          SyncLock _received
+                                                              _received.Write(buffer, 0, n)
+                                                          End SyncLock
+                                                      Loop
+                                                  Catch ex As IO.IOException
+                                                  End Try
+                                              End Using
+                                              _listener.Stop()
+                                              _done.Set()
+                                          End Sub)
+            t.IsBackground = True
+            t.Start()
+        End Sub
+
+        Public ReadOnly Property Port As Integer
+            Get
+                Return CType(_listener.LocalEndpoint, IPEndPoint).Port
+            End Get
+        End Property
+
+        ' What arrived, once the connection ended.
+        Public Function Received() As Byte()
+            _done.WaitOne(10000)
+            SyncLock _received
+                Return _received.ToArray()
+            End SyncLock
+        End Function
+    End Class
 
     ' Runs a statement on the program's database, values as @p0, @p1, ...
     Friend Sub Execute(ByVal sql As String, ByVal ParamArray values() As Object)
