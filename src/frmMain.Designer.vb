@@ -21,6 +21,8 @@ Partial Class frmMain
     Private Sub InitializeComponent()
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.DataToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ParamToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.LLRPSetupToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.MoneyToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.StoreToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.AllowKeySNToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -48,7 +50,7 @@ Partial Class frmMain
         '
         'DataToolStripMenuItem
         '
-        Me.DataToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MoneyToolStripMenuItem, Me.StoreToolStripMenuItem, Me.AllowKeySNToolStripMenuItem, Me.SpecialDayToolStripMenuItem, Me.ParkInfoToolStripMenuItem, Me.PlateControlListToolStripMenuItem, Me.EInvoiceInfoToolStripMenuItem, Me.VIPToolStripMenuItem})
+        Me.DataToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MoneyToolStripMenuItem, Me.StoreToolStripMenuItem, Me.AllowKeySNToolStripMenuItem, Me.SpecialDayToolStripMenuItem, Me.ParkInfoToolStripMenuItem, Me.PlateControlListToolStripMenuItem, Me.EInvoiceInfoToolStripMenuItem, Me.VIPToolStripMenuItem, Me.ParamToolStripMenuItem, Me.LLRPSetupToolStripMenuItem})
         Me.DataToolStripMenuItem.Name = "DataToolStripMenuItem"
         Me.DataToolStripMenuItem.Text = "資料維護"
         '
@@ -91,6 +93,16 @@ Partial Class frmMain
         '
         Me.VIPToolStripMenuItem.Name = "VIPToolStripMenuItem"
         Me.VIPToolStripMenuItem.Text = "會員資料"
+        '
+        'ParamToolStripMenuItem
+        '
+        Me.ParamToolStripMenuItem.Name = "ParamToolStripMenuItem"
+        Me.ParamToolStripMenuItem.Text = "系統參數設定"
+        '
+        'LLRPSetupToolStripMenuItem
+        '
+        Me.LLRPSetupToolStripMenuItem.Name = "LLRPSetupToolStripMenuItem"
+        Me.LLRPSetupToolStripMenuItem.Text = "遠距離Tag參數設定"
         '
         'OpsToolStripMenuItem
         '
@@ -153,5 +165,7 @@ Partial Class frmMain
     Friend WithEvents PlateControlListToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents EInvoiceInfoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents VIPToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ParamToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LLRPSetupToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SqlConnection1 As System.Data.SqlClient.SqlConnection
 End Class

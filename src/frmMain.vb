@@ -562,6 +562,14 @@ Public Class frmMain
         ShowChild(frmEInvoiceInfo)
     End Sub
 
+    Private Sub ParamToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ParamToolStripMenuItem.Click
+        ShowChild(frmParam)
+    End Sub
+
+    Private Sub LLRPSetupToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LLRPSetupToolStripMenuItem.Click
+        ShowChild(frmLLRP_Setup)
+    End Sub
+
     Private Sub VIPToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VIPToolStripMenuItem.Click
         ShowChild(frmVIP)
     End Sub
