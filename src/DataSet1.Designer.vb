@@ -47,6 +47,52 @@ Partial Public Class DataSet1
     
     Private tableUserInfo1 As UserInfo1DataTable
     
+    Private tableFinalData As FinalDataDataTable
+    
+    Private tableFinalDataSc As FinalDataScDataTable
+    
+    Private tableFinalCheck As FinalCheckDataTable
+    
+    Private tableMemberLog As MemberLogDataTable
+    
+    Private tableMemberLogSc As MemberLogScDataTable
+    
+    Private tableFinalData_ByDay As FinalData_ByDayDataTable
+    
+    Private tableFinalData_ByDay_ByMode As FinalData_ByDay_ByModeDataTable
+    
+    Private tableFinalData_ByMode As FinalData_ByModeDataTable
+    
+    Private tableFinalData_ByMonth As FinalData_ByMonthDataTable
+    
+    Private tableFinalData_InTime_Cs As FinalData_InTime_CsDataTable
+    
+    Private tableFinalData_UseTime_Cs As FinalData_UseTime_CsDataTable
+    
+    Private tableUnLegal As UnLegalDataTable
+    
+    Private tableInvoiceData As InvoiceDataDataTable
+    
+    Private tableInvoiceData1 As InvoiceData1DataTable
+    
+    Private tableInvoice_ByMonth As Invoice_ByMonthDataTable
+    
+    Private tablePaperMoneyLog As PaperMoneyLogDataTable
+    
+    Private tablePaperMoneyLog3 As PaperMoneyLog3DataTable
+    
+    Private tableTokenMoneyLog As TokenMoneyLogDataTable
+    
+    Private tableInsertCoinLog As InsertCoinLogDataTable
+    
+    Private tableInsertCoinLog31 As InsertCoinLog31DataTable
+    
+    Private tableSupplyCoinLog As SupplyCoinLogDataTable
+    
+    Private tableDisCountLog_Net As DisCountLog_NetDataTable
+    
+    Private tableCalBilling As CalBillingDataTable
+    
     Public Sub New()
         MyBase.New
         Me.BeginInit
@@ -192,6 +238,144 @@ Partial Public Class DataSet1
         End Get
     End Property
     
+    Public ReadOnly Property FinalData() As FinalDataDataTable
+        Get
+            Return Me.tableFinalData
+        End Get
+    End Property
+    
+    Public ReadOnly Property FinalDataSc() As FinalDataScDataTable
+        Get
+            Return Me.tableFinalDataSc
+        End Get
+    End Property
+    
+    Public ReadOnly Property FinalCheck() As FinalCheckDataTable
+        Get
+            Return Me.tableFinalCheck
+        End Get
+    End Property
+    
+    Public ReadOnly Property MemberLog() As MemberLogDataTable
+        Get
+            Return Me.tableMemberLog
+        End Get
+    End Property
+    
+    Public ReadOnly Property MemberLogSc() As MemberLogScDataTable
+        Get
+            Return Me.tableMemberLogSc
+        End Get
+    End Property
+    
+    Public ReadOnly Property FinalData_ByDay() As FinalData_ByDayDataTable
+        Get
+            Return Me.tableFinalData_ByDay
+        End Get
+    End Property
+    
+    Public ReadOnly Property FinalData_ByDay_ByMode() As FinalData_ByDay_ByModeDataTable
+        Get
+            Return Me.tableFinalData_ByDay_ByMode
+        End Get
+    End Property
+    
+    Public ReadOnly Property FinalData_ByMode() As FinalData_ByModeDataTable
+        Get
+            Return Me.tableFinalData_ByMode
+        End Get
+    End Property
+    
+    Public ReadOnly Property FinalData_ByMonth() As FinalData_ByMonthDataTable
+        Get
+            Return Me.tableFinalData_ByMonth
+        End Get
+    End Property
+    
+    Public ReadOnly Property FinalData_InTime_Cs() As FinalData_InTime_CsDataTable
+        Get
+            Return Me.tableFinalData_InTime_Cs
+        End Get
+    End Property
+    
+    Public ReadOnly Property FinalData_UseTime_Cs() As FinalData_UseTime_CsDataTable
+        Get
+            Return Me.tableFinalData_UseTime_Cs
+        End Get
+    End Property
+    
+    Public ReadOnly Property UnLegal() As UnLegalDataTable
+        Get
+            Return Me.tableUnLegal
+        End Get
+    End Property
+    
+    Public ReadOnly Property InvoiceData() As InvoiceDataDataTable
+        Get
+            Return Me.tableInvoiceData
+        End Get
+    End Property
+    
+    Public ReadOnly Property InvoiceData1() As InvoiceData1DataTable
+        Get
+            Return Me.tableInvoiceData1
+        End Get
+    End Property
+    
+    Public ReadOnly Property Invoice_ByMonth() As Invoice_ByMonthDataTable
+        Get
+            Return Me.tableInvoice_ByMonth
+        End Get
+    End Property
+    
+    Public ReadOnly Property PaperMoneyLog() As PaperMoneyLogDataTable
+        Get
+            Return Me.tablePaperMoneyLog
+        End Get
+    End Property
+    
+    Public ReadOnly Property PaperMoneyLog3() As PaperMoneyLog3DataTable
+        Get
+            Return Me.tablePaperMoneyLog3
+        End Get
+    End Property
+    
+    Public ReadOnly Property TokenMoneyLog() As TokenMoneyLogDataTable
+        Get
+            Return Me.tableTokenMoneyLog
+        End Get
+    End Property
+    
+    Public ReadOnly Property InsertCoinLog() As InsertCoinLogDataTable
+        Get
+            Return Me.tableInsertCoinLog
+        End Get
+    End Property
+    
+    Public ReadOnly Property InsertCoinLog31() As InsertCoinLog31DataTable
+        Get
+            Return Me.tableInsertCoinLog31
+        End Get
+    End Property
+    
+    Public ReadOnly Property SupplyCoinLog() As SupplyCoinLogDataTable
+        Get
+            Return Me.tableSupplyCoinLog
+        End Get
+    End Property
+    
+    Public ReadOnly Property DisCountLog_Net() As DisCountLog_NetDataTable
+        Get
+            Return Me.tableDisCountLog_Net
+        End Get
+    End Property
+    
+    Public ReadOnly Property CalBilling() As CalBillingDataTable
+        Get
+            Return Me.tableCalBilling
+        End Get
+    End Property
+    
     Public Overrides Function Clone() As Global.System.Data.DataSet
         Dim cln As DataSet1 = CType(MyBase.Clone,DataSet1)
         cln.InitVars
@@ -298,6 +482,98 @@ Partial Public Class DataSet1
         If (Not (Me.tableUserInfo1) Is Nothing) Then
             Me.tableUserInfo1.InitVars
         End If
+        Me.tableFinalData = CType(MyBase.Tables("FinalData"),FinalDataDataTable)
+        If (Not (Me.tableFinalData) Is Nothing) Then
+            Me.tableFinalData.InitVars
+        End If
+        Me.tableFinalDataSc = CType(MyBase.Tables("FinalDataSc"),FinalDataScDataTable)
+        If (Not (Me.tableFinalDataSc) Is Nothing) Then
+            Me.tableFinalDataSc.InitVars
+        End If
+        Me.tableFinalCheck = CType(MyBase.Tables("FinalCheck"),FinalCheckDataTable)
+        If (Not (Me.tableFinalCheck) Is Nothing) Then
+            Me.tableFinalCheck.InitVars
+        End If
+        Me.tableMemberLog = CType(MyBase.Tables("MemberLog"),MemberLogDataTable)
+        If (Not (Me.tableMemberLog) Is Nothing) Then
+            Me.tableMemberLog.InitVars
+        End If
+        Me.tableMemberLogSc = CType(MyBase.Tables("MemberLogSc"),MemberLogScDataTable)
+        If (Not (Me.tableMemberLogSc) Is Nothing) Then
+            Me.tableMemberLogSc.InitVars
+        End If
+        Me.tableFinalData_ByDay = CType(MyBase.Tables("FinalData_ByDay"),FinalData_ByDayDataTable)
+        If (Not (Me.tableFinalData_ByDay) Is Nothing) Then
+            Me.tableFinalData_ByDay.InitVars
+        End If
+        Me.tableFinalData_ByDay_ByMode = CType(MyBase.Tables("FinalData_ByDay_ByMode"),FinalData_ByDay_ByModeDataTable)
+        If (Not (Me.tableFinalData_ByDay_ByMode) Is Nothing) Then
+            Me.tableFinalData_ByDay_ByMode.InitVars
+        End If
+        Me.tableFinalData_ByMode = CType(MyBase.Tables("FinalData_ByMode"),FinalData_ByModeDataTable)
+        If (Not (Me.tableFinalData_ByMode) Is Nothing) Then
+            Me.tableFinalData_ByMode.InitVars
+        End If
+        Me.tableFinalData_ByMonth = CType(MyBase.Tables("FinalData_ByMonth"),FinalData_ByMonthDataTable)
+        If (Not (Me.tableFinalData_ByMonth) Is Nothing) Then
+            Me.tableFinalData_ByMonth.InitVars
+        End If
+        Me.tableFinalData_InTime_Cs = CType(MyBase.Tables("FinalData_InTime_Cs"),FinalData_InTime_CsDataTable)
+        If (Not (Me.tableFinalData_InTime_Cs) Is Nothing) Then
+            Me.tableFinalData_InTime_Cs.InitVars
+        End If
+        Me.tableFinalData_UseTime_Cs = CType(MyBase.Tables("FinalData_UseTime_Cs"),FinalData_UseTime_CsDataTable)
+        If (Not (Me.tableFinalData_UseTime_Cs) Is Nothing) Then
+            Me.tableFinalData_UseTime_Cs.InitVars
+        End If
+        Me.tableUnLegal = CType(MyBase.Tables("UnLegal"),UnLegalDataTable)
+        If (Not (Me.tableUnLegal) Is Nothing) Then
+            Me.tableUnLegal.InitVars
+        End If
+        Me.tableInvoiceData = CType(MyBase.Tables("InvoiceData"),InvoiceDataDataTable)
+        If (Not (Me.tableInvoiceData) Is Nothing) Then
+            Me.tableInvoiceData.InitVars
+        End If
+        Me.tableInvoiceData1 = CType(MyBase.Tables("InvoiceData1"),InvoiceData1DataTable)
+        If (Not (Me.tableInvoiceData1) Is Nothing) Then
+            Me.tableInvoiceData1.InitVars
+        End If
+        Me.tableInvoice_ByMonth = CType(MyBase.Tables("Invoice_ByMonth"),Invoice_ByMonthDataTable)
+        If (Not (Me.tableInvoice_ByMonth) Is Nothing) Then
+            Me.tableInvoice_ByMonth.InitVars
+        End If
+        Me.tablePaperMoneyLog = CType(MyBase.Tables("PaperMoneyLog"),PaperMoneyLogDataTable)
+        If (Not (Me.tablePaperMoneyLog) Is Nothing) Then
+            Me.tablePaperMoneyLog.InitVars
+        End If
+        Me.tablePaperMoneyLog3 = CType(MyBase.Tables("PaperMoneyLog3"),PaperMoneyLog3DataTable)
+        If (Not (Me.tablePaperMoneyLog3) Is Nothing) Then
+            Me.tablePaperMoneyLog3.InitVars
+        End If
+        Me.tableTokenMoneyLog = CType(MyBase.Tables("TokenMoneyLog"),TokenMoneyLogDataTable)
+        If (Not (Me.tableTokenMoneyLog) Is Nothing) Then
+            Me.tableTokenMoneyLog.InitVars
+        End If
+        Me.tableInsertCoinLog = CType(MyBase.Tables("InsertCoinLog"),InsertCoinLogDataTable)
+        If (Not (Me.tableInsertCoinLog) Is Nothing) Then
+            Me.tableInsertCoinLog.InitVars
+        End If
+        Me.tableInsertCoinLog31 = CType(MyBase.Tables("InsertCoinLog31"),InsertCoinLog31DataTable)
+        If (Not (Me.tableInsertCoinLog31) Is Nothing) Then
+            Me.tableInsertCoinLog31.InitVars
+        End If
+        Me.tableSupplyCoinLog = CType(MyBase.Tables("SupplyCoinLog"),SupplyCoinLogDataTable)
+        If (Not (Me.tableSupplyCoinLog) Is Nothing) Then
+            Me.tableSupplyCoinLog.InitVars
+        End If
+        Me.tableDisCountLog_Net = CType(MyBase.Tables("DisCountLog_Net"),DisCountLog_NetDataTable)
+        If (Not (Me.tableDisCountLog_Net) Is Nothing) Then
+            Me.tableDisCountLog_Net.InitVars
+        End If
+        Me.tableCalBilling = CType(MyBase.Tables("CalBilling"),CalBillingDataTable)
+        If (Not (Me.tableCalBilling) Is Nothing) Then
+            Me.tableCalBilling.InitVars
+        End If
     End Sub
     
     Private Sub InitClass()
@@ -351,6 +627,52 @@ Partial Public Class DataSet1
         MyBase.Tables.Add(Me.tableUserInfo)
         Me.tableUserInfo1 = New UserInfo1DataTable()
         MyBase.Tables.Add(Me.tableUserInfo1)
+        Me.tableFinalData = New FinalDataDataTable()
+        MyBase.Tables.Add(Me.tableFinalData)
+        Me.tableFinalDataSc = New FinalDataScDataTable()
+        MyBase.Tables.Add(Me.tableFinalDataSc)
+        Me.tableFinalCheck = New FinalCheckDataTable()
+        MyBase.Tables.Add(Me.tableFinalCheck)
+        Me.tableMemberLog = New MemberLogDataTable()
+        MyBase.Tables.Add(Me.tableMemberLog)
+        Me.tableMemberLogSc = New MemberLogScDataTable()
+        MyBase.Tables.Add(Me.tableMemberLogSc)
+        Me.tableFinalData_ByDay = New FinalData_ByDayDataTable()
+        MyBase.Tables.Add(Me.tableFinalData_ByDay)
+        Me.tableFinalData_ByDay_ByMode = New FinalData_ByDay_ByModeDataTable()
+        MyBase.Tables.Add(Me.tableFinalData_ByDay_ByMode)
+        Me.tableFinalData_ByMode = New FinalData_ByModeDataTable()
+        MyBase.Tables.Add(Me.tableFinalData_ByMode)
+        Me.tableFinalData_ByMonth = New FinalData_ByMonthDataTable()
+        MyBase.Tables.Add(Me.tableFinalData_ByMonth)
+        Me.tableFinalData_InTime_Cs = New FinalData_InTime_CsDataTable()
+        MyBase.Tables.Add(Me.tableFinalData_InTime_Cs)
+        Me.tableFinalData_UseTime_Cs = New FinalData_UseTime_CsDataTable()
+        MyBase.Tables.Add(Me.tableFinalData_UseTime_Cs)
+        Me.tableUnLegal = New UnLegalDataTable()
+        MyBase.Tables.Add(Me.tableUnLegal)
+        Me.tableInvoiceData = New InvoiceDataDataTable()
+        MyBase.Tables.Add(Me.tableInvoiceData)
+        Me.tableInvoiceData1 = New InvoiceData1DataTable()
+        MyBase.Tables.Add(Me.tableInvoiceData1)
+        Me.tableInvoice_ByMonth = New Invoice_ByMonthDataTable()
+        MyBase.Tables.Add(Me.tableInvoice_ByMonth)
+        Me.tablePaperMoneyLog = New PaperMoneyLogDataTable()
+        MyBase.Tables.Add(Me.tablePaperMoneyLog)
+        Me.tablePaperMoneyLog3 = New PaperMoneyLog3DataTable()
+        MyBase.Tables.Add(Me.tablePaperMoneyLog3)
+        Me.tableTokenMoneyLog = New TokenMoneyLogDataTable()
+        MyBase.Tables.Add(Me.tableTokenMoneyLog)
+        Me.tableInsertCoinLog = New InsertCoinLogDataTable()
+        MyBase.Tables.Add(Me.tableInsertCoinLog)
+        Me.tableInsertCoinLog31 = New InsertCoinLog31DataTable()
+        MyBase.Tables.Add(Me.tableInsertCoinLog31)
+        Me.tableSupplyCoinLog = New SupplyCoinLogDataTable()
+        MyBase.Tables.Add(Me.tableSupplyCoinLog)
+        Me.tableDisCountLog_Net = New DisCountLog_NetDataTable()
+        MyBase.Tables.Add(Me.tableDisCountLog_Net)
+        Me.tableCalBilling = New CalBillingDataTable()
+        MyBase.Tables.Add(Me.tableCalBilling)
     End Sub
     
     Public Delegate Sub EInvoiceLogRowChangeEventHandler(ByVal sender As Object, ByVal e As EInvoiceLogRowChangeEvent)
@@ -5074,6 +5396,1298 @@ Partial Public Class DataSet1
         End Function
     End Class
     
+    Partial Public Class FinalDataDataTable
+        Inherits Global.System.Data.TypedTableBase(Of FinalDataRow)
+        
+        Private columnLogSN As Global.System.Data.DataColumn
+        
+        Private columnUserID As Global.System.Data.DataColumn
+        
+        Private columnParkMode As Global.System.Data.DataColumn
+        
+        Private columnLogInTime As Global.System.Data.DataColumn
+        
+        Private columnLogOutTime As Global.System.Data.DataColumn
+        
+        Private columnUseTime As Global.System.Data.DataColumn
+        
+        Private columnPay As Global.System.Data.DataColumn
+        
+        Private columnRemark As Global.System.Data.DataColumn
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "FinalData"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As FinalDataDataTable = CType(MyBase.Clone,FinalDataDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New FinalDataDataTable()
+        End Function
+        
+        Friend Sub InitVars()
+            Me.columnLogSN = MyBase.Columns("LogSN")
+            Me.columnUserID = MyBase.Columns("UserID")
+            Me.columnParkMode = MyBase.Columns("ParkMode")
+            Me.columnLogInTime = MyBase.Columns("LogInTime")
+            Me.columnLogOutTime = MyBase.Columns("LogOutTime")
+            Me.columnUseTime = MyBase.Columns("UseTime")
+            Me.columnPay = MyBase.Columns("Pay")
+            Me.columnRemark = MyBase.Columns("Remark")
+        End Sub
+        
+        Private Sub InitClass()
+            Me.columnLogSN = New Global.System.Data.DataColumn("LogSN", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLogSN)
+            Me.columnUserID = New Global.System.Data.DataColumn("UserID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUserID)
+            Me.columnParkMode = New Global.System.Data.DataColumn("ParkMode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnParkMode)
+            Me.columnLogInTime = New Global.System.Data.DataColumn("LogInTime", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLogInTime)
+            Me.columnLogOutTime = New Global.System.Data.DataColumn("LogOutTime", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLogOutTime)
+            Me.columnUseTime = New Global.System.Data.DataColumn("UseTime", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUseTime)
+            Me.columnPay = New Global.System.Data.DataColumn("Pay", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPay)
+            Me.columnRemark = New Global.System.Data.DataColumn("Remark", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRemark)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnLogSN}, true))
+            Me.columnLogSN.AllowDBNull = false
+            Me.columnLogSN.Unique = true
+        End Sub
+        
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New FinalDataRow(builder)
+        End Function
+        
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(FinalDataRow)
+        End Function
+    End Class
+    
+    Partial Public Class FinalDataScDataTable
+        Inherits Global.System.Data.TypedTableBase(Of FinalDataScRow)
+        
+        Private columnParkMode As Global.System.Data.DataColumn
+        
+        Private columnCarCount As Global.System.Data.DataColumn
+        
+        Private columnTotalPay As Global.System.Data.DataColumn
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "FinalDataSc"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As FinalDataScDataTable = CType(MyBase.Clone,FinalDataScDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New FinalDataScDataTable()
+        End Function
+        
+        Friend Sub InitVars()
+            Me.columnParkMode = MyBase.Columns("ParkMode")
+            Me.columnCarCount = MyBase.Columns("CarCount")
+            Me.columnTotalPay = MyBase.Columns("TotalPay")
+        End Sub
+        
+        Private Sub InitClass()
+            Me.columnParkMode = New Global.System.Data.DataColumn("ParkMode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnParkMode)
+            Me.columnCarCount = New Global.System.Data.DataColumn("CarCount", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCarCount)
+            Me.columnTotalPay = New Global.System.Data.DataColumn("TotalPay", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTotalPay)
+        End Sub
+        
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New FinalDataScRow(builder)
+        End Function
+        
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(FinalDataScRow)
+        End Function
+    End Class
+    
+    Partial Public Class FinalCheckDataTable
+        Inherits Global.System.Data.TypedTableBase(Of FinalCheckRow)
+        
+        Private columnLogSN As Global.System.Data.DataColumn
+        
+        Private columnCheckTime As Global.System.Data.DataColumn
+        
+        Private columnCheckMode As Global.System.Data.DataColumn
+        
+        Private columnTotalPay As Global.System.Data.DataColumn
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "FinalCheck"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As FinalCheckDataTable = CType(MyBase.Clone,FinalCheckDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New FinalCheckDataTable()
+        End Function
+        
+        Friend Sub InitVars()
+            Me.columnLogSN = MyBase.Columns("LogSN")
+            Me.columnCheckTime = MyBase.Columns("CheckTime")
+            Me.columnCheckMode = MyBase.Columns("CheckMode")
+            Me.columnTotalPay = MyBase.Columns("TotalPay")
+        End Sub
+        
+        Private Sub InitClass()
+            Me.columnLogSN = New Global.System.Data.DataColumn("LogSN", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLogSN)
+            Me.columnCheckTime = New Global.System.Data.DataColumn("CheckTime", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCheckTime)
+            Me.columnCheckMode = New Global.System.Data.DataColumn("CheckMode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCheckMode)
+            Me.columnTotalPay = New Global.System.Data.DataColumn("TotalPay", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTotalPay)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnLogSN}, true))
+            Me.columnLogSN.AllowDBNull = false
+            Me.columnLogSN.Unique = true
+        End Sub
+        
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New FinalCheckRow(builder)
+        End Function
+        
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(FinalCheckRow)
+        End Function
+    End Class
+    
+    Partial Public Class MemberLogDataTable
+        Inherits Global.System.Data.TypedTableBase(Of MemberLogRow)
+        
+        Private columnLogSN As Global.System.Data.DataColumn
+        
+        Private columnUserID As Global.System.Data.DataColumn
+        
+        Private columnLogTime As Global.System.Data.DataColumn
+        
+        Private columnLogMode As Global.System.Data.DataColumn
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "MemberLog"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As MemberLogDataTable = CType(MyBase.Clone,MemberLogDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New MemberLogDataTable()
+        End Function
+        
+        Friend Sub InitVars()
+            Me.columnLogSN = MyBase.Columns("LogSN")
+            Me.columnUserID = MyBase.Columns("UserID")
+            Me.columnLogTime = MyBase.Columns("LogTime")
+            Me.columnLogMode = MyBase.Columns("LogMode")
+        End Sub
+        
+        Private Sub InitClass()
+            Me.columnLogSN = New Global.System.Data.DataColumn("LogSN", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLogSN)
+            Me.columnUserID = New Global.System.Data.DataColumn("UserID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUserID)
+            Me.columnLogTime = New Global.System.Data.DataColumn("LogTime", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLogTime)
+            Me.columnLogMode = New Global.System.Data.DataColumn("LogMode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLogMode)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnLogSN}, true))
+            Me.columnLogSN.AllowDBNull = false
+            Me.columnLogSN.Unique = true
+        End Sub
+        
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New MemberLogRow(builder)
+        End Function
+        
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(MemberLogRow)
+        End Function
+    End Class
+    
+    Partial Public Class MemberLogScDataTable
+        Inherits Global.System.Data.TypedTableBase(Of MemberLogScRow)
+        
+        Private columnUserID As Global.System.Data.DataColumn
+        
+        Private columnLogCount As Global.System.Data.DataColumn
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "MemberLogSc"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As MemberLogScDataTable = CType(MyBase.Clone,MemberLogScDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New MemberLogScDataTable()
+        End Function
+        
+        Friend Sub InitVars()
+            Me.columnUserID = MyBase.Columns("UserID")
+            Me.columnLogCount = MyBase.Columns("LogCount")
+        End Sub
+        
+        Private Sub InitClass()
+            Me.columnUserID = New Global.System.Data.DataColumn("UserID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUserID)
+            Me.columnLogCount = New Global.System.Data.DataColumn("LogCount", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLogCount)
+        End Sub
+        
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New MemberLogScRow(builder)
+        End Function
+        
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(MemberLogScRow)
+        End Function
+    End Class
+    
+    Partial Public Class FinalData_ByDayDataTable
+        Inherits Global.System.Data.TypedTableBase(Of FinalData_ByDayRow)
+        
+        Private columnPDate As Global.System.Data.DataColumn
+        
+        Private columnCarCount As Global.System.Data.DataColumn
+        
+        Private columnTotalPay As Global.System.Data.DataColumn
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "FinalData_ByDay"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As FinalData_ByDayDataTable = CType(MyBase.Clone,FinalData_ByDayDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New FinalData_ByDayDataTable()
+        End Function
+        
+        Friend Sub InitVars()
+            Me.columnPDate = MyBase.Columns("PDate")
+            Me.columnCarCount = MyBase.Columns("CarCount")
+            Me.columnTotalPay = MyBase.Columns("TotalPay")
+        End Sub
+        
+        Private Sub InitClass()
+            Me.columnPDate = New Global.System.Data.DataColumn("PDate", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPDate)
+            Me.columnCarCount = New Global.System.Data.DataColumn("CarCount", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCarCount)
+            Me.columnTotalPay = New Global.System.Data.DataColumn("TotalPay", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTotalPay)
+        End Sub
+        
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New FinalData_ByDayRow(builder)
+        End Function
+        
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(FinalData_ByDayRow)
+        End Function
+    End Class
+    
+    Partial Public Class FinalData_ByDay_ByModeDataTable
+        Inherits Global.System.Data.TypedTableBase(Of FinalData_ByDay_ByModeRow)
+        
+        Private columnPDate As Global.System.Data.DataColumn
+        
+        Private columnParkMode As Global.System.Data.DataColumn
+        
+        Private columnCarCount As Global.System.Data.DataColumn
+        
+        Private columnTotalPay As Global.System.Data.DataColumn
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "FinalData_ByDay_ByMode"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As FinalData_ByDay_ByModeDataTable = CType(MyBase.Clone,FinalData_ByDay_ByModeDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New FinalData_ByDay_ByModeDataTable()
+        End Function
+        
+        Friend Sub InitVars()
+            Me.columnPDate = MyBase.Columns("PDate")
+            Me.columnParkMode = MyBase.Columns("ParkMode")
+            Me.columnCarCount = MyBase.Columns("CarCount")
+            Me.columnTotalPay = MyBase.Columns("TotalPay")
+        End Sub
+        
+        Private Sub InitClass()
+            Me.columnPDate = New Global.System.Data.DataColumn("PDate", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPDate)
+            Me.columnParkMode = New Global.System.Data.DataColumn("ParkMode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnParkMode)
+            Me.columnCarCount = New Global.System.Data.DataColumn("CarCount", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCarCount)
+            Me.columnTotalPay = New Global.System.Data.DataColumn("TotalPay", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTotalPay)
+        End Sub
+        
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New FinalData_ByDay_ByModeRow(builder)
+        End Function
+        
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(FinalData_ByDay_ByModeRow)
+        End Function
+    End Class
+    
+    Partial Public Class FinalData_ByModeDataTable
+        Inherits Global.System.Data.TypedTableBase(Of FinalData_ByModeRow)
+        
+        Private columnParkMode As Global.System.Data.DataColumn
+        
+        Private columnCarCount As Global.System.Data.DataColumn
+        
+        Private columnTotalPay As Global.System.Data.DataColumn
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "FinalData_ByMode"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As FinalData_ByModeDataTable = CType(MyBase.Clone,FinalData_ByModeDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New FinalData_ByModeDataTable()
+        End Function
+        
+        Friend Sub InitVars()
+            Me.columnParkMode = MyBase.Columns("ParkMode")
+            Me.columnCarCount = MyBase.Columns("CarCount")
+            Me.columnTotalPay = MyBase.Columns("TotalPay")
+        End Sub
+        
+        Private Sub InitClass()
+            Me.columnParkMode = New Global.System.Data.DataColumn("ParkMode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnParkMode)
+            Me.columnCarCount = New Global.System.Data.DataColumn("CarCount", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCarCount)
+            Me.columnTotalPay = New Global.System.Data.DataColumn("TotalPay", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTotalPay)
+        End Sub
+        
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New FinalData_ByModeRow(builder)
+        End Function
+        
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(FinalData_ByModeRow)
+        End Function
+    End Class
+    
+    Partial Public Class FinalData_ByMonthDataTable
+        Inherits Global.System.Data.TypedTableBase(Of FinalData_ByMonthRow)
+        
+        Private columnPMonth As Global.System.Data.DataColumn
+        
+        Private columnCarCount As Global.System.Data.DataColumn
+        
+        Private columnTotalPay As Global.System.Data.DataColumn
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "FinalData_ByMonth"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As FinalData_ByMonthDataTable = CType(MyBase.Clone,FinalData_ByMonthDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New FinalData_ByMonthDataTable()
+        End Function
+        
+        Friend Sub InitVars()
+            Me.columnPMonth = MyBase.Columns("PMonth")
+            Me.columnCarCount = MyBase.Columns("CarCount")
+            Me.columnTotalPay = MyBase.Columns("TotalPay")
+        End Sub
+        
+        Private Sub InitClass()
+            Me.columnPMonth = New Global.System.Data.DataColumn("PMonth", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPMonth)
+            Me.columnCarCount = New Global.System.Data.DataColumn("CarCount", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCarCount)
+            Me.columnTotalPay = New Global.System.Data.DataColumn("TotalPay", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTotalPay)
+        End Sub
+        
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New FinalData_ByMonthRow(builder)
+        End Function
+        
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(FinalData_ByMonthRow)
+        End Function
+    End Class
+    
+    Partial Public Class FinalData_InTime_CsDataTable
+        Inherits Global.System.Data.TypedTableBase(Of FinalData_InTime_CsRow)
+        
+        Private columnInHour As Global.System.Data.DataColumn
+        
+        Private columnCarCount As Global.System.Data.DataColumn
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "FinalData_InTime_Cs"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As FinalData_InTime_CsDataTable = CType(MyBase.Clone,FinalData_InTime_CsDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New FinalData_InTime_CsDataTable()
+        End Function
+        
+        Friend Sub InitVars()
+            Me.columnInHour = MyBase.Columns("InHour")
+            Me.columnCarCount = MyBase.Columns("CarCount")
+        End Sub
+        
+        Private Sub InitClass()
+            Me.columnInHour = New Global.System.Data.DataColumn("InHour", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnInHour)
+            Me.columnCarCount = New Global.System.Data.DataColumn("CarCount", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCarCount)
+        End Sub
+        
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New FinalData_InTime_CsRow(builder)
+        End Function
+        
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(FinalData_InTime_CsRow)
+        End Function
+    End Class
+    
+    Partial Public Class FinalData_UseTime_CsDataTable
+        Inherits Global.System.Data.TypedTableBase(Of FinalData_UseTime_CsRow)
+        
+        Private columnUseHour As Global.System.Data.DataColumn
+        
+        Private columnCarCount As Global.System.Data.DataColumn
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "FinalData_UseTime_Cs"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As FinalData_UseTime_CsDataTable = CType(MyBase.Clone,FinalData_UseTime_CsDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New FinalData_UseTime_CsDataTable()
+        End Function
+        
+        Friend Sub InitVars()
+            Me.columnUseHour = MyBase.Columns("UseHour")
+            Me.columnCarCount = MyBase.Columns("CarCount")
+        End Sub
+        
+        Private Sub InitClass()
+            Me.columnUseHour = New Global.System.Data.DataColumn("UseHour", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUseHour)
+            Me.columnCarCount = New Global.System.Data.DataColumn("CarCount", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCarCount)
+        End Sub
+        
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New FinalData_UseTime_CsRow(builder)
+        End Function
+        
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(FinalData_UseTime_CsRow)
+        End Function
+    End Class
+    
+    Partial Public Class UnLegalDataTable
+        Inherits Global.System.Data.TypedTableBase(Of UnLegalRow)
+        
+        Private columnLogSN As Global.System.Data.DataColumn
+        
+        Private columnLogTime As Global.System.Data.DataColumn
+        
+        Private columnUserID As Global.System.Data.DataColumn
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "UnLegal"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As UnLegalDataTable = CType(MyBase.Clone,UnLegalDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New UnLegalDataTable()
+        End Function
+        
+        Friend Sub InitVars()
+            Me.columnLogSN = MyBase.Columns("LogSN")
+            Me.columnLogTime = MyBase.Columns("LogTime")
+            Me.columnUserID = MyBase.Columns("UserID")
+        End Sub
+        
+        Private Sub InitClass()
+            Me.columnLogSN = New Global.System.Data.DataColumn("LogSN", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLogSN)
+            Me.columnLogTime = New Global.System.Data.DataColumn("LogTime", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLogTime)
+            Me.columnUserID = New Global.System.Data.DataColumn("UserID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUserID)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnLogSN}, true))
+            Me.columnLogSN.AllowDBNull = false
+            Me.columnLogSN.Unique = true
+        End Sub
+        
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New UnLegalRow(builder)
+        End Function
+        
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(UnLegalRow)
+        End Function
+    End Class
+    
+    Partial Public Class InvoiceDataDataTable
+        Inherits Global.System.Data.TypedTableBase(Of InvoiceDataRow)
+        
+        Private columnLogSN As Global.System.Data.DataColumn
+        
+        Private columnInvoiceSN As Global.System.Data.DataColumn
+        
+        Private columnInvoiceDate As Global.System.Data.DataColumn
+        
+        Private columnInvoiceMoney As Global.System.Data.DataColumn
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "InvoiceData"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As InvoiceDataDataTable = CType(MyBase.Clone,InvoiceDataDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New InvoiceDataDataTable()
+        End Function
+        
+        Friend Sub InitVars()
+            Me.columnLogSN = MyBase.Columns("LogSN")
+            Me.columnInvoiceSN = MyBase.Columns("InvoiceSN")
+            Me.columnInvoiceDate = MyBase.Columns("InvoiceDate")
+            Me.columnInvoiceMoney = MyBase.Columns("InvoiceMoney")
+        End Sub
+        
+        Private Sub InitClass()
+            Me.columnLogSN = New Global.System.Data.DataColumn("LogSN", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLogSN)
+            Me.columnInvoiceSN = New Global.System.Data.DataColumn("InvoiceSN", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnInvoiceSN)
+            Me.columnInvoiceDate = New Global.System.Data.DataColumn("InvoiceDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnInvoiceDate)
+            Me.columnInvoiceMoney = New Global.System.Data.DataColumn("InvoiceMoney", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnInvoiceMoney)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnLogSN}, true))
+            Me.columnLogSN.AllowDBNull = false
+            Me.columnLogSN.Unique = true
+        End Sub
+        
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New InvoiceDataRow(builder)
+        End Function
+        
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(InvoiceDataRow)
+        End Function
+    End Class
+    
+    Partial Public Class InvoiceData1DataTable
+        Inherits Global.System.Data.TypedTableBase(Of InvoiceData1Row)
+        
+        Private columnPDate As Global.System.Data.DataColumn
+        
+        Private columnInvoiceCount As Global.System.Data.DataColumn
+        
+        Private columnTotalMoney As Global.System.Data.DataColumn
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "InvoiceData1"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As InvoiceData1DataTable = CType(MyBase.Clone,InvoiceData1DataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New InvoiceData1DataTable()
+        End Function
+        
+        Friend Sub InitVars()
+            Me.columnPDate = MyBase.Columns("PDate")
+            Me.columnInvoiceCount = MyBase.Columns("InvoiceCount")
+            Me.columnTotalMoney = MyBase.Columns("TotalMoney")
+        End Sub
+        
+        Private Sub InitClass()
+            Me.columnPDate = New Global.System.Data.DataColumn("PDate", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPDate)
+            Me.columnInvoiceCount = New Global.System.Data.DataColumn("InvoiceCount", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnInvoiceCount)
+            Me.columnTotalMoney = New Global.System.Data.DataColumn("TotalMoney", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTotalMoney)
+        End Sub
+        
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New InvoiceData1Row(builder)
+        End Function
+        
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(InvoiceData1Row)
+        End Function
+    End Class
+    
+    Partial Public Class Invoice_ByMonthDataTable
+        Inherits Global.System.Data.TypedTableBase(Of Invoice_ByMonthRow)
+        
+        Private columnPMonth As Global.System.Data.DataColumn
+        
+        Private columnInvoiceCount As Global.System.Data.DataColumn
+        
+        Private columnTotalMoney As Global.System.Data.DataColumn
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "Invoice_ByMonth"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As Invoice_ByMonthDataTable = CType(MyBase.Clone,Invoice_ByMonthDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New Invoice_ByMonthDataTable()
+        End Function
+        
+        Friend Sub InitVars()
+            Me.columnPMonth = MyBase.Columns("PMonth")
+            Me.columnInvoiceCount = MyBase.Columns("InvoiceCount")
+            Me.columnTotalMoney = MyBase.Columns("TotalMoney")
+        End Sub
+        
+        Private Sub InitClass()
+            Me.columnPMonth = New Global.System.Data.DataColumn("PMonth", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPMonth)
+            Me.columnInvoiceCount = New Global.System.Data.DataColumn("InvoiceCount", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnInvoiceCount)
+            Me.columnTotalMoney = New Global.System.Data.DataColumn("TotalMoney", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTotalMoney)
+        End Sub
+        
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New Invoice_ByMonthRow(builder)
+        End Function
+        
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(Invoice_ByMonthRow)
+        End Function
+    End Class
+    
+    Partial Public Class PaperMoneyLogDataTable
+        Inherits Global.System.Data.TypedTableBase(Of PaperMoneyLogRow)
+        
+        Private columnLogSN As Global.System.Data.DataColumn
+        
+        Private columnLogTime As Global.System.Data.DataColumn
+        
+        Private columnUserID As Global.System.Data.DataColumn
+        
+        Private columnMoney As Global.System.Data.DataColumn
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "PaperMoneyLog"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As PaperMoneyLogDataTable = CType(MyBase.Clone,PaperMoneyLogDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New PaperMoneyLogDataTable()
+        End Function
+        
+        Friend Sub InitVars()
+            Me.columnLogSN = MyBase.Columns("LogSN")
+            Me.columnLogTime = MyBase.Columns("LogTime")
+            Me.columnUserID = MyBase.Columns("UserID")
+            Me.columnMoney = MyBase.Columns("Money")
+        End Sub
+        
+        Private Sub InitClass()
+            Me.columnLogSN = New Global.System.Data.DataColumn("LogSN", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLogSN)
+            Me.columnLogTime = New Global.System.Data.DataColumn("LogTime", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLogTime)
+            Me.columnUserID = New Global.System.Data.DataColumn("UserID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUserID)
+            Me.columnMoney = New Global.System.Data.DataColumn("Money", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMoney)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnLogSN}, true))
+            Me.columnLogSN.AllowDBNull = false
+            Me.columnLogSN.Unique = true
+        End Sub
+        
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New PaperMoneyLogRow(builder)
+        End Function
+        
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(PaperMoneyLogRow)
+        End Function
+    End Class
+    
+    Partial Public Class PaperMoneyLog3DataTable
+        Inherits Global.System.Data.TypedTableBase(Of PaperMoneyLog3Row)
+        
+        Private columnLogSN As Global.System.Data.DataColumn
+        
+        Private columnLogTime As Global.System.Data.DataColumn
+        
+        Private columnUserID As Global.System.Data.DataColumn
+        
+        Private columnMoney As Global.System.Data.DataColumn
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "PaperMoneyLog3"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As PaperMoneyLog3DataTable = CType(MyBase.Clone,PaperMoneyLog3DataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New PaperMoneyLog3DataTable()
+        End Function
+        
+        Friend Sub InitVars()
+            Me.columnLogSN = MyBase.Columns("LogSN")
+            Me.columnLogTime = MyBase.Columns("LogTime")
+            Me.columnUserID = MyBase.Columns("UserID")
+            Me.columnMoney = MyBase.Columns("Money")
+        End Sub
+        
+        Private Sub InitClass()
+            Me.columnLogSN = New Global.System.Data.DataColumn("LogSN", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLogSN)
+            Me.columnLogTime = New Global.System.Data.DataColumn("LogTime", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLogTime)
+            Me.columnUserID = New Global.System.Data.DataColumn("UserID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUserID)
+            Me.columnMoney = New Global.System.Data.DataColumn("Money", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMoney)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnLogSN}, true))
+            Me.columnLogSN.AllowDBNull = false
+            Me.columnLogSN.Unique = true
+        End Sub
+        
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New PaperMoneyLog3Row(builder)
+        End Function
+        
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(PaperMoneyLog3Row)
+        End Function
+    End Class
+    
+    Partial Public Class TokenMoneyLogDataTable
+        Inherits Global.System.Data.TypedTableBase(Of TokenMoneyLogRow)
+        
+        Private columnLogSN As Global.System.Data.DataColumn
+        
+        Private columnLogTime As Global.System.Data.DataColumn
+        
+        Private columnUserID As Global.System.Data.DataColumn
+        
+        Private columnMoney As Global.System.Data.DataColumn
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "TokenMoneyLog"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As TokenMoneyLogDataTable = CType(MyBase.Clone,TokenMoneyLogDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New TokenMoneyLogDataTable()
+        End Function
+        
+        Friend Sub InitVars()
+            Me.columnLogSN = MyBase.Columns("LogSN")
+            Me.columnLogTime = MyBase.Columns("LogTime")
+            Me.columnUserID = MyBase.Columns("UserID")
+            Me.columnMoney = MyBase.Columns("Money")
+        End Sub
+        
+        Private Sub InitClass()
+            Me.columnLogSN = New Global.System.Data.DataColumn("LogSN", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLogSN)
+            Me.columnLogTime = New Global.System.Data.DataColumn("LogTime", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLogTime)
+            Me.columnUserID = New Global.System.Data.DataColumn("UserID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUserID)
+            Me.columnMoney = New Global.System.Data.DataColumn("Money", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMoney)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnLogSN}, true))
+            Me.columnLogSN.AllowDBNull = false
+            Me.columnLogSN.Unique = true
+        End Sub
+        
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New TokenMoneyLogRow(builder)
+        End Function
+        
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(TokenMoneyLogRow)
+        End Function
+    End Class
+    
+    Partial Public Class InsertCoinLogDataTable
+        Inherits Global.System.Data.TypedTableBase(Of InsertCoinLogRow)
+        
+        Private columnLogSN As Global.System.Data.DataColumn
+        
+        Private columnLogTime As Global.System.Data.DataColumn
+        
+        Private columnInsertMode As Global.System.Data.DataColumn
+        
+        Private columnUserID As Global.System.Data.DataColumn
+        
+        Private columnTotalCoin As Global.System.Data.DataColumn
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "InsertCoinLog"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As InsertCoinLogDataTable = CType(MyBase.Clone,InsertCoinLogDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New InsertCoinLogDataTable()
+        End Function
+        
+        Friend Sub InitVars()
+            Me.columnLogSN = MyBase.Columns("LogSN")
+            Me.columnLogTime = MyBase.Columns("LogTime")
+            Me.columnInsertMode = MyBase.Columns("InsertMode")
+            Me.columnUserID = MyBase.Columns("UserID")
+            Me.columnTotalCoin = MyBase.Columns("TotalCoin")
+        End Sub
+        
+        Private Sub InitClass()
+            Me.columnLogSN = New Global.System.Data.DataColumn("LogSN", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLogSN)
+            Me.columnLogTime = New Global.System.Data.DataColumn("LogTime", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLogTime)
+            Me.columnInsertMode = New Global.System.Data.DataColumn("InsertMode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnInsertMode)
+            Me.columnUserID = New Global.System.Data.DataColumn("UserID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUserID)
+            Me.columnTotalCoin = New Global.System.Data.DataColumn("TotalCoin", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTotalCoin)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnLogSN}, true))
+            Me.columnLogSN.AllowDBNull = false
+            Me.columnLogSN.Unique = true
+        End Sub
+        
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New InsertCoinLogRow(builder)
+        End Function
+        
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(InsertCoinLogRow)
+        End Function
+    End Class
+    
+    Partial Public Class InsertCoinLog31DataTable
+        Inherits Global.System.Data.TypedTableBase(Of InsertCoinLog31Row)
+        
+        Private columnLogSN As Global.System.Data.DataColumn
+        
+        Private columnLogTime As Global.System.Data.DataColumn
+        
+        Private columnInsertMode As Global.System.Data.DataColumn
+        
+        Private columnUserID As Global.System.Data.DataColumn
+        
+        Private columnTotalCoin As Global.System.Data.DataColumn
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "InsertCoinLog31"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As InsertCoinLog31DataTable = CType(MyBase.Clone,InsertCoinLog31DataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New InsertCoinLog31DataTable()
+        End Function
+        
+        Friend Sub InitVars()
+            Me.columnLogSN = MyBase.Columns("LogSN")
+            Me.columnLogTime = MyBase.Columns("LogTime")
+            Me.columnInsertMode = MyBase.Columns("InsertMode")
+            Me.columnUserID = MyBase.Columns("UserID")
+            Me.columnTotalCoin = MyBase.Columns("TotalCoin")
+        End Sub
+        
+        Private Sub InitClass()
+            Me.columnLogSN = New Global.System.Data.DataColumn("LogSN", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLogSN)
+            Me.columnLogTime = New Global.System.Data.DataColumn("LogTime", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLogTime)
+            Me.columnInsertMode = New Global.System.Data.DataColumn("InsertMode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnInsertMode)
+            Me.columnUserID = New Global.System.Data.DataColumn("UserID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUserID)
+            Me.columnTotalCoin = New Global.System.Data.DataColumn("TotalCoin", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTotalCoin)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnLogSN}, true))
+            Me.columnLogSN.AllowDBNull = false
+            Me.columnLogSN.Unique = true
+        End Sub
+        
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New InsertCoinLog31Row(builder)
+        End Function
+        
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(InsertCoinLog31Row)
+        End Function
+    End Class
+    
+    Partial Public Class SupplyCoinLogDataTable
+        Inherits Global.System.Data.TypedTableBase(Of SupplyCoinLogRow)
+        
+        Private columnLogSN As Global.System.Data.DataColumn
+        
+        Private columnLogTime As Global.System.Data.DataColumn
+        
+        Private columnSupplyMode As Global.System.Data.DataColumn
+        
+        Private columnTotalCoin As Global.System.Data.DataColumn
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "SupplyCoinLog"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As SupplyCoinLogDataTable = CType(MyBase.Clone,SupplyCoinLogDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New SupplyCoinLogDataTable()
+        End Function
+        
+        Friend Sub InitVars()
+            Me.columnLogSN = MyBase.Columns("LogSN")
+            Me.columnLogTime = MyBase.Columns("LogTime")
+            Me.columnSupplyMode = MyBase.Columns("SupplyMode")
+            Me.columnTotalCoin = MyBase.Columns("TotalCoin")
+        End Sub
+        
+        Private Sub InitClass()
+            Me.columnLogSN = New Global.System.Data.DataColumn("LogSN", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLogSN)
+            Me.columnLogTime = New Global.System.Data.DataColumn("LogTime", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLogTime)
+            Me.columnSupplyMode = New Global.System.Data.DataColumn("SupplyMode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSupplyMode)
+            Me.columnTotalCoin = New Global.System.Data.DataColumn("TotalCoin", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTotalCoin)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnLogSN}, true))
+            Me.columnLogSN.AllowDBNull = false
+            Me.columnLogSN.Unique = true
+        End Sub
+        
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New SupplyCoinLogRow(builder)
+        End Function
+        
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(SupplyCoinLogRow)
+        End Function
+    End Class
+    
+    Partial Public Class DisCountLog_NetDataTable
+        Inherits Global.System.Data.TypedTableBase(Of DisCountLog_NetRow)
+        
+        Private columnLogSN As Global.System.Data.DataColumn
+        
+        Private columnLogTime As Global.System.Data.DataColumn
+        
+        Private columnCustomerCode As Global.System.Data.DataColumn
+        
+        Private columnDisCountHour As Global.System.Data.DataColumn
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "DisCountLog_Net"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As DisCountLog_NetDataTable = CType(MyBase.Clone,DisCountLog_NetDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New DisCountLog_NetDataTable()
+        End Function
+        
+        Friend Sub InitVars()
+            Me.columnLogSN = MyBase.Columns("LogSN")
+            Me.columnLogTime = MyBase.Columns("LogTime")
+            Me.columnCustomerCode = MyBase.Columns("CustomerCode")
+            Me.columnDisCountHour = MyBase.Columns("DisCountHour")
+        End Sub
+        
+        Private Sub InitClass()
+            Me.columnLogSN = New Global.System.Data.DataColumn("LogSN", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLogSN)
+            Me.columnLogTime = New Global.System.Data.DataColumn("LogTime", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLogTime)
+            Me.columnCustomerCode = New Global.System.Data.DataColumn("CustomerCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCustomerCode)
+            Me.columnDisCountHour = New Global.System.Data.DataColumn("DisCountHour", GetType(Byte), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDisCountHour)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnLogSN}, true))
+            Me.columnLogSN.AllowDBNull = false
+            Me.columnLogSN.Unique = true
+        End Sub
+        
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New DisCountLog_NetRow(builder)
+        End Function
+        
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(DisCountLog_NetRow)
+        End Function
+    End Class
+    
+    Partial Public Class CalBillingDataTable
+        Inherits Global.System.Data.TypedTableBase(Of CalBillingRow)
+        
+        Private columnLogSN As Global.System.Data.DataColumn
+        
+        Private columnBillTime As Global.System.Data.DataColumn
+        
+        Private columnUserID As Global.System.Data.DataColumn
+        
+        Private columnMoney As Global.System.Data.DataColumn
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "CalBilling"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As CalBillingDataTable = CType(MyBase.Clone,CalBillingDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New CalBillingDataTable()
+        End Function
+        
+        Friend Sub InitVars()
+            Me.columnLogSN = MyBase.Columns("LogSN")
+            Me.columnBillTime = MyBase.Columns("BillTime")
+            Me.columnUserID = MyBase.Columns("UserID")
+            Me.columnMoney = MyBase.Columns("Money")
+        End Sub
+        
+        Private Sub InitClass()
+            Me.columnLogSN = New Global.System.Data.DataColumn("LogSN", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLogSN)
+            Me.columnBillTime = New Global.System.Data.DataColumn("BillTime", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBillTime)
+            Me.columnUserID = New Global.System.Data.DataColumn("UserID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUserID)
+            Me.columnMoney = New Global.System.Data.DataColumn("Money", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMoney)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnLogSN}, true))
+            Me.columnLogSN.AllowDBNull = false
+            Me.columnLogSN.Unique = true
+        End Sub
+        
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New CalBillingRow(builder)
+        End Function
+        
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(CalBillingRow)
+        End Function
+    End Class
+    
     Partial Public Class AllowKeySNRow
         Inherits Global.System.Data.DataRow
         
@@ -8426,6 +10040,190 @@ Partial Public Class DataSet1
                 Me(Me.tableUserInfo1.Out8Column) = value
             End Set
         End Property
+    End Class
+    
+    Partial Public Class FinalDataRow
+        Inherits Global.System.Data.DataRow
+        
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+    End Class
+    
+    Partial Public Class FinalDataScRow
+        Inherits Global.System.Data.DataRow
+        
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+    End Class
+    
+    Partial Public Class FinalCheckRow
+        Inherits Global.System.Data.DataRow
+        
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+    End Class
+    
+    Partial Public Class MemberLogRow
+        Inherits Global.System.Data.DataRow
+        
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+    End Class
+    
+    Partial Public Class MemberLogScRow
+        Inherits Global.System.Data.DataRow
+        
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+    End Class
+    
+    Partial Public Class FinalData_ByDayRow
+        Inherits Global.System.Data.DataRow
+        
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+    End Class
+    
+    Partial Public Class FinalData_ByDay_ByModeRow
+        Inherits Global.System.Data.DataRow
+        
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+    End Class
+    
+    Partial Public Class FinalData_ByModeRow
+        Inherits Global.System.Data.DataRow
+        
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+    End Class
+    
+    Partial Public Class FinalData_ByMonthRow
+        Inherits Global.System.Data.DataRow
+        
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+    End Class
+    
+    Partial Public Class FinalData_InTime_CsRow
+        Inherits Global.System.Data.DataRow
+        
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+    End Class
+    
+    Partial Public Class FinalData_UseTime_CsRow
+        Inherits Global.System.Data.DataRow
+        
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+    End Class
+    
+    Partial Public Class UnLegalRow
+        Inherits Global.System.Data.DataRow
+        
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+    End Class
+    
+    Partial Public Class InvoiceDataRow
+        Inherits Global.System.Data.DataRow
+        
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+    End Class
+    
+    Partial Public Class InvoiceData1Row
+        Inherits Global.System.Data.DataRow
+        
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+    End Class
+    
+    Partial Public Class Invoice_ByMonthRow
+        Inherits Global.System.Data.DataRow
+        
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+    End Class
+    
+    Partial Public Class PaperMoneyLogRow
+        Inherits Global.System.Data.DataRow
+        
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+    End Class
+    
+    Partial Public Class PaperMoneyLog3Row
+        Inherits Global.System.Data.DataRow
+        
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+    End Class
+    
+    Partial Public Class TokenMoneyLogRow
+        Inherits Global.System.Data.DataRow
+        
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+    End Class
+    
+    Partial Public Class InsertCoinLogRow
+        Inherits Global.System.Data.DataRow
+        
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+    End Class
+    
+    Partial Public Class InsertCoinLog31Row
+        Inherits Global.System.Data.DataRow
+        
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+    End Class
+    
+    Partial Public Class SupplyCoinLogRow
+        Inherits Global.System.Data.DataRow
+        
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+    End Class
+    
+    Partial Public Class DisCountLog_NetRow
+        Inherits Global.System.Data.DataRow
+        
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+    End Class
+    
+    Partial Public Class CalBillingRow
+        Inherits Global.System.Data.DataRow
+        
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
     End Class
     
     Public Class EInvoiceLogRowChangeEvent

@@ -31,6 +31,7 @@ Partial Class frmMain
         Me.PlateControlListToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.EInvoiceInfoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.VIPToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SelectLogToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.OpsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.TestToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem()
         Me.TestGetBlurryPlateToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -42,7 +43,7 @@ Partial Class frmMain
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DataToolStripMenuItem, Me.OpsToolStripMenuItem, Me.TestToolStripMenuItem2, Me.TestGetBlurryPlateToolStripMenuItem, Me.TestToolStripMenuItem3, Me.StartDlBLToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DataToolStripMenuItem, Me.SelectLogToolStripMenuItem, Me.OpsToolStripMenuItem, Me.TestToolStripMenuItem2, Me.TestGetBlurryPlateToolStripMenuItem, Me.TestToolStripMenuItem3, Me.StartDlBLToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(1024, 24)
@@ -103,6 +104,11 @@ Partial Class frmMain
         '
         Me.LLRPSetupToolStripMenuItem.Name = "LLRPSetupToolStripMenuItem"
         Me.LLRPSetupToolStripMenuItem.Text = "遠距離Tag參數設定"
+        '
+        'SelectLogToolStripMenuItem
+        '
+        Me.SelectLogToolStripMenuItem.Name = "SelectLogToolStripMenuItem"
+        Me.SelectLogToolStripMenuItem.Text = "報表查詢"
         '
         'OpsToolStripMenuItem
         '
@@ -167,5 +173,6 @@ Partial Class frmMain
     Friend WithEvents VIPToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ParamToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents LLRPSetupToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SelectLogToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SqlConnection1 As System.Data.SqlClient.SqlConnection
 End Class

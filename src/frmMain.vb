@@ -573,4 +573,33 @@ Public Class frmMain
     Private Sub VIPToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VIPToolStripMenuItem.Click
         ShowChild(frmVIP)
     End Sub
+
+    Private Sub SelectLogToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectLogToolStripMenuItem.Click
+        ShowChild(frmSelectLog)
+    End Sub
+
+    ' Writes the billing rows (CalBilling) from the day of FromTime to the end of the day of ToTime
+    ' to Billing_yyyyMMdd_yyyyMMdd.txt beside the program, a line per row: time, user, amount,
+    ' tab-separated. A failure is logged.
+    Public Sub CreateBilling_TXT(ByVal FromTime As String, ByVal ToTime As String)
+        Try
+            Dim d1 As Date = CDate(FromTime)
+            Dim d2 As Date = CDate(ToTime)
+            Dim path As String = IO.Path.Combine(Application.StartupPath, "Billing_" & d1.ToString("yyyyMMdd") & "_" & d2.ToString("yyyyMMdd") & ".txt")
+            Using conn As New SqlClient.SqlConnection(gConnectString)
+                conn.Open()
+                Using cmd As New SqlClient.SqlCommand("SELECT BillTime, UserID, Money FROM CalBilling WHERE BillTime BETWEEN @D1 AND DATEADD(day, 1, @D2) ORDER BY BillTime", conn)
+                    cmd.Parameters.Add("@D1", SqlDbType.DateTime).Value = d1
+                    cmd.Parameters.Add("@D2", SqlDbType.DateTime).Value = d2
+                    Using rd As SqlClient.SqlDataReader = cmd.ExecuteReader(), w As New IO.StreamWriter(path, False, System.Text.Encoding.UTF8)
+                        Do While rd.Read()
+                            w.WriteLine(CDate(rd("BillTime")).ToString("yyyy/MM/dd HH:mm:ss") & vbTab & rd("UserID").ToString & vbTab & rd("Money").ToString)
+                        Loop
+                    End Using
+                End Using
+            End Using
+        Catch ex As Exception
+            EvLog.WriteEntry("CreateBilling_TXT error = " & ex.Message.ToString)
+        End Try
+    End Sub
 End Class

@@ -285,3 +285,99 @@ CREATE TABLE SpecialDay (
     SpTxt nvarchar(50) NULL,
     PRIMARY KEY (SpDate)
 );
+CREATE TABLE FinalData (
+    LogSN decimal(18,0) IDENTITY(1,1) NOT NULL,
+    UserID varchar(24) NULL,
+    ParkMode nvarchar(20) NULL,
+    LogInTime datetime NULL,
+    LogOutTime datetime NULL,
+    UseTime int NULL,
+    Pay decimal(10,2) NULL,
+    Remark nvarchar(20) NULL,
+    PRIMARY KEY (LogSN)
+);
+CREATE TABLE FinalCheck (
+    LogSN decimal(18,0) IDENTITY(1,1) NOT NULL,
+    CheckTime datetime NULL,
+    CheckMode nvarchar(20) NULL,
+    TotalPay decimal(10,2) NULL,
+    PRIMARY KEY (LogSN)
+);
+CREATE TABLE MemberLog (
+    LogSN decimal(18,0) IDENTITY(1,1) NOT NULL,
+    UserID varchar(24) NULL,
+    LogTime datetime NULL,
+    LogMode varchar(10) NULL,
+    PRIMARY KEY (LogSN)
+);
+CREATE TABLE UnLegal (
+    LogSN decimal(18,0) IDENTITY(1,1) NOT NULL,
+    LogTime datetime NULL,
+    UserID varchar(24) NULL,
+    PRIMARY KEY (LogSN)
+);
+CREATE TABLE InsertCoinLog (
+    LogSN decimal(18,0) IDENTITY(1,1) NOT NULL,
+    LogTime datetime NULL,
+    InsertMode nvarchar(20) NULL,
+    UserID varchar(24) NULL,
+    TotalCoin int NULL,
+    PRIMARY KEY (LogSN)
+);
+CREATE TABLE InsertCoinLog3 (
+    LogSN decimal(18,0) IDENTITY(1,1) NOT NULL,
+    LogTime datetime NULL,
+    InsertMode nvarchar(20) NULL,
+    UserID varchar(24) NULL,
+    TotalCoin int NULL,
+    PRIMARY KEY (LogSN)
+);
+CREATE TABLE SupplyCoinLog (
+    LogSN decimal(18,0) IDENTITY(1,1) NOT NULL,
+    LogTime datetime NULL,
+    SupplyMode nvarchar(20) NULL,
+    TotalCoin int NULL,
+    PRIMARY KEY (LogSN)
+);
+CREATE TABLE InvoiceData (
+    LogSN decimal(18,0) IDENTITY(1,1) NOT NULL,
+    InvoiceSN varchar(10) NULL,
+    InvoiceDate datetime NULL,
+    InvoiceMoney int NULL,
+    PRIMARY KEY (LogSN)
+);
+CREATE TABLE PaperMoneyLog (
+    LogSN decimal(18,0) IDENTITY(1,1) NOT NULL,
+    LogTime datetime NULL,
+    UserID varchar(24) NULL,
+    Money int NULL,
+    PRIMARY KEY (LogSN)
+);
+CREATE TABLE PaperMoneyLog3 (
+    LogSN decimal(18,0) IDENTITY(1,1) NOT NULL,
+    LogTime datetime NULL,
+    UserID varchar(24) NULL,
+    Money int NULL,
+    PRIMARY KEY (LogSN)
+);
+CREATE TABLE TokenMoneyLog (
+    LogSN decimal(18,0) IDENTITY(1,1) NOT NULL,
+    LogTime datetime NULL,
+    UserID varchar(24) NULL,
+    Money int NULL,
+    PRIMARY KEY (LogSN)
+);
+CREATE TABLE DisCountLog_Net (
+    LogSN decimal(18,0) IDENTITY(1,1) NOT NULL,
+    LogTime datetime NULL,
+    CustomerCode nvarchar(20) NULL,
+    DisCountHour tinyint NULL,
+    PRIMARY KEY (LogSN)
+);
+CREATE TABLE CalBilling (
+    LogSN decimal(18,0) IDENTITY(1,1) NOT NULL,
+    BillTime datetime NULL,
+    UserID varchar(24) NULL,
+    Money int NULL,
+    PRIMARY KEY (LogSN)
+);

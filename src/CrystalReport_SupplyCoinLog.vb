@@ -1,0 +1,10 @@
+' Report class of CrystalReport_SupplyCoinLog.rpt, as Visual Studio generates it; the .rpt layout is not to be had, so
+' the class declares the layout's text objects.
+Public Class CrystalReport_SupplyCoinLog
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+
+    Public Sub New()
+        MyBase.New
+        DeclareText("Text21", "Text23", "Text24")
+    End Sub
+End Class

@@ -1,0 +1,11 @@
+' Report class of CrystalReport_UnLegal.rpt, as Visual Studio generates it; the .rpt layout is not to be had, so
+' the class declares the layout's text objects and its parameter HIP.
+Public Class CrystalReport_UnLegal
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+
+    Public Sub New()
+        MyBase.New
+        DeclareText("Text21", "Text23")
+        DeclareParameter("HIP")
+    End Sub
+End Class
