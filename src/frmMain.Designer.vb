@@ -32,6 +32,10 @@ Partial Class frmMain
         Me.EInvoiceInfoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.VIPToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SelectLogToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.CameraToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.EmguCVToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.WebCamToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.IPCamToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.OpsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.TestToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem()
         Me.TestGetBlurryPlateToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -43,7 +47,7 @@ Partial Class frmMain
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DataToolStripMenuItem, Me.SelectLogToolStripMenuItem, Me.OpsToolStripMenuItem, Me.TestToolStripMenuItem2, Me.TestGetBlurryPlateToolStripMenuItem, Me.TestToolStripMenuItem3, Me.StartDlBLToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DataToolStripMenuItem, Me.SelectLogToolStripMenuItem, Me.CameraToolStripMenuItem, Me.OpsToolStripMenuItem, Me.TestToolStripMenuItem2, Me.TestGetBlurryPlateToolStripMenuItem, Me.TestToolStripMenuItem3, Me.StartDlBLToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(1024, 24)
@@ -110,6 +114,27 @@ Partial Class frmMain
         Me.SelectLogToolStripMenuItem.Name = "SelectLogToolStripMenuItem"
         Me.SelectLogToolStripMenuItem.Text = "報表查詢"
         '
+        'CameraToolStripMenuItem
+        '
+        Me.CameraToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.EmguCVToolStripMenuItem, Me.WebCamToolStripMenuItem, Me.IPCamToolStripMenuItem})
+        Me.CameraToolStripMenuItem.Name = "CameraToolStripMenuItem"
+        Me.CameraToolStripMenuItem.Text = "攝影機"
+        '
+        'EmguCVToolStripMenuItem
+        '
+        Me.EmguCVToolStripMenuItem.Name = "EmguCVToolStripMenuItem"
+        Me.EmguCVToolStripMenuItem.Text = "串流攝影機"
+        '
+        'WebCamToolStripMenuItem
+        '
+        Me.WebCamToolStripMenuItem.Name = "WebCamToolStripMenuItem"
+        Me.WebCamToolStripMenuItem.Text = "網路攝影機"
+        '
+        'IPCamToolStripMenuItem
+        '
+        Me.IPCamToolStripMenuItem.Name = "IPCamToolStripMenuItem"
+        Me.IPCamToolStripMenuItem.Text = "IP攝影機"
+        '
         'OpsToolStripMenuItem
         '
         Me.OpsToolStripMenuItem.Name = "OpsToolStripMenuItem"
@@ -174,5 +199,9 @@ Partial Class frmMain
     Friend WithEvents ParamToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents LLRPSetupToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SelectLogToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CameraToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EmguCVToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WebCamToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents IPCamToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SqlConnection1 As System.Data.SqlClient.SqlConnection
 End Class

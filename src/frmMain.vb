@@ -574,6 +574,18 @@ Public Class frmMain
         ShowChild(frmVIP)
     End Sub
 
+    Private Sub EmguCVToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EmguCVToolStripMenuItem.Click
+        ShowChild(frm_EmguCV)
+    End Sub
+
+    Private Sub WebCamToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WebCamToolStripMenuItem.Click
+        ShowChild(frmWebCam)
+    End Sub
+
+    Private Sub IPCamToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IPCamToolStripMenuItem.Click
+        ShowChild(frmIPCam)
+    End Sub
+
     Private Sub SelectLogToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectLogToolStripMenuItem.Click
         ShowChild(frmSelectLog)
     End Sub

@@ -695,7 +695,11 @@ Public Class frm_EmguCV
                         System.IO.File.Delete(s_Save_FileName)
                     End If
 
-                    DebugImage.Save(s_Save_FileName, System.Drawing.Imaging.ImageFormat.Jpeg)
+                    ' Saved through a FileStream: GDI+ opens a file name itself, so under Mono
+                    ' MONO_IOMAP would not map the backslashes of the path.
+                    Using saveStream As New FileStream(s_Save_FileName, FileMode.Create, FileAccess.Write)
+                        DebugImage.Save(saveStream, System.Drawing.Imaging.ImageFormat.Jpeg)
+                    End Using
 
                     Select Case PicIndex
                         Case 1, 2, 3
