@@ -712,9 +712,9 @@ Module EInvoiceModule
             xChild = xdoc.CreateElement("Details")
             RootElement.AppendChild(xChild)
 
-            xTemp = xdoc.CreateElement("ProductItem")
-            xChild.AppendChild(xTemp)
             For i As Integer = 0 To DetailInvoice.Length - 1
+                xTemp = xdoc.CreateElement("ProductItem")
+                xChild.AppendChild(xTemp)
 
                 xTemp1 = xdoc.CreateElement("Description")
                 xTemp1.InnerText = DetailInvoice(i).sDescription

@@ -1284,10 +1284,10 @@ Module Module1
         Try
             Dim tempText As String
             Do
-                tempText = Chr(Random_Number(48, 57))
-                tempText &= Chr(Random_Number(48, 57))
-                tempText &= Chr(Random_Number(48, 57))
-                tempText &= Chr(Random_Number(48, 57))
+                tempText = Chr(Random_Number(57, 48))
+                tempText &= Chr(Random_Number(57, 48))
+                tempText &= Chr(Random_Number(57, 48))
+                tempText &= Chr(Random_Number(57, 48))
                 If Not gRanPlateNum.Contains(tempText) Then
                     gRanPlateNum.Add(tempText, "")
                     AutoCreatePlate = tempText
@@ -1555,7 +1555,7 @@ Module Module1
             Dim sDate As Date = New Date(sTempMonth.Year, sTempMonth.Month, 1)
             Dim eDate As Date = New Date(sTempMonth.AddMonths(1).Year, sTempMonth.AddMonths(1).Month, 1).AddDays(-1)
             Try
-                GetLassMonthDay = DateDiff(DateInterval.Day, Now, eDate) + 1
+                GetLassMonthDay = DateDiff(DateInterval.Day, Now.Date, eDate) + 1
             Catch ex As Exception
             End Try
         Catch ex As Exception
@@ -1576,7 +1576,7 @@ Module Module1
                 CheckElectPlate = True
             End If
         ElseIf Mid(TempA, 1, 2) = "EA" Then
-            If System.Text.RegularExpressions.Regex.IsMatch(Mid(TempA, 3, 1), "^[B-K]") Then
+            If System.Text.RegularExpressions.Regex.IsMatch(Mid(TempA, 3, 1), "^[B-Z]") Then
                 CheckElectPlate = True
             End If
         ElseIf Mid(TempA, 1, 2) = "EB" Then

@@ -153,8 +153,8 @@ Module Module_CMC
         Dim dummy(5) As Byte
         For i = 0 To 31
             Try
-                gCheck_CMC_Init(i) = "0" & CType(i + 1, String) & "1300100005"
-                gCheck_CMC_Init_20(i) = "0" & CType(i + 1, String) & "1300200001"
+                gCheck_CMC_Init(i) = Right("0" & CType(i + 1, String), 2) & "1300100005"
+                gCheck_CMC_Init_20(i) = Right("0" & CType(i + 1, String), 2) & "1300200001"
                 '---------- Init---------------------------------------
                 ' ------crc--------
                 For ii As Integer = 0 To 5
