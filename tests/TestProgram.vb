@@ -11,6 +11,7 @@ Imports Xunit
 Friend Module TestProgram
     Private _server As Process
     Private _ui As Control
+    Private _uiThread As Threading.Thread
     Friend Repo As String
     Friend DatabaseFile As String
     Friend Port As Integer
@@ -51,7 +52,7 @@ Friend Module TestProgram
         Dim created As New Threading.ManualResetEvent(False)
         ' The program runs with LANG=zh_TW.UTF-8 (its "CHT" mode); the UI thread takes that culture.
         Globalization.CultureInfo.DefaultThreadCurrentCulture = New Globalization.CultureInfo("zh-TW")
-        Dim t As New Threading.Thread(Sub()
+        _uiThread = New Threading.Thread(Sub()
                                           _ui = New Control
                                           Dim handle As IntPtr = _ui.Handle
                                           Dim answerer As New Timer With {.Interval = 100}
@@ -60,9 +61,9 @@ Friend Module TestProgram
                                           created.Set()
                                           Application.Run()
                                       End Sub)
-        t.IsBackground = True
-        t.SetApartmentState(Threading.ApartmentState.STA)
-        t.Start()
+        _uiThread.IsBackground = True
+        _uiThread.SetApartmentState(Threading.ApartmentState.STA)
+        _uiThread.Start()
         created.WaitOne()
         OnUi(Sub()
                  Dim f As New frmMain
@@ -188,9 +189,15 @@ Friend Module TestProgram
         End If
     End Sub
 
+    ' At the end of the run: the database stand-in is stopped, and the UI thread leaves its
+    ' message loop (Mono cannot unload the test domain while it waits there for X events).
     Private Sub StopServer(ByVal sender As Object, ByVal e As EventArgs)
         Try
             If Not _server.HasExited Then _server.Kill()
+        Catch ex As Exception
+        End Try
+        Try
+            _ui.BeginInvoke(New MethodInvoker(AddressOf Application.ExitThread))
         Catch ex As Exception
         End Try
     End Sub
