@@ -47,10 +47,18 @@ Public Class CameraTests
                      "EnPhotoIPCam2", "False", "EnPhotoIPCam3", "False", "EnPhotoIPCam5", "False", "EnPhotoIPCam6", "False")
     End Sub
 
-    ' Waits, with the UI thread running, until the file the program names exists.
+    ' Waits, with the UI thread running, until the file the program names exists and its
+    ' writer (a camera thread) has closed it.
     Private Function WaitForFile(ByVal path As String) As Boolean
         For i As Integer = 1 To 100
-            If IO.File.Exists(path) Then Return True
+            If IO.File.Exists(path) Then
+                Try
+                    Using New IO.FileStream(path, IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.Read)
+                    End Using
+                    Return True
+                Catch ex As IO.IOException
+                End Try
+            End If
             Threading.Thread.Sleep(100)
         Next
         Return False
@@ -192,12 +200,8 @@ Public Class CameraTests
                                              CType(field("okButton"), Button).PerformClick()
                                          End Sub
                  answer.Start()
-                 Dim connection As Object = Global.ZenveNo.My.MySettings.Default("CDConnectionString")
                  f.ToolStripButton3.PerformClick()
                  answer.Dispose()
-                 ' The save reloads My.Settings from the file, whose connection string is not the
-                 ' test database's: point it back there.
-                 Global.ZenveNo.My.MySettings.Default("CDConnectionString") = connection
                  Main.InitStart()
              End Sub)
         Assert.Equal("儲存成功!!", Shown.Single())

@@ -13,17 +13,6 @@ Public Class ParamTests
         Return OpenFromMenu(Main.ParamToolStripMenuItem, Function() Global.ZenveNo.My.MyProject.Forms.frmParam)
     End Function
 
-    ' Clicks a button as a user does: its tab page shown first (a hidden button takes no click).
-    Private Sub Press(ByVal b As Button)
-        Dim page As Control = b.Parent
-        While Not TypeOf page Is TabPage
-            page = page.Parent
-        End While
-        CType(page.Parent, TabControl).SelectedTab = CType(page, TabPage)
-        Application.DoEvents()
-        b.PerformClick()
-    End Sub
-
     ' Presses the save button, closes the form, and opens it again.
     Private Function SaveAndReopen(ByVal f As frmParam, ByVal save As Button) As frmParam
         Press(save)
@@ -300,9 +289,8 @@ Public Class ParamTests
     Public Sub P13_LockUnits_SettingsAndCommands()
         gCMC_Send_Queue.Clear()
         gCMC_ForceControl.Clear()
-        Dim server As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
-        server.Start()
-        Dim port As Integer = CType(server.LocalEndpoint, Net.IPEndPoint).Port
+        Dim server As New Listener
+        Dim port As Integer = server.Port
         OnUi(Sub()
                  Dim f As frmParam = OpenParam()
                  f.Check_MC_03.Checked = True
@@ -330,12 +318,7 @@ Public Class ParamTests
         Assert.Equal(SendCMC_Common("01", "Normal"), gCMC_Send_Queue.Dequeue())
         Assert.Empty(gCMC_Send_Queue)
         Assert.Equal(New String() {"限制機構相關參數儲存成功!!", "安全密碼錯誤，請重新操作。", "已將降下封包傳送至編號 01 的限制機構。"}, Shown.ToArray())
-        Using c As Net.Sockets.TcpClient = server.AcceptTcpClient()
-            c.ReceiveTimeout = 5000
-            Dim buf(255) As Byte
-            Assert.True(c.GetStream().Read(buf, 0, buf.Length) > 0)
-        End Using
-        server.Stop()
+        Assert.Equal(CSendStringCMC(SendCMC_Common("01", "ForceDown")), server.Received())
     End Sub
 
     ' P14: the two discount switches exclude each other; the partner-store list saves its rows.

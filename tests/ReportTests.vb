@@ -152,21 +152,8 @@ Public Class ReportTests
     ' closed by the licence check, and under Mono a child of a hidden parent never loads, so a
     ' new instance is shown on its own: its Load reads the report kind and values the button set.
     Private Function Press(ByVal f As frmSelectLog, ByVal button As String) As frmCPLogAll
-        Dim b As Button = CType(f.Controls.Find(button, True)(0), Button)
-        Dim page As Control = b.Parent
-        Do Until TypeOf page Is TabPage
-            page = page.Parent
-        Loop
-        f.TabControl1.SelectedTab = CType(page, TabPage)
-        Application.DoEvents()
-        b.PerformClick()
-        Dim r As frmCPLogAll = Global.ZenveNo.My.MyProject.Forms.frmCPLogAll
-        Assert.Same(Main, r.MdiParent)
-        r.Dispose()
-        r = Global.ZenveNo.My.MyProject.Forms.frmCPLogAll
-        r.Show()
-        Application.DoEvents()
-        Return r
+        TestProgram.Press(CType(f.Controls.Find(button, True)(0), Button))
+        Return ShowAlone(Function() Global.ZenveNo.My.MyProject.Forms.frmCPLogAll)
     End Function
 
     Private Function Grids(ByVal r As frmCPLogAll) As List(Of DataGridView)

@@ -11,7 +11,6 @@ Imports Xunit
 Friend Module TestProgram
     Private _server As Process
     Private _ui As Control
-    Private _uiThread As Threading.Thread
     Friend Repo As String
     Friend DatabaseFile As String
     Friend Port As Integer
@@ -52,7 +51,7 @@ Friend Module TestProgram
         Dim created As New Threading.ManualResetEvent(False)
         ' The program runs with LANG=zh_TW.UTF-8 (its "CHT" mode); the UI thread takes that culture.
         Globalization.CultureInfo.DefaultThreadCurrentCulture = New Globalization.CultureInfo("zh-TW")
-        _uiThread = New Threading.Thread(Sub()
+        Dim t As New Threading.Thread(Sub()
                                           _ui = New Control
                                           Dim handle As IntPtr = _ui.Handle
                                           Dim answerer As New Timer With {.Interval = 100}
@@ -61,9 +60,9 @@ Friend Module TestProgram
                                           created.Set()
                                           Application.Run()
                                       End Sub)
-        _uiThread.IsBackground = True
-        _uiThread.SetApartmentState(Threading.ApartmentState.STA)
-        _uiThread.Start()
+        t.IsBackground = True
+        t.SetApartmentState(Threading.ApartmentState.STA)
+        t.Start()
         created.WaitOne()
         OnUi(Sub()
                  Dim f As New frmMain
@@ -104,6 +103,12 @@ Friend Module TestProgram
     ' is closed by the licence check, so a new instance of the child is then shown on its own.
     Friend Function OpenFromMenu(Of T As Form)(ByVal item As ToolStripMenuItem, ByVal form As Func(Of T)) As T
         item.PerformClick()
+        Return ShowAlone(form)
+    End Function
+
+    ' Takes the MDI child the program just opened in frmMain, checks it went there, and shows a
+    ' new instance of it on its own (under Mono a child of a hidden main window never loads).
+    Friend Function ShowAlone(Of T As Form)(ByVal form As Func(Of T)) As T
         Dim f As T = form()
         Assert.Same(Main, f.MdiParent)
         f.Dispose()
@@ -112,6 +117,17 @@ Friend Module TestProgram
         Application.DoEvents()
         Return f
     End Function
+
+    ' Clicks a button as a user does: its tab page shown first (a hidden button takes no click).
+    Friend Sub Press(ByVal b As Button)
+        Dim page As Control = b.Parent
+        While Not TypeOf page Is TabPage
+            page = page.Parent
+        End While
+        CType(page.Parent, TabControl).SelectedTab = CType(page, TabPage)
+        Application.DoEvents()
+        b.PerformClick()
+    End Sub
 
     ' Types a value into a box as a user does: focus in, text, focus out. Under Mono a bound box
     ' hands its value to the row when it loses the focus (ContainerControl.Validate, which the
