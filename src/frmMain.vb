@@ -529,6 +529,7 @@ Public Class frmMain
 
     ' Opens a form of the menu inside the main window.
     Private Sub ShowChild(ByVal f As Form)
+        FitBindings(f)
         f.MdiParent = Me
         f.Show()
         f.Activate()

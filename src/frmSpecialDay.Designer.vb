@@ -228,6 +228,7 @@ Partial Class frmSpecialDay
         Me.SpecialDayDataGridView.DataSource = Me.SpecialDayBindingSource
         Me.SpecialDayDataGridView.Location = New System.Drawing.Point(12, 81)
         Me.SpecialDayDataGridView.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.SpecialDayDataGridView.AllowUserToAddRows = False
         Me.SpecialDayDataGridView.Name = "SpecialDayDataGridView"
         Me.SpecialDayDataGridView.RowTemplate.Height = 24
         Me.SpecialDayDataGridView.Size = New System.Drawing.Size(570, 393)

@@ -171,9 +171,9 @@ Public Class frmSpecialDay
                     End If
 
                     Dim fs As New IO.StreamWriter(SaveFileDialog1.FileName, False)
-                    ' RowCount - 2 leaves out the grid's trailing new-row placeholder. For an
-                    ' empty table RowCount is 1, so the loop writes nothing.
-                    For i As Integer = 0 To SpecialDayDataGridView.RowCount - 2
+                    ' The grid has no new-row placeholder (AllowUserToAddRows is off), so every
+                    ' row is a day. For an empty table RowCount is 0, so the loop writes nothing.
+                    For i As Integer = 0 To SpecialDayDataGridView.RowCount - 1
                         ' The date is written through the cell value's default ToString, so it
                         ' reads back with CDate only under a compatible culture.
                         fs.WriteLine(SpecialDayDataGridView.Rows(i).Cells(0).Value.ToString() & SpdChar &

@@ -1,3 +1,5 @@
+Imports System.Reflection
+Imports System.Runtime.InteropServices
 Imports ZenveNo
 
 ' The list forms, each opened from frmMain's menu and saved against the database stand-in.
@@ -9,7 +11,7 @@ Public Class ListFormTests
     End Sub
 
     ' M1: the fee table shows its rows; "set all hours" fills the 24 hour boxes of the current
-    ' row; a typed fee is saved and frmMain.ReadParam puts the table in the fee globals.
+    ' row; they and a typed fee are saved and frmMain.ReadParam puts the table in the fee globals.
     <Fact>
     Public Sub M1_FeeTable_SetAllHoursAndSave()
         Execute("DELETE FROM DayMoney")
@@ -29,6 +31,7 @@ Public Class ListFormTests
              End Sub)
         Assert.Equal("儲存成功!!", Shown.Single())
         Assert.Equal(120D, CDec(Scalar("SELECT DayM FROM DayMoney WHERE WeekDayValue = 1")))
+        Assert.Equal(35D, CDec(Scalar("SELECT H05 FROM DayMoney WHERE WeekDayValue = 1")))
         Assert.Equal(100D, CDec(Scalar("SELECT DayM FROM DayMoney WHERE WeekDayValue = 0")))
         Assert.Equal(120D, gDayMoney(1))
         Assert.Equal(10D, gTimeMoney(0, 17))
@@ -49,7 +52,7 @@ Public Class ListFormTests
                  SetCurrent(f.AllowKeySNBindingSource, "StoreName", "Edited")
                  f.AllowKeySNBindingSource.Position = 1
                  f.BindingNavigatorDeleteItem.PerformClick()
-                 AddNew(f.BindingNavigatorAddNewItem, f.AllowKeySNBindingSource)
+                 f.BindingNavigatorAddNewItem.PerformClick()
                  SetCurrent(f.AllowKeySNBindingSource, "KeySN", "K3", "StoreName", "Off", "IsDisable", True)
                  f.AllowKeySNBindingNavigatorSaveItem.PerformClick()
                  f.Close()
@@ -76,12 +79,43 @@ Public Class ListFormTests
         Execute("DELETE FROM AllowKeySN")
         OnUi(Sub()
                  Dim f As frmAllowKeySN = OpenFromMenu(Main.AllowKeySNToolStripMenuItem, Function() Global.ZenveNo.My.MyProject.Forms.frmAllowKeySN)
-                 AddNew(f.BindingNavigatorAddNewItem, f.AllowKeySNBindingSource)
+                 f.BindingNavigatorAddNewItem.PerformClick()
                  SetCurrent(f.AllowKeySNBindingSource, "KeySN", "P9", "StoreName", "Shop", "Description", "d", "IsDisable", True)
                  f.AllowKeySNBindingNavigatorSaveItem.PerformClick()
                  f.Close()
              End Sub)
         Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM AllowKeySN WHERE KeySN = 'P9' AND StoreName = 'Shop' AND IsDisable = 1")))
+    End Sub
+
+    ' D1: special days imported from a file show after the refill; one is edited, another
+    ' deleted, a third added and saved; the export writes the saved days, one per line.
+    <Fact>
+    Public Sub D1_SpecialDays_ImportEditSaveExport()
+        Execute("DELETE FROM SpecialDay")
+        Dim import As String = IO.Path.Combine(IO.Path.GetTempPath(), "spday-in.txt")
+        Dim export As String = IO.Path.Combine(IO.Path.GetTempPath(), "spday-out.txt")
+        IO.File.WriteAllLines(import, {"2027/01/01" & vbTab & "元旦", "2027/02/16" & vbTab & "春節"})
+        IO.File.Delete(export)
+        OnUi(Sub()
+                 Dim f As frmSpecialDay = OpenFromMenu(Main.SpecialDayToolStripMenuItem, Function() Global.ZenveNo.My.MyProject.Forms.frmSpecialDay)
+                 FileDialogToAnswer = f.OpenFileDialog1 : FileToChoose = import : FilterToChoose = 2
+                 f.ToolStripButton1.PerformClick()
+                 Assert.Equal(2, f.SpecialDayDataGridView.RowCount)
+                 f.SpecialDayBindingSource.Position = 0
+                 Type(f.SpTxtTextBox, "新年")
+                 f.SpecialDayBindingSource.Position = 1
+                 f.BindingNavigatorDeleteItem.PerformClick()
+                 f.BindingNavigatorAddNewItem.PerformClick()
+                 Type(f.SpDateDateTimePicker, #4/4/2027#)
+                 Type(f.SpTxtTextBox, "兒童節")
+                 f.SpecialDayBindingNavigatorSaveItem.PerformClick()
+                 FileDialogToAnswer = f.SaveFileDialog1 : FileToChoose = export : FilterToChoose = 1
+                 f.ToolStripButton2.PerformClick()
+                 f.Close()
+             End Sub)
+        Assert.Equal({"資料匯入完成", "儲存成功!!", "資料匯出完成"}, Shown)
+        Assert.Equal({"新年", "兒童節"}, IO.File.ReadAllLines(export).Select(Function(l) l.Split(","c)(1)))
+        Assert.Equal(#4/4/2027#, CDate(IO.File.ReadAllLines(export)(1).Split(","c)(0)).Date)
     End Sub
 
     ' D1's import: a line that fails asks what to do; Cancel stops the import with the rows before
@@ -128,7 +162,7 @@ Public Class ListFormTests
         OnUi(Sub()
                  Dim f As frmPlateControlList = OpenFromMenu(Main.PlateControlListToolStripMenuItem, Function() Global.ZenveNo.My.MyProject.Forms.frmPlateControlList)
                  f.BindingNavigatorDeleteItem.PerformClick()
-                 AddNew(f.BindingNavigatorAddNewItem, f.PlateControlListBindingSource)
+                 f.BindingNavigatorAddNewItem.PerformClick()
                  Type(f.PlateNumTextBox, "ABC-1234")
                  Type(f.ControlModeCheckBox, True)
                  Type(f.UnitNameTextBox, "A棟")
@@ -147,7 +181,7 @@ Public Class ListFormTests
         gParkID = "PK7"
         OnUi(Sub()
                  Dim f As frmEInvoiceInfo = OpenFromMenu(Main.EInvoiceInfoToolStripMenuItem, Function() Global.ZenveNo.My.MyProject.Forms.frmEInvoiceInfo)
-                 AddNew(f.BindingNavigatorAddNewItem, f.EInvoiceInfo1BindingSource)
+                 f.BindingNavigatorAddNewItem.PerformClick()
                  ' The user enters the new row.
                  f.EInvoiceInfo1DataGridView.CurrentCell = f.EInvoiceInfo1DataGridView.Rows(f.EInvoiceInfo1DataGridView.RowCount - 1).Cells(1)
                  Application.DoEvents()
@@ -161,6 +195,118 @@ Public Class ListFormTests
              End Sub)
         Assert.Equal("字軌資料已儲存成功!", Shown.Single())
         Assert.Equal("PK7", Scalar("SELECT ParkID FROM EInvoiceInfo WHERE MonthMark = '11512'"))
+    End Sub
+
+    ' V1: a member added with the navigator gets the timer's defaults and is saved on confirm,
+    ' once its ID is not taken; a second one is dropped on cancel; an edited member and a deleted
+    ' one are saved with the list.
+    <Fact>
+    Public Sub V1_Members_AddConfirmCancelAndSave()
+        Execute("DELETE FROM UserInfo")
+        Execute("INSERT INTO UserInfo (UserID, UserName, TenancyStart, TenancyMoney, LogIn, TenancyEnable, In1) VALUES ('A1', 'Old', '2020/01/01 00:00:00', 500, 1, 1, '1901/01/01 08:00:00')")
+        Execute("INSERT INTO UserInfo (UserID, UserName, TenancyMoney, LogIn, TenancyEnable) VALUES ('A2', 'Gone', 0, 0, 0)")
+        OnUi(Sub()
+                 Dim f As frmVIP = OpenFromMenu(Main.VIPToolStripMenuItem, Function() Global.ZenveNo.My.MyProject.Forms.frmVIP)
+                 Assert.Equal(2, f.DataSet1.UserInfo.Count)
+                 f.BindingNavigatorAddNewItem.PerformClick()
+                 Wait(800)
+                 ' A member ID already taken is refused, and the row stays open for a retry.
+                 Type(f.UserIDTextBox, "A1")
+                 f.Button10.PerformClick()
+                 Assert.False(f.UserInfoBindingNavigator.Enabled)
+                 Type(f.UserIDTextBox, "N1")
+                 Type(f.UserNameTextBox, "New")
+                 f.Button10.PerformClick()
+                 Assert.True(f.UserInfoBindingNavigator.Enabled, String.Join("|", Shown))
+                 f.BindingNavigatorAddNewItem.PerformClick()
+                 Wait(800)
+                 Type(f.UserIDTextBox, "N2")
+                 f.Button9.PerformClick()
+                 Assert.Equal(3, f.DataSet1.UserInfo.Count)
+                 f.UserInfoBindingSource.Position = f.UserInfoBindingSource.Find("UserID", "A1")
+                 f.ToolStripButton3.PerformClick()
+                 Type(f.UserNameTextBox, "Edited")
+                 f.Button10.PerformClick()
+                 f.UserInfoBindingSource.Position = f.UserInfoBindingSource.Find("UserID", "A2")
+                 f.BindingNavigatorDeleteItem.PerformClick()
+                 f.UserInfoBindingNavigatorSaveItem.PerformClick()
+                 f.Close()
+             End Sub)
+        Assert.True(Shown.Count = 2 AndAlso Shown(0).Contains("A1") AndAlso Shown(1) = "儲存成功!!", String.Join("|", Shown))
+        Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM UserInfo WHERE UserID NOT IN ('A1', 'N1')")))
+        Assert.Equal("Edited", Scalar("SELECT UserName FROM UserInfo WHERE UserID = 'A1'"))
+        Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM UserInfo WHERE UserID = 'N1' AND UserName = 'New' AND LogIn = 0 AND TenancyEnable = 0 AND TenancyMoney = 0")))
+        Assert.Equal(Today, CDate(Scalar("SELECT TenancyStart FROM UserInfo WHERE UserID = 'N1'")))
+        Assert.Equal(#1/1/1901#, CDate(Scalar("SELECT In1 FROM UserInfo WHERE UserID = 'N1'")))
+    End Sub
+
+    <DllImport("__Internal")>
+    Private Shared Sub mono_dllmap_insert(ByVal assembly As IntPtr, ByVal dll As String, ByVal func As String, ByVal tdll As String, ByVal tfunc As String)
+    End Sub
+    <DllImport("libc")>
+    Private Shared Function posix_openpt(ByVal flags As Integer) As Integer
+    End Function
+    <DllImport("libc")>
+    Private Shared Function grantpt(ByVal fd As Integer) As Integer
+    End Function
+    <DllImport("libc")>
+    Private Shared Function unlockpt(ByVal fd As Integer) As Integer
+    End Function
+    <DllImport("libc")>
+    Private Shared Function ptsname(ByVal fd As Integer) As IntPtr
+    End Function
+    <DllImport("libc")>
+    Private Shared Function write(ByVal fd As Integer, ByVal buffer() As Byte, ByVal count As IntPtr) As IntPtr
+    End Function
+    <DllImport("libc")>
+    Private Shared Function close(ByVal fd As Integer) As Integer
+    End Function
+
+    ' V1's card read: the reader is a pseudo-terminal. What it sends fills the new member's ID,
+    ' through frmVIP's DataReceived handler, and closes the "reading card" box. Mono's SerialPort
+    ' never raises DataReceived, so the test raises it from a worker thread as .NET's port does;
+    ' and Mono can't set a pseudo-terminal's modem lines on Open, so that call only checks that
+    ' the port is a terminal.
+    <Fact>
+    Public Sub V1_CardRead_FillsMemberID()
+        mono_dllmap_insert(IntPtr.Zero, "MonoPosixHelper", "set_signal", "libc.so.6", "isatty")
+        mono_dllmap_insert(IntPtr.Zero, "MonoPosixHelper", Nothing, "libMonoPosixHelper.so", Nothing)
+        Dim reader As Integer = posix_openpt(&H102)
+        grantpt(reader)
+        unlockpt(reader)
+        gReaderComNum = Marshal.PtrToStringAnsi(ptsname(reader))
+        Execute("DELETE FROM UserInfo")
+        Dim f As frmVIP = Nothing
+        Dim box As frmMsg = Nothing
+        Dim card As New Threading.Thread(Sub()
+                                             Dim until As Date = Now.AddSeconds(20)
+                                             Do Until (box IsNot Nothing AndAlso box.Visible) OrElse Now > until
+                                                 Threading.Thread.Sleep(50)
+                                             Loop
+                                             Dim data() As Byte = Text.Encoding.ASCII.GetBytes("0106000012AB34CD" & vbCrLf)
+                                             write(reader, data, New IntPtr(data.Length))
+                                             Try
+                                                 GetType(frmVIP).GetMethod("SerialPort1_DataReceived", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {f.SerialPort1, Nothing})
+                                             Finally
+                                                 ' A box left open would keep the test waiting: close it, and the test fails.
+                                                 If box.Visible Then box.BeginInvoke(New MethodInvoker(AddressOf box.Close))
+                                             End Try
+                                         End Sub)
+        OnUi(Sub()
+                 f = OpenFromMenu(Main.VIPToolStripMenuItem, Function() Global.ZenveNo.My.MyProject.Forms.frmVIP)
+                 f.BindingNavigatorAddNewItem.PerformClick()
+                 Wait(800)
+                 box = Global.ZenveNo.My.MyProject.Forms.frmMsg
+                 card.Start()
+                 f.Button1.PerformClick()
+                 Assert.Equal("12AB34CD00", f.UserIDTextBox.Text)
+                 Assert.Equal("12AB34CD00", CType(f.UserInfoBindingSource.Current, DataRowView)("UserID"))
+                 f.Button9.PerformClick()
+                 f.Close()
+             End Sub)
+        card.Join()
+        close(reader)
+        Assert.True(Shown.Count = 0, String.Join("|", Shown))
     End Sub
 
     ' V1: with no card reader port set, reading a card only says so.

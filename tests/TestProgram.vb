@@ -107,12 +107,14 @@ Friend Module TestProgram
     End Function
 
     ' Takes the MDI child the program just opened in frmMain, checks it went there, and shows a
-    ' new instance of it on its own (under Mono a child of a hidden main window never loads).
+    ' new instance of it on its own (under Mono a child of a hidden main window never loads),
+    ' prepared as frmMain.ShowChild prepares it.
     Friend Function ShowAlone(Of T As Form)(ByVal form As Func(Of T)) As T
         Dim f As T = form()
         Assert.Same(Main, f.MdiParent)
         f.Dispose()
         f = form()
+        FitBindings(f)
         f.Show()
         Application.DoEvents()
         Return f
@@ -129,9 +131,7 @@ Friend Module TestProgram
         b.PerformClick()
     End Sub
 
-    ' Types a value into a box as a user does: focus in, text, focus out. Under Mono a bound box
-    ' hands its value to the row when it loses the focus (ContainerControl.Validate, which the
-    ' save buttons call, is not implemented there).
+    ' Types a value into a box as a user does: focus in, text, focus out.
     Friend Sub Type(ByVal box As Control, ByVal value As Object)
         box.Focus()
         If TypeOf box Is CheckBox Then
@@ -142,15 +142,6 @@ Friend Module TestProgram
             box.Text = CStr(value)
         End If
         box.FindForm().SelectNextControl(box, True, True, True, True)
-        Application.DoEvents()
-    End Sub
-
-    ' Presses a navigator's add button. .NET then makes the new row the current one, which the
-    ' forms' bound boxes rely on; Mono's BindingSource.AddNew leaves the old row current, so the
-    ' test moves to the new (last) row as .NET does.
-    Friend Sub AddNew(ByVal item As ToolStripItem, ByVal source As BindingSource)
-        item.PerformClick()
-        source.Position = source.Count - 1
         Application.DoEvents()
     End Sub
 
