@@ -527,9 +527,9 @@ Public Class frmMain
         Next
     End Sub
 
-    ' Opens a form of the menu inside the main window.
+    ' Opens a form of the menu inside the main window (one already open is only brought forward).
     Private Sub ShowChild(ByVal f As Form)
-        FitBindings(f)
+        If Not f.Visible Then FitBindings(f)
         f.MdiParent = Me
         f.Show()
         f.Activate()

@@ -114,8 +114,9 @@ Public Class ListFormTests
                  f.Close()
              End Sub)
         Assert.Equal({"資料匯入完成", "儲存成功!!", "資料匯出完成"}, Shown)
-        Assert.Equal({"新年", "兒童節"}, IO.File.ReadAllLines(export).Select(Function(l) l.Split(","c)(1)))
-        Assert.Equal(#4/4/2027#, CDate(IO.File.ReadAllLines(export)(1).Split(","c)(0)).Date)
+        Dim days()() As String = IO.File.ReadAllLines(export).Select(Function(l) l.Split(","c)).ToArray()
+        Assert.Equal({"新年", "兒童節"}, days.Select(Function(d) d(1)))
+        Assert.Equal(#4/4/2027#, CDate(days(1)(0)).Date)
     End Sub
 
     ' D1's import: a line that fails asks what to do; Cancel stops the import with the rows before
