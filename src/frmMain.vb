@@ -7,6 +7,10 @@ Public Class frmMain
         ' EventLog.WriteEntry throws without a Source, and CheckKeyPro and the routines log there.
         EvLog.Source = "ZenveNo"
         EvLog_LS.Source = "ZenveNo_LS"
+        ' The folders beside the program that the snapshots (PhotoIn) and the open-data file
+        ' (Report) are written to.
+        IO.Directory.CreateDirectory(IO.Path.Combine(Application.StartupPath, "PhotoIn"))
+        IO.Directory.CreateDirectory(IO.Path.Combine(Application.StartupPath, "Report"))
 
         ' Without a valid licence the program ends, as CheckKeyPro's messages say.
         CheckKeyPro()

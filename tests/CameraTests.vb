@@ -9,24 +9,19 @@ Public Class CameraTests
     Implements IDisposable
 
     ' The program writes beside its exe (Application.StartupPath), which in a test run is the test
-    ' host's folder: the files and the PhotoIn folder a test makes there are removed after it.
-    Private ReadOnly _photoFolder As String = IO.Path.Combine(Application.StartupPath, "PhotoIn")
-    Private ReadOnly _madeFolder As Boolean = Not IO.Directory.Exists(_photoFolder)
+    ' host's folder: the files a test makes there are removed after it.
     Private ReadOnly _written As New List(Of String)
 
     Public Sub New()
         TestProgram.Start()
         Shown.Clear()
         Answers.Clear()
-        ' The program saves its photos under PhotoIn beside the exe; the folder comes with it.
-        IO.Directory.CreateDirectory(_photoFolder)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
         For Each path As String In _written
             If IO.File.Exists(path) Then IO.File.Delete(path)
         Next
-        If _madeFolder AndAlso Not IO.Directory.EnumerateFileSystemEntries(_photoFolder).Any() Then IO.Directory.Delete(_photoFolder)
     End Sub
 
     ' Saves appSettings (key, value, key, value...) as the settings screens do, then InitStart.

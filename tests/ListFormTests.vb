@@ -10,17 +10,14 @@ Public Class ListFormTests
         Answers.Clear()
     End Sub
 
-    ' M1: the fee table shows its rows; "set all hours" fills the 24 hour boxes of the current
-    ' row; they and a typed fee are saved and frmMain.ReadParam puts the table in the fee globals.
+    ' M1: the fee table of a new database shows its eight days; "set all hours" fills the 24 hour
+    ' boxes of the current row; they and a typed fee are saved and frmMain.ReadParam puts the table
+    ' in the fee globals.
     <Fact>
     Public Sub M1_FeeTable_SetAllHoursAndSave()
-        Execute("DELETE FROM DayMoney")
-        For d As Integer = 0 To 1
-            Execute("INSERT INTO DayMoney (WeekDayValue, WeekDayName, DayM, FirstHorse, LimitMoney, H00, H17) VALUES (@p0, @p1, 100, 20, 300, 10, 10)", d, "D" & d)
-        Next
         OnUi(Sub()
                  Dim f As frmMoney = OpenFromMenu(Main.MoneyToolStripMenuItem, Function() Global.ZenveNo.My.MyProject.Forms.frmMoney)
-                 Assert.Equal(2, f.DataSet1.DayMoney.Count)
+                 Assert.Equal(8, f.DataSet1.DayMoney.Count)
                  f.BindingSource1.Position = 1
                  f.TextBox1.Text = "35abc"
                  f.Button1.PerformClick()
@@ -32,10 +29,10 @@ Public Class ListFormTests
         Assert.Equal("儲存成功!!", Shown.Single())
         Assert.Equal(120D, CDec(Scalar("SELECT DayM FROM DayMoney WHERE WeekDayValue = 1")))
         Assert.Equal(35D, CDec(Scalar("SELECT H05 FROM DayMoney WHERE WeekDayValue = 1")))
-        Assert.Equal(100D, CDec(Scalar("SELECT DayM FROM DayMoney WHERE WeekDayValue = 0")))
+        Assert.Equal(0D, CDec(Scalar("SELECT DayM FROM DayMoney WHERE WeekDayValue = 0")))
         Assert.Equal(120D, gDayMoney(1))
-        Assert.Equal(10D, gTimeMoney(0, 17))
-        Assert.Equal(300D, gOneDayMaxMoney(1))
+        Assert.Equal(35D, gTimeMoney(1, 23))
+        Assert.Equal(0D, gTimeMoney(7, 23))
     End Sub
 
     ' T1: partner-store keys are added, edited and deleted and saved; the main window reloads the
@@ -139,15 +136,13 @@ Public Class ListFormTests
         Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM SpecialDay")))
     End Sub
 
-    ' I1: car-park info is edited in the grid and saved.
+    ' I1: the car-park info row of a new database is edited in the grid and saved.
     <Fact>
     Public Sub I1_ParkInfo_EditAndSave()
-        Execute("DELETE FROM ParkInfo")
-        Execute("INSERT INTO ParkInfo VALUES ('P01', 'Park', 'Owner', 'Area', '25.0', '121.5', 'Loc', '02', '24h', 'hour')")
         OnUi(Sub()
                  Dim f As frmParkInfo = OpenFromMenu(Main.ParkInfoToolStripMenuItem, Function() Global.ZenveNo.My.MyProject.Forms.frmParkInfo)
                  Assert.Equal(1, f.DataSet1.ParkInfo.Count)
-                 SetCurrent(f.ParkInfoBindingSource, "ParkName", "新停車場", "Telephone", "03")
+                 SetCurrent(f.ParkInfoBindingSource, "ParkID", "P01", "ParkName", "新停車場", "Telephone", "03")
                  f.ParkInfoBindingNavigatorSaveItem.PerformClick()
                  f.Close()
              End Sub)

@@ -208,9 +208,6 @@ Public Class ModuleTests
     <Fact>
     Public Sub MOD4_OpenDataAndTransfers()
         gPingTungCode = "PT001" : gParkName = "Central" : CarSpaceInfo(0) = 120 : gFreeCarSpace = 3
-        Dim report As String = IO.Path.Combine(Application.StartupPath, "Report")
-        Dim made As Boolean = Not IO.Directory.Exists(report)
-        IO.Directory.CreateDirectory(report)
         Dim xmlFile As String = Application.StartupPath & "\Report\PingTung.XML"
         Try
             OnUi(Sub() Create_PT_CarSpace())
@@ -223,7 +220,6 @@ Public Class ModuleTests
             Assert.Empty(Shown)
         Finally
             IO.File.Delete(xmlFile)
-            If made Then IO.Directory.Delete(report)
         End Try
 
         Dim port As Integer = FreePort()

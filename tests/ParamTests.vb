@@ -116,12 +116,11 @@ Public Class ParamTests
     ' P5: the car-space counts go to the CarSpace table, the alert and zone settings to the file.
     <Fact>
     Public Sub P5_CarSpace_UpdatesTableAndSettings()
-        Execute("DELETE FROM CarSpace")
-        Execute("INSERT INTO CarSpace (TotalSpace, NormalUse, MemberUse, HoldSpace, Area1, Area2, Area3, Area4, Area5, Area6, Area7, Area8, Area9, Area10) VALUES (10, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0)")
+        Dim stored As String = Scalar("SELECT TotalSpace FROM CarSpace").ToString
         OnUi(Sub()
                  Dim f As frmParam = OpenParam()
                  f.TabControl1.SelectedTab = f.TabPage4
-                 Assert.Equal("10", f.TotalSpaceTextBox.Text)
+                 Assert.Equal(stored, f.TotalSpaceTextBox.Text)
                  Type(f.TotalSpaceTextBox, "250")
                  Type(f.TextBox19, "0912000111")
                  Press(f.Button29)

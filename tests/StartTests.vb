@@ -4,11 +4,15 @@ Imports ZenveNo
 
 Public Class StartTests
 
-    ' S1: without a dongle CheckKeyPro leaves gHasKeyPro False, and the main window closes in
-    ' its Load instead of going on.
+    ' S1: the main window's Load makes the PhotoIn and Report folders beside the program; without
+    ' a dongle CheckKeyPro leaves gHasKeyPro False, and the window closes instead of going on.
     <Fact>
     Public Sub S1_MainWindowEndsWithoutDongle()
         TestProgram.Start()
+        Dim folders() As String = {IO.Path.Combine(Application.StartupPath, "PhotoIn"), IO.Path.Combine(Application.StartupPath, "Report")}
+        For Each folder As String In folders.Where(AddressOf IO.Directory.Exists)
+            IO.Directory.Delete(folder, True)
+        Next
         OnUi(Sub()
                  Dim f As New frmMain
                  f.Show()
@@ -17,6 +21,7 @@ Public Class StartTests
                  Assert.True(f.IsDisposed)
                  Assert.False(f.OpsToolStripMenuItem.Visible)
              End Sub)
+        Assert.True(folders.All(AddressOf IO.Directory.Exists))
     End Sub
 
     ' S1 through the program's own start: ZenveNo.exe under Mono makes frmMain its main form and,
