@@ -19,6 +19,8 @@ Partial Class frmMain
 
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.DataToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ParamToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -42,6 +44,10 @@ Partial Class frmMain
         Me.TestToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem()
         Me.StartDlBLToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SqlConnection1 = New System.Data.SqlClient.SqlConnection()
+        '
+        'Timer1
+        '
+        Me.Timer1.Interval = 1000
         Me.MenuStrip1.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -204,4 +210,5 @@ Partial Class frmMain
     Friend WithEvents WebCamToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents IPCamToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SqlConnection1 As System.Data.SqlClient.SqlConnection
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
 End Class

@@ -21,6 +21,40 @@ Public Class frmMain
         InitStart()
         ReadParam()
         ReLoadStore()
+        Timer1.Start()
+    End Sub
+
+    ' Takes the queued WhatsApp messages and lock-unit frames off their queues.
+    Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Timer1.Tick
+        SendWhatsAPP()
+        SendCMC()
+    End Sub
+
+    ' frmParam's test message and Cal_CarSpace's warnings go, when EnWhatsAPP_Function is on, to the
+    ' WhatsApp service at WhatsAPP_Service_IP: JSON with the text and the settings that choose where
+    ' it goes.
+    Private Sub SendWhatsAPP()
+        For Each q As Queue In {Send_WhatsAPP_Msg_Queue, Send_WhatsAPP_StateWarning_Msg_Queue}
+            Do While q.Count > 0
+                Dim message As New Dictionary(Of String, Object) From {{"Index", gWhatsAPP_Index}, {"Telegram_gid", gTelegram_gid}, {"Message", q.Dequeue().ToString}}
+                If gEnWhatsAPP_Function Then useHttpClient_Post_SpaceInfo("http://" & gWhatsAPP_Service_IP & "/", New Web.Script.Serialization.JavaScriptSerializer().Serialize(message))
+            Loop
+        Next
+    End Sub
+
+    ' One queued lock-unit frame a tick goes as its bytes to the lock units' serial port,
+    ' COM<CMC_Com> (0: none, and the frames wait); a failure is logged and the frame dropped.
+    Private Sub SendCMC()
+        If gCMC_Com = 0 OrElse gCMC_Send_Queue.Count = 0 Then Exit Sub
+        Try
+            Dim bytes() As Byte = CSendStringCMC(gCMC_Send_Queue.Dequeue())
+            Using port As New IO.Ports.SerialPort("COM" & gCMC_Com, 9600)
+                port.Open()
+                port.Write(bytes, 0, bytes.Length)
+            End Using
+        Catch ex As Exception
+            EvLog.WriteEntry("SendCMC Error = " & ex.Message.ToString)
+        End Try
     End Sub
 
     ' Reads the settings into the program's globals; the settings screens call it after each save.
@@ -388,6 +422,9 @@ Public Class frmMain
             If Not String.IsNullOrEmpty(gCamFontName) AndAlso gCamFontsize > 0 Then dFont = New Font(gCamFontName, gCamFontsize, CType(CInt(Val(gCamFontStyle)), FontStyle), GraphicsUnit.World)
         Catch ex As Exception
         End Try
+        ReadCarSpace()
+        ' This computer's address, shown on the reports.
+        gLocalIP = JLGetIP()
         ConnectLanes()
         ' SqlConnection1 stays open for the forms that run their own SQL on it (frmSpecialDay).
         Try
@@ -456,6 +493,26 @@ Public Class frmMain
             ClientIP_Info = ips
         Catch ex As Exception
             EvLog.WriteEntry("ConnectLanes Error = " & ex.Message.ToString)
+        End Try
+    End Sub
+
+    ' The stored car-space counts (CarSpace): total, normal use, member use and held spaces into
+    ' CarSpaceInfo, the free spaces of zones 1 to 10 into gSpecialCarSpace.
+    Private Sub ReadCarSpace()
+        Try
+            Dim table As New DataSet1.CarSpaceDataTable
+            Dim adapter As New DataSet1TableAdapters.CarSpaceTableAdapter
+            adapter.Fill(table)
+            If table.Count = 0 Then Exit Sub
+            CarSpaceInfo(0) = table(0).TotalSpace
+            CarSpaceInfo(1) = table(0).NormalUse
+            CarSpaceInfo(2) = table(0).MemberUse
+            CarSpaceInfo(3) = table(0).HoldSpace
+            For i As Integer = 0 To 9
+                gSpecialCarSpace(i) = CInt(table(0)("Area" & (i + 1)))
+            Next
+        Catch ex As Exception
+            EvLog.WriteEntry("ReadCarSpace Error = " & ex.Message.ToString)
         End Try
     End Sub
 

@@ -358,7 +358,8 @@ Partial Public Class frmParam
         Combo_PlateInCount.Text = gPlateInCount
         Check_EnDisMemberReCheck.Checked = gEnDisMemberReCheck
 
-        Text_CMC_Com.Text = gCMC_Com
+        ' Port 0 is no port: the box stays empty, which the lock-unit buttons take for none.
+        Text_CMC_Com.Text = If(gCMC_Com = 0, "", gCMC_Com.ToString)
 
         ' Any index outside 0 to 5 falls back to RadioButton3, the same choice as 0.
         Select Case gWhatsAPP_Index

@@ -1,5 +1,4 @@
 Imports System.Reflection
-Imports System.Runtime.InteropServices
 Imports ZenveNo
 
 ' The list forms, each opened from frmMain's menu and saved against the database stand-in.
@@ -236,41 +235,12 @@ Public Class ListFormTests
         Assert.Equal(#1/1/1901#, CDate(Scalar("SELECT In1 FROM UserInfo WHERE UserID = 'N1'")))
     End Sub
 
-    <DllImport("__Internal")>
-    Private Shared Sub mono_dllmap_insert(ByVal assembly As IntPtr, ByVal dll As String, ByVal func As String, ByVal tdll As String, ByVal tfunc As String)
-    End Sub
-    <DllImport("libc")>
-    Private Shared Function posix_openpt(ByVal flags As Integer) As Integer
-    End Function
-    <DllImport("libc")>
-    Private Shared Function grantpt(ByVal fd As Integer) As Integer
-    End Function
-    <DllImport("libc")>
-    Private Shared Function unlockpt(ByVal fd As Integer) As Integer
-    End Function
-    <DllImport("libc")>
-    Private Shared Function ptsname(ByVal fd As Integer) As IntPtr
-    End Function
-    <DllImport("libc")>
-    Private Shared Function write(ByVal fd As Integer, ByVal buffer() As Byte, ByVal count As IntPtr) As IntPtr
-    End Function
-    <DllImport("libc")>
-    Private Shared Function close(ByVal fd As Integer) As Integer
-    End Function
-
     ' V1's card read: the reader is a pseudo-terminal. What it sends fills the new member's ID,
     ' through frmVIP's DataReceived handler, and closes the "reading card" box. Mono's SerialPort
-    ' never raises DataReceived, so the test raises it from a worker thread as .NET's port does;
-    ' and Mono can't set a pseudo-terminal's modem lines on Open, so that call only checks that
-    ' the port is a terminal.
+    ' never raises DataReceived, so the test raises it from a worker thread as .NET's port does.
     <Fact>
     Public Sub V1_CardRead_FillsMemberID()
-        mono_dllmap_insert(IntPtr.Zero, "MonoPosixHelper", "set_signal", "libc.so.6", "isatty")
-        mono_dllmap_insert(IntPtr.Zero, "MonoPosixHelper", Nothing, "libMonoPosixHelper.so", Nothing)
-        Dim reader As Integer = posix_openpt(&H102)
-        grantpt(reader)
-        unlockpt(reader)
-        gReaderComNum = Marshal.PtrToStringAnsi(ptsname(reader))
+        Dim reader As Integer = PseudoTerminal.Open(gReaderComNum)
         Execute("DELETE FROM UserInfo")
         Dim f As frmVIP = Nothing
         Dim box As frmMsg = Nothing
@@ -280,7 +250,7 @@ Public Class ListFormTests
                                                  Threading.Thread.Sleep(50)
                                              Loop
                                              Dim data() As Byte = Text.Encoding.ASCII.GetBytes("0106000012AB34CD" & vbCrLf)
-                                             write(reader, data, New IntPtr(data.Length))
+                                             PseudoTerminal.write(reader, data, New IntPtr(data.Length))
                                              Try
                                                  GetType(frmVIP).GetMethod("SerialPort1_DataReceived", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {f.SerialPort1, Nothing})
                                              Finally
@@ -301,7 +271,7 @@ Public Class ListFormTests
                  f.Close()
              End Sub)
         card.Join()
-        close(reader)
+        PseudoTerminal.close(reader)
         Assert.True(Shown.Count = 0, String.Join("|", Shown))
     End Sub
 

@@ -28,21 +28,21 @@ Public Class MainTests
         End Try
     End Sub
 
-    ' MOD1: a car-space change is written to CarSpace and its SpaceData line reaches the lane PC
-    ' of a ClientData row (connected by InitStart); the special-area count likewise.
+    ' MOD1: InitStart reads the stored car-space counts; a change is written to CarSpace and its
+    ' SpaceData line reaches the lane PC of a ClientData row (connected by InitStart); the
+    ' special-area count likewise; a low-space warning reaches the WhatsApp service.
     <Fact>
     Public Sub MOD1_CalCarSpace_ReachesLanePC()
-        Execute("DELETE FROM CarSpace")
-        Execute("INSERT INTO CarSpace VALUES (100, 10, 0, 0, 5, 0, 0, 0, 0, 0, 0, 0, 0, 0)")
+        Execute("UPDATE CarSpace SET TotalSpace = 100, NormalUse = 10, MemberUse = 0, HoldSpace = 0, Area1 = 5")
         Dim lane As New Listener
+        Dim service As New Listener
         Execute("DELETE FROM ClientData")
         Execute("INSERT INTO ClientData (ClientIP, ClientName, ClientPort) VALUES ('127.0.0.1', 'Lane1', @p0)", lane.Port)
         OnUi(Sub() Main.InitStart())
         Try
             gParkDay = 0
-            CarSpaceInfo(0) = 100 : CarSpaceInfo(1) = 10 : CarSpaceInfo(3) = 0
             gSQLMemberInCount = 3
-            gSpecialCarSpace(0) = 5
+            gParkName = "MOD1" : gMinCarSpace = 90 : gSendWarningTiming = 0 : gCarInRangeCount = 1000
             Cal_CarSpace(1, 0)
             Cal_CarSpace_Special(1, 1)
             Assert.Equal(11, CInt(Scalar("SELECT NormalUse FROM CarSpace")))
@@ -55,6 +55,38 @@ Public Class MainTests
         Dim sent As String = System.Text.Encoding.UTF8.GetString(lane.Received())
         Assert.StartsWith("SpaceData?100?3?11?計次制收費限當天?0?5?", sent)
         Assert.Contains("SpaceDataSpecial?100?3?11?計次制收費限當天?0?4?", sent)
+        gEnWhatsAPP_Function = True : gWhatsAPP_Service_IP = "127.0.0.1:" & service.Port
+        RunQueueTimer(1500)
+        Assert.StartsWith("MOD1 車位數低於警示數值，僅剩餘：86個空車位", PostedJson(service)("Message").ToString)
+    End Sub
+
+    ' frmMain's timer writes a queued lock-unit frame's bytes to the lock units' port, COM<CMC_Com>
+    ' (a name that Mono opens in the working directory: here a link to a pseudo-terminal).
+    <Fact>
+    Public Sub CMCQueue_FrameGoesToThePort()
+        Dim slave As String = Nothing
+        Dim master As Integer = PseudoTerminal.Open(slave)
+        Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "zenveno-com-" & Guid.NewGuid().ToString("N"))
+        IO.Directory.CreateDirectory(folder)
+        PseudoTerminal.symlink(slave, IO.Path.Combine(folder, "COM7"))
+        Dim before As String = Environment.CurrentDirectory
+        Environment.CurrentDirectory = folder
+        Try
+            gCMC_Com = 7
+            gCMC_Send_Queue.Clear()
+            gCMC_Send_Queue.Enqueue(SendCMC_Common("02", "ForceUp"))
+            RunQueueTimer(1500)
+            Assert.Empty(gCMC_Send_Queue)
+            Dim frame() As Byte = CSendStringCMC(SendCMC_Common("02", "ForceUp"))
+            Dim buffer(63) As Byte
+            Assert.Equal(frame.Length, PseudoTerminal.read(master, buffer, New IntPtr(buffer.Length)).ToInt32())
+            Assert.Equal(frame, buffer.Take(frame.Length))
+        Finally
+            gCMC_Com = 0
+            Environment.CurrentDirectory = before
+            PseudoTerminal.close(master)
+            IO.Directory.Delete(folder, True)
+        End Try
     End Sub
 
     ' UpdateSMS hands the message and the account to the SMS gateway's client.

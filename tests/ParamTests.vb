@@ -137,19 +137,26 @@ Public Class ParamTests
         Assert.Equal("250", CStr(CarSpaceInfo(0)))
     End Sub
 
-    ' P6: the test SMS goes through frmMain.UpdateSMS and the WhatsApp test onto its queue.
+    ' P6: the test SMS goes through frmMain.UpdateSMS; the WhatsApp test goes onto its queue, and
+    ' frmMain's timer posts it to the WhatsApp service with the settings that choose where it goes.
     <Fact>
     Public Sub P6_TestMessages()
         gParkName = "P6"
         gWarningMobile(0) = " 0912000666 "
         gSMS_ID = "park06" : gSMS_PW = "pw"
-        Send_WhatsAPP_Msg_Queue.Clear()
+        Dim service As New Listener
+        gEnWhatsAPP_Function = True : gWhatsAPP_Service_IP = "127.0.0.1:" & service.Port : gWhatsAPP_Index = 2 : gTelegram_gid = "-1006"
         OnUi(Sub()
                  Dim f As frmParam = OpenParam()
                  Press(f.Button5)
                  f.Close()
              End Sub)
-        Assert.Equal("P6  WhatsApp系統測試，請勿理會!", Send_WhatsAPP_Msg_Queue.Dequeue())
+        RunQueueTimer(1500)
+        Dim posted As Dictionary(Of String, Object) = PostedJson(service)
+        Assert.Equal("P6  WhatsApp系統測試，請勿理會!", posted("Message"))
+        Assert.Equal(2, CInt(posted("Index")))
+        Assert.Equal("-1006", posted("Telegram_gid"))
+        Assert.Empty(Send_WhatsAPP_Msg_Queue)
         Assert.EndsWith(vbTab & "park06" & vbTab & "0912000666" & vbTab & "0" & vbTab & "P6  簡訊系統測試，請勿理會!", Sms.SmsClient.Sent.Last())
         Assert.Empty(Shown)
     End Sub
@@ -281,35 +288,35 @@ Public Class ParamTests
         Assert.Equal(600, CInt(gANPR_Monitor_Size(1)))
     End Sub
 
-    ' P13: the lock-unit settings; with a COM port the manual commands go onto gCMC_Send_Queue;
-    ' without one, a wrong safety code is refused and the right one sends the frame to the
-    ' lock-unit server through frmMain.Local_MC_Down.
+    ' P13: the lock-unit settings; with no COM port, as on a new install, the box is empty, a
+    ' wrong safety code is refused and the right one sends the frame to the lock-unit server
+    ' through frmMain.Local_MC_Down; with a port the manual commands go onto gCMC_Send_Queue.
     <Fact>
     Public Sub P13_LockUnits_SettingsAndCommands()
         gCMC_Send_Queue.Clear()
         gCMC_ForceControl.Clear()
+        gCMC_Com = 0
         Dim server As New Listener
         Dim port As Integer = server.Port
         OnUi(Sub()
                  Dim f As frmParam = OpenParam()
                  f.Check_MC_03.Checked = True
                  Type(f.Text_MC_ServerIP, "127.0.0.1:" & port)
-                 f.Text_CMC_Com.Text = ""
                  f = SaveAndReopen(f, f.Button31)
                  Assert.True(f.Check_MC_03.Checked)
+                 Assert.Equal("", f.Text_CMC_Com.Text)
                  f.ComboBox7.Text = "01"
+                 f.TextBox165.Text = "0000"
+                 Press(f.Button37)
+                 Press(f.Button41)
+                 f.TextBox165.Text = "9135"
+                 Press(f.Button37)
                  f.Text_CMC_Com.Text = "3"
                  Press(f.Button37)
                  Press(f.Button45)
                  Assert.True(gCMC_ForceControl.Contains("01"))
                  Press(f.Button43)
                  Assert.False(gCMC_ForceControl.Contains("01"))
-                 f.Text_CMC_Com.Text = ""
-                 f.TextBox165.Text = "0000"
-                 Press(f.Button37)
-                 Press(f.Button41)
-                 f.TextBox165.Text = "9135"
-                 Press(f.Button37)
                  f.Close()
              End Sub)
         Assert.Equal("127.0.0.1:" & port, gMC_ServerIP)

@@ -99,13 +99,14 @@ Public Class ReportTests
     End Sub
 
     ' The report shows the texts the button set (title, date range, captions) in its text objects
-    ' and this computer's address as its HIP parameter.
+    ' and this computer's IPv4 address, set by InitStart, as its HIP parameter.
     <Fact>
     Public Sub R1_ParkingLog_ShowsCaptionsAndAddress()
         Seed()
         gParkName = "測試停車場"
-        gLocalIP = "10.1.2.3"
+        gLocalIP = Nothing
         OnUi(Sub()
+                 Main.InitStart()
                  Dim f As frmSelectLog = OpenSelectLog()
                  f.ComboBox1.SelectedIndex = 1
                  f.TextBox4.Text = "20"
@@ -115,7 +116,8 @@ Public Class ReportTests
                  Assert.Contains("日期區間：" & D1.Date & " ~ " & D2.Date, t)
                  Assert.Contains("停車模式：計時制", t)
                  Assert.Contains("繳費金額大於：20", t)
-                 Assert.Contains("HIP = 10.1.2.3", t)
+                 Assert.Contains("HIP = " & JLGetIP(), t)
+                 Assert.Matches("HIP = \d+\.\d+\.\d+\.\d+", t)
                  r.Close()
                  f.Close()
              End Sub)

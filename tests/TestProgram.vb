@@ -1,6 +1,7 @@
 Imports System.Net
 Imports System.Net.Sockets
 Imports System.Reflection
+Imports System.Runtime.InteropServices
 Imports ZenveNo
 Imports Xunit
 
@@ -267,6 +268,22 @@ Friend Module TestProgram
         End Function
     End Class
 
+    ' Runs frmMain's queue timer for a while, as it runs after a start.
+    Friend Sub RunQueueTimer(ByVal ms As Integer)
+        OnUi(Sub()
+                 Main.Timer1.Start()
+                 Wait(ms)
+                 Main.Timer1.Stop()
+             End Sub)
+    End Sub
+
+    ' The JSON body of the HTTP POST a listener received.
+    Friend Function PostedJson(ByVal service As Listener) As Dictionary(Of String, Object)
+        Dim request As String = Text.Encoding.UTF8.GetString(service.Received())
+        Assert.StartsWith("POST / ", request)
+        Return New Web.Script.Serialization.JavaScriptSerializer().Deserialize(Of Dictionary(Of String, Object))(request.Substring(request.IndexOf(vbCrLf & vbCrLf) + 4))
+    End Function
+
     ' Runs a statement on the program's database, values as @p0, @p1, ...
     Friend Sub Execute(ByVal sql As String, ByVal ParamArray values() As Object)
         Using conn As New SqlClient.SqlConnection(gConnectString)
@@ -288,5 +305,48 @@ Friend Module TestProgram
                 Return cmd.ExecuteScalar()
             End Using
         End Using
+    End Function
+End Module
+
+' A pseudo-terminal pair stands for a serial device: the test holds the master, the program opens
+' the slave as its port. Mono's SerialPort can't set a pseudo-terminal's modem lines on Open, so
+' for the run that call only checks that the port is a terminal.
+Friend Module PseudoTerminal
+    <DllImport("__Internal")>
+    Private Sub mono_dllmap_insert(ByVal assembly As IntPtr, ByVal dll As String, ByVal func As String, ByVal tdll As String, ByVal tfunc As String)
+    End Sub
+    <DllImport("libc")>
+    Private Function posix_openpt(ByVal flags As Integer) As Integer
+    End Function
+    <DllImport("libc")>
+    Private Function grantpt(ByVal fd As Integer) As Integer
+    End Function
+    <DllImport("libc")>
+    Private Function unlockpt(ByVal fd As Integer) As Integer
+    End Function
+    <DllImport("libc")>
+    Private Function ptsname(ByVal fd As Integer) As IntPtr
+    End Function
+    <DllImport("libc")>
+    Friend Function write(ByVal fd As Integer, ByVal buffer() As Byte, ByVal count As IntPtr) As IntPtr
+    End Function
+    <DllImport("libc")>
+    Friend Function read(ByVal fd As Integer, ByVal buffer() As Byte, ByVal count As IntPtr) As IntPtr
+    End Function
+    <DllImport("libc")>
+    Friend Function close(ByVal fd As Integer) As Integer
+    End Function
+    <DllImport("libc")>
+    Friend Function symlink(ByVal target As String, ByVal link As String) As Integer
+    End Function
+
+    ' Opens a pair (the master not blocking on reads) and returns the master; slave is its path.
+    Friend Function Open(ByRef slave As String) As Integer
+        mono_dllmap_insert(IntPtr.Zero, "MonoPosixHelper", "set_signal", "libc.so.6", "isatty")
+        mono_dllmap_insert(IntPtr.Zero, "MonoPosixHelper", Nothing, "libMonoPosixHelper.so", Nothing)
+        Open = posix_openpt(&H902)
+        grantpt(Open)
+        unlockpt(Open)
+        slave = Marshal.PtrToStringAnsi(ptsname(Open))
     End Function
 End Module
