@@ -149,7 +149,8 @@ Public Class ListFormTests
         Assert.Equal("新停車場", Scalar("SELECT ParkName FROM ParkInfo WHERE ParkID = 'P01'"))
     End Sub
 
-    ' C1: a plate is added through the edit boxes and another deleted, then saved.
+    ' C1: two plates are added through the edit boxes and another deleted, then saved; the grid
+    ' shows each row once.
     <Fact>
     Public Sub C1_PlateList_AddDeleteSave()
         Execute("DELETE FROM PlateControlList")
@@ -157,15 +158,18 @@ Public Class ListFormTests
         OnUi(Sub()
                  Dim f As frmPlateControlList = OpenFromMenu(Main.PlateControlListToolStripMenuItem, Function() Global.ZenveNo.My.MyProject.Forms.frmPlateControlList)
                  f.BindingNavigatorDeleteItem.PerformClick()
-                 f.BindingNavigatorAddNewItem.PerformClick()
-                 Type(f.PlateNumTextBox, "ABC-1234")
-                 Type(f.ControlModeCheckBox, True)
-                 Type(f.UnitNameTextBox, "A棟")
+                 For Each plate As String In {"ABC-1234", "XYZ-0002"}
+                     f.BindingNavigatorAddNewItem.PerformClick()
+                     Type(f.PlateNumTextBox, plate)
+                     Type(f.ControlModeCheckBox, True)
+                     Type(f.UnitNameTextBox, "A棟")
+                 Next
                  f.PlateControlListBindingNavigatorSaveItem.PerformClick()
+                 Assert.Equal(2, f.PlateControlListDataGridView.RowCount)
                  f.Close()
              End Sub)
         Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM PlateControlList WHERE PlateNum = 'OLD-0001'")))
-        Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM PlateControlList WHERE PlateNum = 'ABC-1234' AND ControlMode = 1 AND UnitName = 'A棟'")))
+        Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM PlateControlList WHERE PlateNum IN ('ABC-1234', 'XYZ-0002') AND ControlMode = 1 AND UnitName = 'A棟'")))
     End Sub
 
     ' E1: a track added with the navigator gets the car park's ID, not disabled and empty reserves

@@ -39,7 +39,8 @@ Public Class ParamTests
         Assert.Empty(Shown)
     End Sub
 
-    ' P2: a lane PC is added and confirmed, an edit is cancelled, and a deletion is saved.
+    ' P2: a lane PC is added and confirmed; an edit is cancelled, so the next save keeps the name;
+    ' a deletion is saved.
     <Fact>
     Public Sub P2_LanePCs_AddCancelDeleteSave()
         Execute("DELETE FROM ClientData")
@@ -57,6 +58,8 @@ Public Class ParamTests
                  Type(f.ClientNameTextBox, "Changed")
                  Press(f.Button9)
                  Assert.True(f.ClientNameTextBox.ReadOnly And Not f.Button10.Visible)
+                 Assert.Equal("Lane 9", f.ClientNameTextBox.Text)
+                 f.UserTBindingNavigatorSaveItem.PerformClick()
                  f.Close()
              End Sub)
         Assert.Equal("Lane 9", Scalar("SELECT ClientName FROM ClientData WHERE ClientIP = '127.0.0.9'"))
@@ -67,7 +70,7 @@ Public Class ParamTests
                  f.UserTBindingNavigatorSaveItem.PerformClick()
                  f.Close()
              End Sub)
-        Assert.Equal("儲存成功!!", Shown.Single())
+        Assert.Equal({"儲存成功!!", "儲存成功!!"}, Shown)
         Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM ClientData")))
     End Sub
 
