@@ -625,6 +625,8 @@ Public Class frmSelectLog
                 gLogAllParam(0) = TextBox3.Text
                 gLogAllParam(1) = TextBox5.Text
                 gLogAllText(1) = "發票序號區間：" & TextBox3.Text & " ~ " & TextBox5.Text
+                ' The report shows a third caption too: none of an earlier report's.
+                gLogAllText(2) = ""
                 gReportKing = 111
             Case "CHS"
 

@@ -138,8 +138,8 @@ Public Class frm_EmguCV
                     ' even when Save throws.
                     gCapNow = False
                     Dim newImg = _capture.QueryFrame.ToImage(Of Bgr, Byte)()
-                    ' In this mode every camera, exits included, saves under PhotoIn with the
-                    ' current gInRecordTimeFileName. The caller must set that name before raising
+                    ' Saves under PhotoIn with the current gInRecordTimeFileName (an exit camera
+                    ' with gOutRecordTimeFileName). The caller must set that name before raising
                     ' the flag.
                     frame.Save(Application.StartupPath + "\PhotoIn\" + gInRecordTimeFileName)
                 ElseIf gCapNow_Test Then
@@ -260,7 +260,7 @@ Public Class frm_EmguCV
                 If gCapNow_4 = True Then
                     gCapNow_4 = False
                     Dim newImg = _capture_4.QueryFrame.ToImage(Of Bgr, Byte)()
-                    frame_4.Save(Application.StartupPath + "\PhotoIn\" + gInRecordTimeFileName)
+                    frame_4.Save(Application.StartupPath + "\PhotoIn\" + gOutRecordTimeFileName)
                 ElseIf gCapNow_Test_4 Then
                     gCapNow_Test_4 = False
                     Try
@@ -298,7 +298,7 @@ Public Class frm_EmguCV
                 If gCapNow_5 = True Then
                     gCapNow_5 = False
                     Dim newImg = _capture_5.QueryFrame.ToImage(Of Bgr, Byte)()
-                    frame_5.Save(Application.StartupPath + "\PhotoIn\" + gInRecordTimeFileName)
+                    frame_5.Save(Application.StartupPath + "\PhotoIn\" + gOutRecordTimeFileName)
                 ElseIf gCapNow_Test_5 Then
                     gCapNow_Test_5 = False
                     Try
@@ -336,7 +336,7 @@ Public Class frm_EmguCV
                 If gCapNow_6 = True Then
                     gCapNow_6 = False
                     Dim newImg = _capture_6.QueryFrame.ToImage(Of Bgr, Byte)()
-                    frame_6.Save(Application.StartupPath + "\PhotoIn\" + gInRecordTimeFileName)
+                    frame_6.Save(Application.StartupPath + "\PhotoIn\" + gOutRecordTimeFileName)
                 ElseIf gCapNow_Test_6 Then
                     gCapNow_Test_6 = False
                     Try
@@ -1418,8 +1418,7 @@ Public Class frm_EmguCV
     End Sub
     '假測試
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
-        ' The name follows the pattern Test4_MMdd_HHmmss.jpg. Only the HIK path reads
-        ' gOutRecordTimeFileName; ProcessFrame_4 names its file from gInRecordTimeFileName.
+        ' The name follows the pattern Test4_MMdd_HHmmss.jpg.
         gOutRecordTimeFileName = "Test4_" + Now().ToString("MMdd_HHmmss") + ".jpg"
         gCapNow_4 = True
     End Sub

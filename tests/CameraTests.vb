@@ -73,7 +73,7 @@ Public Class CameraTests
 
     ' EC1, stream mode: the six image boxes show; the set cameras deliver frames (zoomed to 0.3
     ' by the watchdog's start); a snapshot request lands in PhotoIn under the entry name, for an
-    ' exit camera too; a camera that is off takes no request.
+    ' exit camera under the exit name; a camera that is off takes no request.
     <Fact>
     Public Sub EC1_StreamCameras_SnapshotToPhotoIn()
         SaveCameras(False, "rtsp://192.168.1.64/stream1", "rtsp://192.168.1.65/stream1")
@@ -103,13 +103,14 @@ Public Class CameraTests
             End Using
 
             Dim exitName As String = "EC1_" & Guid.NewGuid().ToString("N") & ".jpg"
-            gInRecordTimeFileName = exitName
+            gOutRecordTimeFileName = exitName
             OnUi(Sub()
                      f.Get_Real_Image(4, "ABC-1234")
                      f.Get_Real_Image(2, "ABC-1234")
                  End Sub)
             Assert.False(gCapNow_2)
             Assert.True(WaitForFile(PhotoIn(exitName)))
+            Assert.True(IO.File.Exists(PhotoIn(entry)))
             Assert.Empty(Shown)
         Finally
             ' The window leaves its streams running when it closes (it has no FormClosing).

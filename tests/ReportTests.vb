@@ -99,14 +99,15 @@ Public Class ReportTests
     End Sub
 
     ' The report shows the texts the button set (title, date range, captions) in its text objects
-    ' and this computer's IPv4 address, set by InitStart, as its HIP parameter.
+    ' and this computer's IPv4 address, set by InitStart, as its HIP parameter; the invoice report
+    ' after it shows only its own captions.
     <Fact>
     Public Sub R1_ParkingLog_ShowsCaptionsAndAddress()
         Seed()
-        gParkName = "測試停車場"
         gLocalIP = Nothing
         OnUi(Sub()
                  Main.InitStart()
+                 gParkName = "測試停車場"
                  Dim f As frmSelectLog = OpenSelectLog()
                  f.ComboBox1.SelectedIndex = 1
                  f.TextBox4.Text = "20"
@@ -118,6 +119,10 @@ Public Class ReportTests
                  Assert.Contains("繳費金額大於：20", t)
                  Assert.Contains("HIP = " & JLGetIP(), t)
                  Assert.Matches("HIP = \d+\.\d+\.\d+\.\d+", t)
+                 r.Close()
+                 r = Press(f, "Button6")
+                 Assert.Contains("發票序號區間：", Texts(r))
+                 Assert.DoesNotContain("停車模式", Texts(r))
                  r.Close()
                  f.Close()
              End Sub)
