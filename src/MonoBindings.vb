@@ -34,9 +34,9 @@ Friend Module MonoBindings
     End Sub
 
     ' A row made by AddNew becomes the current one, and takes what its boxes show, as .NET's
-    ' EndEdit would take it.
-    ' Mono's DataView announces a new row again when it is committed, and Mono's grid adds a row
-    ' each time: the commit resets the list, so the grid shows each row once.
+    ' EndEdit would take it. Mono's DataView announces the row again when it is committed, and
+    ' Mono's grid adds a row each time: that second announcement resets the list, so the grid
+    ' shows each row once.
     Private Sub ToNewRow(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs)
         Dim source As BindingSource = CType(sender, BindingSource)
         If e.ListChangedType <> System.ComponentModel.ListChangedType.ItemAdded Then Exit Sub
