@@ -174,7 +174,7 @@ Partial Public Class frmParam
             End Try
 
             Cal_CarSpace(0, 0)
-            Cal_CarSpace_Special(1, 0)
+            Cal_CarSpace_Special(0, 0)
 
 
         Catch ex As Exception

@@ -116,7 +116,8 @@ Public Class ParamTests
         Assert.Equal(1.5!, gDis_QRCode_Extra)
     End Sub
 
-    ' P5: the car-space counts go to the CarSpace table, the alert and zone settings to the file.
+    ' P5: the car-space counts and every zone's free spaces go to the CarSpace table, the alert and
+    ' zone settings to the file.
     <Fact>
     Public Sub P5_CarSpace_UpdatesTableAndSettings()
         Dim stored As String = Scalar("SELECT TotalSpace FROM CarSpace").ToString
@@ -128,6 +129,8 @@ Public Class ParamTests
                  Type(f.TextBox19, "0912000111")
                  Press(f.Button29)
                  Type(f.TextBox118, "40")
+                 Type(f.TextBox84, "12")
+                 Type(f.TextBox176, "3")
                  f = SaveAndReopen(f, f.Button3)
                  Assert.Equal("0912000111", f.TextBox19.Text)
                  Assert.Equal("40", f.TextBox118.Text)
@@ -135,6 +138,8 @@ Public Class ParamTests
              End Sub)
         Assert.Equal("儲存成功!!", Shown.Single())
         Assert.Equal(250, CInt(Scalar("SELECT TotalSpace FROM CarSpace")))
+        Assert.Equal(12, CInt(Scalar("SELECT Area1 FROM CarSpace")))
+        Assert.Equal(3, CInt(Scalar("SELECT Area10 FROM CarSpace")))
         Assert.Equal("0912000111", gWarningMobile(0))
         Assert.Equal(40, CInt(gTotalAreaCarSpace(0)))
         Assert.Equal("250", CStr(CarSpaceInfo(0)))
