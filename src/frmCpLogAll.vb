@@ -904,7 +904,7 @@ Public Class frmCPLogAll
     Public Shared Function SetDefaultPrinter(PrinterName As String) As Boolean
         Try
             'Select Printers from WMI Object Collections
-            Dim searcher As New ManagementObjectSearcher("Select * from Win32_Printer")
+            Using searcher As New ManagementObjectSearcher("Select * from Win32_Printer"), printers As ManagementObjectCollection = searcher.Get
 
             Dim PrinterObject As ManagementObject
             Dim PrinterFound As Boolean = False
@@ -912,8 +912,9 @@ Public Class frmCPLogAll
 
             ' Stops at the first printer whose Name equals PrinterName. Later printers with the
             ' same name are never touched.
-            For Each PrinterObject In searcher.Get
+            For Each PrinterObject In printers
 
+                Try
                 ' Compared against the WMI Name property as reported, not against any display
                 ' text.
                 If (PrinterObject("name").ToString() = PrinterName) Then
@@ -926,10 +927,14 @@ Public Class frmCPLogAll
                     Exit For
 
                 End If
+                Finally
+                    PrinterObject.Dispose()
+                End Try
 
             Next
             ' False when no printer matched, including when no printers exist.
             Return PrinterFound
+            End Using
         Catch ex As Exception
             Return False
 
@@ -1050,6 +1055,18 @@ Public Class frmCPLogAll
                 Case 307
                     Me.CrystalReport_DisCountLog_Net1.Close()
                     Me.CrystalReport_DisCountLog_Net1.Dispose()
+                Case 901
+                    Me.CalCilling_Detail1.Close()
+                    Me.CalCilling_Detail1.Dispose()
+                Case 413
+                    Me.CrystalReport_PaperMoneyLog311.Close()
+                    Me.CrystalReport_PaperMoneyLog311.Dispose()
+                Case 414
+                    Me.CrystalReport_CoinLog311.Close()
+                    Me.CrystalReport_CoinLog311.Dispose()
+                Case 416
+                    Me.CrystalReport_InsertCoinLog31.Close()
+                    Me.CrystalReport_InsertCoinLog31.Dispose()
             End Select
             ' Each cleanup step has its own Try, so a failure in one still lets the next run. The
             ' source is cleared before the viewer is disposed, so the viewer no longer refers to

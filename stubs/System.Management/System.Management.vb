@@ -4,6 +4,7 @@
 ' service reports (System.Drawing.Printing.PrinterSettings.InstalledPrinters), one object per
 ' printer with its Name property. SetDefaultPrinter makes the printer the user's default with
 ' CUPS' lpoptions -d and returns its exit code, 0 on success, as Win32_Printer's method does.
+' Dispose releases nothing, as these objects hold no native resource here.
 
 Namespace System.Management
     Public Class ObjectQuery
@@ -15,6 +16,8 @@ Namespace System.Management
     End Class
 
     Public Class ManagementObjectSearcher
+        Inherits ComponentModel.Component
+
         Private ReadOnly _query As ObjectQuery
 
         Public Sub New(ByVal query As String)
@@ -41,7 +44,7 @@ Namespace System.Management
     End Class
 
     Public Class ManagementObjectCollection
-        Implements IEnumerable(Of ManagementObject)
+        Implements IEnumerable(Of ManagementObject), IDisposable
 
         Private ReadOnly _items As List(Of ManagementObject)
 
@@ -56,10 +59,15 @@ Namespace System.Management
         Private Function GetEnumerator1() As Collections.IEnumerator Implements Collections.IEnumerable.GetEnumerator
             Return _items.GetEnumerator()
         End Function
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+        End Sub
     End Class
 
     ' A Win32_Printer instance; WMI property names are not case-sensitive.
     Public Class ManagementObject
+        Inherits ComponentModel.Component
+
         Private ReadOnly _name As String
 
         Friend Sub New(ByVal name As String)
