@@ -38,6 +38,7 @@ Public Class frmIPCam
     Private gIsGetWebPhoto5 As Boolean = False
     Private gIsGetWebPhoto6 As Boolean = False
     Private WaitSecond As Integer = 0
+    Private gOldNavSound As Object = Nothing
     Private Delegate Sub UpdateUIPicCallBack()
     Private Delegate Sub UpdateUIPic2CallBack()
     Private Delegate Sub UpdateUIPic3CallBack()
@@ -101,8 +102,10 @@ Public Class frmIPCam
     Private Sub frmIPCam_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Try
 
-            ' This puts back a navigation sound after Load set it to "NULL".
-            Microsoft.Win32.Registry.SetValue("HKEY_CURRENT_USER\\AppEvents\\Schemes\\Apps\\Explorer\\Navigating\\.Current", "", "C:\Windows\Media\Cityscape\Windows Navigation Start.wav")
+            ' This puts back the navigation sound value that Load read before setting it to "NULL".
+            If gOldNavSound IsNot Nothing Then
+                Microsoft.Win32.Registry.SetValue("HKEY_CURRENT_USER\\AppEvents\\Schemes\\Apps\\Explorer\\Navigating\\.Current", "", gOldNavSound)
+            End If
         Catch ex As Exception
 
         End Try
@@ -142,8 +145,9 @@ Public Class frmIPCam
         Try
 
             ' This silences Explorer's navigation sound for the whole user, not just this program.
-            ' FormClosed writes a sound path back, so the setting stays silenced if the process
+            ' FormClosed writes the earlier value back, so the setting stays silenced if the process
             ' ends without closing the form.
+            gOldNavSound = If(Microsoft.Win32.Registry.GetValue("HKEY_CURRENT_USER\\AppEvents\\Schemes\\Apps\\Explorer\\Navigating\\.Current", "", ""), "")
             Microsoft.Win32.Registry.SetValue("HKEY_CURRENT_USER\\AppEvents\\Schemes\\Apps\\Explorer\\Navigating\\.Current", "", "NULL")
         Catch ex As Exception
 
@@ -467,9 +471,12 @@ Public Class frmIPCam
                     .add(WebBrowser1.Document.Images(0).DomElement)                                            'adds the control to the control range
                     .execCommand("Copy")                                                       'modify the html = copy the image to the clipboard
                 End With
-                PictureBox1.Height = Clipboard.GetImage.Height
-                PictureBox1.Width = Clipboard.GetImage.Width
-                PictureBox1.Image = Clipboard.GetImage
+                Dim ClipImage As Image = Clipboard.GetImage
+                Dim OldImage As Image = PictureBox1.Image
+                PictureBox1.Height = ClipImage.Height
+                PictureBox1.Width = ClipImage.Width
+                PictureBox1.Image = ClipImage
+                If OldImage IsNot Nothing Then OldImage.Dispose()
 
                 WebBrowser1.Width = PictureBox1.Image.Width + 10
                 WebBrowser1.Height = PictureBox1.Image.Height + 10
@@ -503,9 +510,12 @@ Public Class frmIPCam
                     .add(WebBrowser2.Document.Images(0).DomElement)                                            'adds the control to the control range
                     .execCommand("Copy")                                                       'modify the html = copy the image to the clipboard
                 End With
-                PictureBox2.Height = Clipboard.GetImage.Height
-                PictureBox2.Width = Clipboard.GetImage.Width
-                PictureBox2.Image = Clipboard.GetImage
+                Dim ClipImage As Image = Clipboard.GetImage
+                Dim OldImage As Image = PictureBox2.Image
+                PictureBox2.Height = ClipImage.Height
+                PictureBox2.Width = ClipImage.Width
+                PictureBox2.Image = ClipImage
+                If OldImage IsNot Nothing Then OldImage.Dispose()
 
                 WebBrowser2.Width = PictureBox2.Image.Width + 10
                 WebBrowser2.Height = PictureBox2.Image.Height + 10
@@ -530,9 +540,12 @@ Public Class frmIPCam
                     .add(WebBrowser3.Document.Images(0).DomElement)                                            'adds the control to the control range
                     .execCommand("Copy")                                                       'modify the html = copy the image to the clipboard
                 End With
-                PictureBox3.Height = Clipboard.GetImage.Height
-                PictureBox3.Width = Clipboard.GetImage.Width
-                PictureBox3.Image = Clipboard.GetImage
+                Dim ClipImage As Image = Clipboard.GetImage
+                Dim OldImage As Image = PictureBox3.Image
+                PictureBox3.Height = ClipImage.Height
+                PictureBox3.Width = ClipImage.Width
+                PictureBox3.Image = ClipImage
+                If OldImage IsNot Nothing Then OldImage.Dispose()
 
                 WebBrowser3.Width = PictureBox3.Image.Width + 10
                 WebBrowser3.Height = PictureBox3.Image.Height + 10
@@ -557,9 +570,12 @@ Public Class frmIPCam
                     .add(WebBrowser4.Document.Images(0).DomElement)                                            'adds the control to the control range
                     .execCommand("Copy")                                                       'modify the html = copy the image to the clipboard
                 End With
-                PictureBox4.Height = Clipboard.GetImage.Height
-                PictureBox4.Width = Clipboard.GetImage.Width
-                PictureBox4.Image = Clipboard.GetImage
+                Dim ClipImage As Image = Clipboard.GetImage
+                Dim OldImage As Image = PictureBox4.Image
+                PictureBox4.Height = ClipImage.Height
+                PictureBox4.Width = ClipImage.Width
+                PictureBox4.Image = ClipImage
+                If OldImage IsNot Nothing Then OldImage.Dispose()
 
                 WebBrowser4.Width = PictureBox4.Image.Width + 10
                 WebBrowser4.Height = PictureBox4.Image.Height + 10
@@ -583,9 +599,12 @@ Public Class frmIPCam
                     .add(WebBrowser5.Document.Images(0).DomElement)                                            'adds the control to the control range
                     .execCommand("Copy")                                                       'modify the html = copy the image to the clipboard
                 End With
-                PictureBox5.Height = Clipboard.GetImage.Height
-                PictureBox5.Width = Clipboard.GetImage.Width
-                PictureBox5.Image = Clipboard.GetImage
+                Dim ClipImage As Image = Clipboard.GetImage
+                Dim OldImage As Image = PictureBox5.Image
+                PictureBox5.Height = ClipImage.Height
+                PictureBox5.Width = ClipImage.Width
+                PictureBox5.Image = ClipImage
+                If OldImage IsNot Nothing Then OldImage.Dispose()
 
                 WebBrowser5.Width = PictureBox5.Image.Width + 10
                 WebBrowser5.Height = PictureBox5.Image.Height + 10
@@ -675,9 +694,12 @@ Public Class frmIPCam
                     .add(WebBrowser6.Document.Images(0).DomElement)                                            'adds the control to the control range
                     .execCommand("Copy")                                                       'modify the html = copy the image to the clipboard
                 End With
-                PictureBox6.Height = Clipboard.GetImage.Height
-                PictureBox6.Width = Clipboard.GetImage.Width
-                PictureBox6.Image = Clipboard.GetImage
+                Dim ClipImage As Image = Clipboard.GetImage
+                Dim OldImage As Image = PictureBox6.Image
+                PictureBox6.Height = ClipImage.Height
+                PictureBox6.Width = ClipImage.Width
+                PictureBox6.Image = ClipImage
+                If OldImage IsNot Nothing Then OldImage.Dispose()
 
                 WebBrowser6.Width = PictureBox6.Image.Width + 10
                 WebBrowser6.Height = PictureBox6.Image.Height + 10
@@ -696,15 +718,17 @@ Public Class frmIPCam
 
         Try
             ' WaitSecond counts ticks spent waiting on camera 1. It is only reset here once it
-            ' passes 5. Nothing in this handler forces a new navigation on that timeout.
+            ' passes 5. That timeout also clears the pending flag, so the next tick navigates again.
             If WaitSecond > 5 Then
                 WaitSecond = 0
+                gIsGetWebPhoto = False
             End If
-            ' Only WebBrowser1_DocumentCompleted clears gIsGetWebPhoto, so all six cameras reload
-            ' together, and only after camera 1's page has finished. A disabled camera is never
+            ' Apart from the timeout, only WebBrowser1_DocumentCompleted clears gIsGetWebPhoto, so
+            ' all six cameras reload together after camera 1's page has finished. With camera 1
+            ' disabled the flag is not set. A disabled camera is never
             ' navigated and keeps whatever page it last showed.
             If gIsGetWebPhoto = False Then
-                gIsGetWebPhoto = True
+                gIsGetWebPhoto = gEnPhotoIPCam(0)
 
 
                 If gEnPhotoIPCam(0) Then
