@@ -113,6 +113,9 @@ Partial Public Class frmParam
             Next
         Catch ex As Exception
 
+        Finally
+            objItems.Dispose()
+            objWMIService.Dispose()
         End Try
 
         ' The first invoice range uses TextBox27 and TextBox28. Ranges 2 to 10 take their numbers
