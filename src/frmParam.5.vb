@@ -398,7 +398,7 @@ Partial Public Class frmParam
             MsgBox("允許遠端連線設定成功!!", vbExclamation, "成功")
 
         Catch ex As Exception
-
+            MsgBox(ex.Message.ToString, vbExclamation, "訊息提示")
         End Try
 
     End Sub
@@ -446,7 +446,7 @@ Partial Public Class frmParam
             MsgBox("電子金流設定儲存成功!!", vbExclamation, "成功")
 
         Catch ex As Exception
-
+            MsgBox(ex.Message.ToString, vbExclamation, "訊息提示")
         End Try
 
     End Sub
