@@ -220,7 +220,7 @@ Partial Public Class frmParam
 
     ''' <summary>
     ''' Saves the paper-invoice warning count and the paper-invoice enable flag. An exception ends
-    ''' the save without any message.
+    ''' the save and its message is shown.
     ''' </summary>
     Private Sub Button27_Click(sender As Object, e As EventArgs) Handles Button27.Click
         '發票警訊張數
@@ -244,14 +244,14 @@ Partial Public Class frmParam
             ' This message is always in Traditional Chinese, whatever gLanguageMode is.
             MsgBox("發票警訊張數儲存成功!!", MsgBoxStyle.Exclamation, "成功")
         Catch ex As Exception
-
+            MsgBox(ex.Message.ToString, MsgBoxStyle.Exclamation, "訊息提示")
         End Try
     End Sub
 
     ''' <summary>
     ''' Saves the fixed electronic-invoice parameters: company names, phone, address, tax number,
-    ''' donation code and name, minimum count and parent IP. An exception ends the save without any
-    ''' message.
+    ''' donation code and name, minimum count and parent IP. An exception ends the save and its
+    ''' message is shown.
     ''' </summary>
     Private Sub Button28_Click(sender As Object, e As EventArgs) Handles Button28.Click
         '電子發票固定參數
@@ -288,7 +288,7 @@ Partial Public Class frmParam
 
             MsgBox("電子發票相關參數儲存成功!!", MsgBoxStyle.Exclamation, "成功")
         Catch ex As Exception
-
+            MsgBox(ex.Message.ToString, MsgBoxStyle.Exclamation, "訊息提示")
         End Try
     End Sub
 
@@ -365,7 +365,7 @@ Partial Public Class frmParam
 
     ''' <summary>
     ''' Saves the plate-recognition rules. PlateInCount is removed with the others and added after
-    ''' its range check. An exception ends the save without any message.
+    ''' its range check. An exception ends the save and its message is shown.
     ''' </summary>
     Private Sub Button30_Click(sender As Object, e As EventArgs) Handles Button30.Click
         Try
@@ -408,7 +408,7 @@ Partial Public Class frmParam
 
             MsgBox("車牌辨識相關參數儲存成功!!", MsgBoxStyle.Exclamation, "成功")
         Catch ex As Exception
-
+            MsgBox(ex.Message.ToString, MsgBoxStyle.Exclamation, "訊息提示")
         End Try
     End Sub
 
@@ -657,13 +657,13 @@ Partial Public Class frmParam
 
             MsgBox("限制機構相關參數儲存成功!!", MsgBoxStyle.Exclamation, "成功")
         Catch ex As Exception
-
+            MsgBox(ex.Message.ToString, MsgBoxStyle.Exclamation, "訊息提示")
         End Try
     End Sub
 
     ''' <summary>
     ''' Saves the first second-invoice-number range. An exception after the file is opened ends the
-    ''' save without any message.
+    ''' save and its message is shown.
     ''' </summary>
     Private Sub Button32_Click(sender As Object, e As EventArgs) Handles Button32.Click
         Dim btn As Button = CType(sender, Button)
@@ -690,7 +690,7 @@ Partial Public Class frmParam
             MsgBox("第二發票號碼1  設定儲存成功!!", MsgBoxStyle.Exclamation, "成功")
 
         Catch ex As Exception
-
+            MsgBox(ex.Message.ToString, MsgBoxStyle.Exclamation, "訊息提示")
         End Try
     End Sub
 

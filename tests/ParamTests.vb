@@ -197,7 +197,8 @@ Public Class ParamTests
         Assert.Equal(3, CInt(gSector))
     End Sub
 
-    ' P8: each invoice button saves its own range, picked by its Tag; the second ranges too.
+    ' P8: each invoice button saves its own range, picked by its Tag; the second ranges too. A
+    ' count too large to store is not saved, and the save says why.
     <Fact>
     Public Sub P8_InvoiceRanges()
         OnUi(Sub()
@@ -206,6 +207,8 @@ Public Class ParamTests
                  Type(f.TextBox98, "500 sheets")
                  Press(f.Button18)
                  Type(f.TextBox156, "CD")
+                 Type(f.TextBox155, "9999999999")
+                 Press(f.Button32)
                  Type(f.TextBox155, "20")
                  f = SaveAndReopen(f, f.Button32)
                  Assert.Equal("AB", f.TextBox89.Text)
@@ -214,7 +217,8 @@ Public Class ParamTests
                  f.Close()
              End Sub)
         Assert.Equal("發票2 設定儲存成功!!", Shown(0))
-        Assert.Equal("第二發票號碼1  設定儲存成功!!", Shown(1))
+        Assert.Contains("overflow", Shown(1))
+        Assert.Equal("第二發票號碼1  設定儲存成功!!", Shown(2))
         Assert.Equal(500, CInt(gInvoiceCount2))
         Assert.Equal(20, CInt(gSecond_InvoiceCount1))
     End Sub
