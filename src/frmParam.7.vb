@@ -40,6 +40,7 @@ Partial Public Class frmParam
             frmMain.InitStart()
             MsgBox("第二發票號碼2  設定儲存成功!!", MsgBoxStyle.Exclamation, "成功")
         Catch ex As System.Exception
+            MsgBox(ex.Message.ToString, MsgBoxStyle.Exclamation, "訊息提示")
 
         End Try
 
@@ -61,6 +62,7 @@ Partial Public Class frmParam
             frmMain.InitStart()
             MsgBox("第二發票號碼3  設定儲存成功!!", MsgBoxStyle.Exclamation, "成功")
         Catch ex As System.Exception
+            MsgBox(ex.Message.ToString, MsgBoxStyle.Exclamation, "訊息提示")
 
         End Try
     End Sub
@@ -81,6 +83,7 @@ Partial Public Class frmParam
             frmMain.InitStart()
             MsgBox("第二發票號碼4  設定儲存成功!!", MsgBoxStyle.Exclamation, "成功")
         Catch ex As System.Exception
+            MsgBox(ex.Message.ToString, MsgBoxStyle.Exclamation, "訊息提示")
 
         End Try
     End Sub
@@ -113,6 +116,7 @@ Partial Public Class frmParam
             frmMain.InitStart()
             MsgBox("電子發票特約折抵設定儲存成功!!", MsgBoxStyle.Exclamation, "成功")
         Catch ex As System.Exception
+            MsgBox(ex.Message.ToString, MsgBoxStyle.Exclamation, "訊息提示")
 
         End Try
 
@@ -218,6 +222,7 @@ Partial Public Class frmParam
             frmMain.InitStart()
             MsgBox("本地端電子發票/帳務 服務相關參數儲存成功!!", MsgBoxStyle.Exclamation, "成功")
         Catch ex As System.Exception
+            MsgBox(ex.Message.ToString, MsgBoxStyle.Exclamation, "訊息提示")
 
         End Try
 
@@ -243,6 +248,7 @@ Partial Public Class frmParam
             frmMain.InitStart()
             MsgBox("特約相關設定儲存成功!!", MsgBoxStyle.Exclamation, "成功")
         Catch ex As Exception
+            MsgBox(ex.Message.ToString, MsgBoxStyle.Exclamation, "訊息提示")
 
         End Try
 
@@ -294,6 +300,7 @@ Partial Public Class frmParam
             frmMain.InitStart()
             MsgBox("充電樁相關設定儲存成功!!", MsgBoxStyle.Exclamation, "成功")
         Catch ex As Exception
+            MsgBox(ex.Message.ToString, MsgBoxStyle.Exclamation, "訊息提示")
 
         End Try
 
