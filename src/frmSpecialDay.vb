@@ -65,7 +65,20 @@ Public Class frmSpecialDay
                     SpdChar = vbTab
             End Select
 
-            Dim fs As New IO.StreamReader(OpenFileDialog1.FileName)
+            Dim fs As IO.StreamReader = Nothing
+            Try
+                fs = New IO.StreamReader(OpenFileDialog1.FileName)
+            Catch ex As Exception
+                Select Case gLanguageMode
+                    Case "CHT"
+                        MsgBox(ex.Message.ToString(), MsgBoxStyle.Exclamation, "訊息提示")
+                    Case "CHS"
+                        MsgBox(ex.Message.ToString(), MsgBoxStyle.Exclamation, "信息提示")
+                    Case "EN"
+                        MsgBox(ex.Message.ToString(), MsgBoxStyle.Exclamation, "Message")
+                End Select
+                Exit Sub
+            End Try
             Do While fs.EndOfStream = False
                 Try
                     strLine = fs.ReadLine
@@ -165,12 +178,13 @@ Public Class frmSpecialDay
                         SpdChar = vbTab
                 End Select
 
+                Dim fs As IO.StreamWriter = Nothing
                 Try
                     If My.Computer.FileSystem.FileExists(SaveFileDialog1.FileName) Then
                         My.Computer.FileSystem.DeleteFile(SaveFileDialog1.FileName)
                     End If
 
-                    Dim fs As New IO.StreamWriter(SaveFileDialog1.FileName, False)
+                    fs = New IO.StreamWriter(SaveFileDialog1.FileName, False)
                     ' The grid has no new-row placeholder (AllowUserToAddRows is off), so every
                     ' row is a day. For an empty table RowCount is 0, so the loop writes nothing.
                     For i As Integer = 0 To SpecialDayDataGridView.RowCount - 1
@@ -190,6 +204,9 @@ Public Class frmSpecialDay
                         Case "EN"
                             MsgBox(ex.Message.ToString(), MsgBoxStyle.Exclamation, "Message")
                     End Select
+                    Exit Sub
+                Finally
+                    If fs IsNot Nothing Then fs.Dispose()
                 End Try
                 Select Case gLanguageMode
                     Case "CHT"
