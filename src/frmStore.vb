@@ -22,6 +22,7 @@ Public Class frmStore
         Try
             frmMain.ReLoadStore()
         Catch ex As Exception
+            MsgBox(ex.Message.ToString, MsgBoxStyle.Exclamation, "訊息提示")
 
         End Try
     End Sub
