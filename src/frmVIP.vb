@@ -190,7 +190,7 @@ Public Class frmVIP
     End Sub
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
         Try
-            If gReaderComNum = "" Or "0" Then
+            If gReaderComNum = "" OrElse gReaderComNum = "0" Then
                 Select Case gLanguageMode
                     Case "CHT"
                         MsgBox("沒有設定讀卡機連接埠..", MsgBoxStyle.Exclamation, "錯誤訊息")
@@ -285,16 +285,15 @@ Public Class frmVIP
 
     Private Sub UpdateUI(newText As String, c As Control)
         Try
-            ' When called from the worker thread, the call is re-run on the UI thread. In that
-            ' case NeedClose runs twice: once inside the marshalled call and once after Invoke
-            ' returns.
+            ' When called from the worker thread, the call is re-run on the UI thread. NeedClose
+            ' runs only inside that call, on the UI thread.
             If Me.InvokeRequired Then
                 Dim d As UpdateUICallBack = New UpdateUICallBack(AddressOf UpdateUI)
                 Me.Invoke(d, New Object() {newText, c})
             Else
                 c.Text = newText
+                frmMsg.NeedClose()
             End If
-            frmMsg.NeedClose()
         Catch ex As Exception
         End Try
     End Sub

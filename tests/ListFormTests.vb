@@ -279,16 +279,17 @@ Public Class ListFormTests
         Assert.True(Shown.Count = 0, String.Join("|", Shown))
     End Sub
 
-    ' V1: with no card reader port set, reading a card only says so.
+    ' V1: with no card reader port set, or port 0, reading a card only says so.
     <Fact>
     Public Sub V1_CardRead_NoPortSet()
-        gReaderComNum = ""
         OnUi(Sub()
                  Dim f As frmVIP = OpenFromMenu(Main.VIPToolStripMenuItem, Function() Global.ZenveNo.My.MyProject.Forms.frmVIP)
-                 f.Button1.PerformClick()
+                 For Each port As String In {"", "0"}
+                     gReaderComNum = port
+                     f.Button1.PerformClick()
+                 Next
                  f.Close()
              End Sub)
-        Assert.True(Shown.Count = 1, String.Join("|", Shown))
-        Assert.Equal("沒有設定讀卡機連接埠..", Shown(0))
+        Assert.Equal({"沒有設定讀卡機連接埠..", "沒有設定讀卡機連接埠.."}, Shown.ToArray())
     End Sub
 End Class
