@@ -45,29 +45,29 @@ Public Class frmWebCam
     End Function
 
     Public Structure VFWPOINT
-        Dim X As Long
-        Dim Y As Long
+        Dim X As Integer
+        Dim Y As Integer
     End Structure
 
     Public Structure CAPSTATUS
-        Dim uiImageWidth As Long
-        Dim uiImageHeight As Long
-        Dim fLiveWindow As Long
-        Dim fOverlayWindow As Long
-        Dim fScale As Long
+        Dim uiImageWidth As Integer
+        Dim uiImageHeight As Integer
+        Dim fLiveWindow As Integer
+        Dim fOverlayWindow As Integer
+        Dim fScale As Integer
         Dim ptScroll As VFWPOINT
-        Dim fUsingDefaultPalette As Long
-        Dim fAudioHardware As Long
-        Dim fCapFileExists As Long
-        Dim dwCurrentVideoFrame As Long
-        Dim dwCurrentVideoFramesDropped As Long
-        Dim dwCurrentWaveSamples As Long
-        Dim dwCurrentTimeElapsedMS As Long
-        Dim hPalCurrent As Long
-        Dim fCapturingNow As Long
-        Dim dwReturn As Long
-        Dim wNumVideoAllocated As Long
-        Dim wNumAudioAllocated As Long
+        Dim fUsingDefaultPalette As Integer
+        Dim fAudioHardware As Integer
+        Dim fCapFileExists As Integer
+        Dim dwCurrentVideoFrame As Integer
+        Dim dwCurrentVideoFramesDropped As Integer
+        Dim dwCurrentWaveSamples As Integer
+        Dim dwCurrentTimeElapsedMS As Integer
+        Dim hPalCurrent As Integer
+        Dim fCapturingNow As Integer
+        Dim dwReturn As Integer
+        Dim wNumVideoAllocated As Integer
+        Dim wNumAudioAllocated As Integer
     End Structure
     Declare Function capGetDriverDescriptionA Lib "avicap32.dll" (ByVal wDriverIndex As Short, ByVal lpszName As String, ByVal cbName As Integer, ByVal lpszVer As String, ByVal cbVer As Integer) As Boolean
     Declare Function capCreateCaptureWindowA Lib "avicap32.dll" (ByVal lpszWindowName As String, ByVal dwStyle As Integer, ByVal x As Integer, ByVal y As Integer, ByVal nWidth As Integer, ByVal nHeight As Short, ByVal hWnd As Integer, ByVal nID As Integer) As Integer
@@ -138,7 +138,7 @@ Public Class frmWebCam
             VideoSource = 0
             PreviewVideo(PictureBox1)
         Catch ex As Exception
-
+            MsgBox(ex.Message.ToString, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Error Message")
         End Try
     End Sub
 
@@ -217,6 +217,8 @@ Public Class frmWebCam
                 PictureBox2.Height = bmap.Height
                 PictureBox2.Top = PictureBox1.Top
                 PictureBox2.Left = PictureBox1.Left + PictureBox1.Width + 6
+            Else
+                StopPreviewWindow()
             End If
             ' This runs even when no bitmap was found, so the form is then sized from the boxes as
             ' they are.
@@ -262,9 +264,14 @@ Public Class frmWebCam
                     If gEnMask = True Then graph.FillRectangle(mPen, footNote)
                     graph.DrawString("Photography Test", dFont, tPen, 0, bmap.Height - (dFont.Size * 1.5))
                 End If
+                graph.Dispose()
+                tPen.Dispose()
+                mPen.Dispose()
                 ' PictureBox2 keeps the stamped bitmap, and AddUserInfo and SavePhoto work on it
                 ' later.
+                Dim oldImage As Image = PictureBox2.Image
                 PictureBox2.Image = bmap
+                If oldImage IsNot Nothing Then oldImage.Dispose()
                 PictureBox2.Width = bmap.Width
                 PictureBox2.Height = bmap.Height
             End If
@@ -300,12 +307,18 @@ Public Class frmWebCam
                     If gEnMask = True Then graph.FillRectangle(mPen, footNote)
                     graph.DrawString(bText, dFont, tPen, 0, bmap.Height - (dFont.Size * 1.5))
                 End If
+                graph.Dispose()
+                tPen.Dispose()
+                mPen.Dispose()
+                Dim oldImage As Image = PictureBox2.Image
                 PictureBox2.Image = bmap
+                If oldImage IsNot Nothing Then oldImage.Dispose()
                 PictureBox2.Width = bmap.Width
                 PictureBox2.Height = bmap.Height
                 bmap.Save(gCamSavePath & fName & ".jpg", ImageFormat.Jpeg)
             End If
         Catch ex As Exception
+            MsgBox(ex.Message.ToString, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Error Message")
         End Try
     End Sub
 
@@ -334,7 +347,12 @@ Public Class frmWebCam
                 footNote.Width = bmap.Width
                 If gEnMask = True Then graph.FillRectangle(mPen, footNote)
                 graph.DrawString(footStr, dFont, tPen, 0, 0)
+                graph.Dispose()
+                tPen.Dispose()
+                mPen.Dispose()
+                Dim oldImage As Image = PictureBox2.Image
                 PictureBox2.Image = bmap
+                If oldImage IsNot Nothing Then oldImage.Dispose()
                 PictureBox2.Width = bmap.Width
                 PictureBox2.Height = bmap.Height
             End If
@@ -373,6 +391,7 @@ Public Class frmWebCam
         Try
             PictureBox2.Image.Save(gCamSavePath & fName, ImageFormat.Jpeg)
         Catch ex As Exception
+            MsgBox(ex.Message.ToString, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Error Message")
         End Try
     End Sub
     Private Sub ToolStripButton3_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripButton3.Click

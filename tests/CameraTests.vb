@@ -168,9 +168,10 @@ Public Class CameraTests
         End Try
     End Sub
 
-    ' W1: the preview (avicap32) fails as the code catches it and the photo test draws nothing;
-    ' the font chosen in the font dialog is saved to the settings file and InitStart reads it back
-    ' into the camera font globals and dFont; closing asks first, and No keeps the window.
+    ' W1: the driver list (avicap32) fails at load, which shows its message, and the photo test
+    ' draws nothing; the font chosen in the font dialog is saved to the settings file and InitStart
+    ' reads it back into the camera font globals and dFont; closing asks first, and No keeps the
+    ' window.
     <Fact>
     Public Sub W1_WebCam_FontSaved()
         SaveSettings("CamFontName", "DejaVu Sans", "CamFontsize", "20", "CamFontStyle", "0", "CamFontColor", "-65536")
@@ -200,7 +201,8 @@ Public Class CameraTests
                  answer.Dispose()
                  Main.InitStart()
              End Sub)
-        Assert.Equal("儲存成功!!", Shown.Single())
+        Assert.Contains("avicap32", Shown(0))
+        Assert.Equal({"儲存成功!!"}, Shown.Skip(1))
         Dim saved As KeyValueConfigurationCollection = ConfigurationManager.OpenExeConfiguration(ConfigurationUserLevel.None).AppSettings.Settings
         Assert.Equal("DejaVu Sans", saved("CamFontName").Value)
         Assert.Equal("28", saved("CamFontsize").Value)
@@ -225,8 +227,8 @@ Public Class CameraTests
                  Assert.False(e.Cancel)
                  f.Dispose()
              End Sub)
-        Assert.Equal(3, Shown.Count)
-        Assert.StartsWith("如果關閉此視窗", Shown(2))
+        Assert.Equal(4, Shown.Count)
+        Assert.StartsWith("如果關閉此視窗", Shown(3))
     End Sub
 
     <Fact>
