@@ -392,7 +392,7 @@ Partial Public Class frmParam
 
 
         Catch ex As Exception
-
+            MsgBox(ex.Message.ToString, MsgBoxStyle.Exclamation, "訊息提示")
         End Try
     End Sub
 
