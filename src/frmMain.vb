@@ -65,7 +65,7 @@ Public Class frmMain
         ' ConfigurationManager.AppSettings would keep the values of its first read.
         savedSettings = System.Configuration.ConfigurationManager.OpenExeConfiguration(System.Configuration.ConfigurationUserLevel.None).AppSettings.Settings
 
-        ' written by frmParam.3.vb
+        ' written by frmParam.ClientsFeesDisplay.vb
         ReadKey("MoneyUnit", gMoneyUnit)
         ReadKey("TimeUnit", gTimeUnit)
         ReadKey("MinUseTime", gMinUseTime)
@@ -171,7 +171,7 @@ Public Class frmMain
         ReadKey("MemLongStayHour", gMemLongStayHour)
         ReadKey("PingTungCode", gPingTungCode)
 
-        ' written by frmParam.6.vb and frmParam.7.vb
+        ' written by frmParam.CamerasInvoicesLocks.vb and frmParam.DiscountsServicesCharging.vb
         ReadKey("Second_InvoiceNum1", gSecond_InvoiceNum1)
         ReadKey("Second_InvoiceCount1", gSecond_InvoiceCount1)
         ReadKey("Second_InvoiceNum2", gSecond_InvoiceNum2)
@@ -181,7 +181,7 @@ Public Class frmMain
         ReadKey("Second_InvoiceNum4", gSecond_InvoiceNum4)
         ReadKey("Second_InvoiceCount4", gSecond_InvoiceCount4)
 
-        ' written by frmParam.7.vb
+        ' written by frmParam.DiscountsServicesCharging.vb
         ReadKey("En_EInvoice_DisCount", gEn_EInvoice_DisCount)
         ReadKey("EDisCount_Time_Unit", gEDisCount_Time_Unit)
         ReadKey("EDisCount_Money_Unit", gEDisCount_Money_Unit)
@@ -202,7 +202,7 @@ Public Class frmMain
         ReadKey("EVC_MinUseTime", gEVC_MinUseTime)
         ReadKey("EVC_Hour_Money", gEVC_Hour_Money)
 
-        ' written by frmParam.4.vb
+        ' written by frmParam.CarSpaceAndKeySettings.vb
         ReadKey("WarningMobile0", gWarningMobile(0))
         ReadKey("WarningMobile1", gWarningMobile(1))
         ReadKey("WarningMobile2", gWarningMobile(2))
@@ -254,7 +254,7 @@ Public Class frmMain
         ReadKey("InvoiceNum10", gInvoiceNum10)
         ReadKey("InvoiceCount10", gInvoiceCount10)
 
-        ' written by frmParam.6.vb
+        ' written by frmParam.CamerasInvoicesLocks.vb
         ReadKey("EnPhotoIPCam1", gEnPhotoIPCam(0))
         ReadKey("IPCamURL1", gIPCamURL(0))
         ReadKey("IPCamID1", gIPCamID(0))
@@ -279,7 +279,7 @@ Public Class frmMain
         ReadKey("IPCamURL5", gIPCamURL(4))
         ReadKey("EnPhotoIPCam6", gEnPhotoIPCam(5))
         ReadKey("IPCamURL6", gIPCamURL(5))
-        ' IPCamID/PW/FrameRate5..6 are saved from the camera-4 boxes (frmParam.6.vb:135-142); read by name.
+        ' IPCamID/PW/FrameRate5..6 are saved from the camera-4 boxes (frmParam's Button17); read by name.
         ReadKey("IPCamID5", gIPCamID(4))
         ReadKey("IPCamPW5", gIPCamPW(4))
         ReadKey("IPCamFrameRate5", gIPCamFrameRate(4))
@@ -294,7 +294,7 @@ Public Class frmMain
         ReadKey("ANPR_Photo_Size1", gANPR_Photo_Size(1))
         ReadKey("IsCarInCam1", gIsCarInCam(0))
         ReadKey("IsCarInCam2", gIsCarInCam(1))
-        ' IsCarInCam3 is saved from CheckBox30, the EnPhotoIPCam2 box (frmParam.6.vb:164); read by name.
+        ' IsCarInCam3 is saved from CheckBox30, the EnPhotoIPCam2 box (frmParam's Button17); read by name.
         ReadKey("IsCarInCam3", gIsCarInCam(2))
         ReadKey("IsCarInCam4", gIsCarInCam(3))
         ReadKey("EnEmguCV_IPCam", gEnEmguCV_IPCam)
@@ -362,7 +362,7 @@ Public Class frmMain
         ReadKey("SingleOldTag", gSingleOldTag)  ' "1"/"0"
         ReadKey("ResetTagTimeMin", gResetTagTimeMin)
 
-        ' written by frmParam.5.vb
+        ' written by frmParam.RemoteFtpEPayment.vb
         ' AcceptIP1..30 -> gAccpet(0..29) (the global is spelt "Accpet").
         ReadKey("AcceptIP1", gAccpet(0))
         ReadKey("AcceptIP2", gAccpet(1))
@@ -417,7 +417,7 @@ Public Class frmMain
         ReadKey("CamFontsize", gCamFontsize)
         ReadKey("CamFontStyle", gCamFontStyle)  ' FontStyle as its number, kept as text
         ReadKey("CamFontColor", gCamFontColor)  ' signed ARGB, kept as text
-        ' dFont (caption font) is built from CamFontName/size/Style as frmWebCam's Load builds it (frmWebCam.vb:127).
+        ' dFont (caption font) is built from CamFontName/size/Style as frmWebCam's Load builds it.
         Try
             If Not String.IsNullOrEmpty(gCamFontName) AndAlso gCamFontsize > 0 Then dFont = New Font(gCamFontName, gCamFontsize, CType(CInt(Val(gCamFontStyle)), FontStyle), GraphicsUnit.World)
         Catch ex As Exception
