@@ -906,34 +906,34 @@ Public Class frmCPLogAll
             'Select Printers from WMI Object Collections
             Using searcher As New ManagementObjectSearcher("Select * from Win32_Printer"), printers As ManagementObjectCollection = searcher.Get
 
-            Dim PrinterObject As ManagementObject
-            Dim PrinterFound As Boolean = False
+                Dim PrinterObject As ManagementObject
+                Dim PrinterFound As Boolean = False
 
 
-            ' Stops at the first printer whose Name equals PrinterName. Later printers with the
-            ' same name are never touched.
-            For Each PrinterObject In printers
+                ' Stops at the first printer whose Name equals PrinterName. Later printers with the
+                ' same name are never touched.
+                For Each PrinterObject In printers
 
-                Try
-                ' Compared against the WMI Name property as reported, not against any display
-                ' text.
-                If (PrinterObject("name").ToString() = PrinterName) Then
+                    Try
+                        ' Compared against the WMI Name property as reported, not against any display
+                        ' text.
+                        If (PrinterObject("name").ToString() = PrinterName) Then
 
-                    ' Win32_Printer.SetDefaultPrinter takes no arguments, hence Nothing. No result
-                    ' value is read from the call, so PrinterFound records only that it was
-                    ' invoked.
-                    PrinterObject.InvokeMethod("SetDefaultPrinter", Nothing)
-                    PrinterFound = True
-                    Exit For
+                            ' Win32_Printer.SetDefaultPrinter takes no arguments, hence Nothing. No result
+                            ' value is read from the call, so PrinterFound records only that it was
+                            ' invoked.
+                            PrinterObject.InvokeMethod("SetDefaultPrinter", Nothing)
+                            PrinterFound = True
+                            Exit For
 
-                End If
-                Finally
-                    PrinterObject.Dispose()
-                End Try
+                        End If
+                    Finally
+                        PrinterObject.Dispose()
+                    End Try
 
-            Next
-            ' False when no printer matched, including when no printers exist.
-            Return PrinterFound
+                Next
+                ' False when no printer matched, including when no printers exist.
+                Return PrinterFound
             End Using
         Catch ex As Exception
             Return False
