@@ -1640,4 +1640,11 @@ Module Module1
         End Try
     End Function
 
+    ' Shows a new image in the picture box and releases the image it replaces.
+    Public Sub ReplaceImage(ByVal box As PictureBox, ByVal newImage As Image)
+        Dim oldImage As Image = box.Image
+        box.Image = newImage
+        If oldImage IsNot Nothing Then oldImage.Dispose()
+    End Sub
+
 End Module

@@ -472,11 +472,9 @@ Public Class frmIPCam
                     .execCommand("Copy")                                                       'modify the html = copy the image to the clipboard
                 End With
                 Dim ClipImage As Image = Clipboard.GetImage
-                Dim OldImage As Image = PictureBox1.Image
                 PictureBox1.Height = ClipImage.Height
                 PictureBox1.Width = ClipImage.Width
-                PictureBox1.Image = ClipImage
-                If OldImage IsNot Nothing Then OldImage.Dispose()
+                ReplaceImage(PictureBox1, ClipImage)
 
                 WebBrowser1.Width = PictureBox1.Image.Width + 10
                 WebBrowser1.Height = PictureBox1.Image.Height + 10
@@ -511,11 +509,9 @@ Public Class frmIPCam
                     .execCommand("Copy")                                                       'modify the html = copy the image to the clipboard
                 End With
                 Dim ClipImage As Image = Clipboard.GetImage
-                Dim OldImage As Image = PictureBox2.Image
                 PictureBox2.Height = ClipImage.Height
                 PictureBox2.Width = ClipImage.Width
-                PictureBox2.Image = ClipImage
-                If OldImage IsNot Nothing Then OldImage.Dispose()
+                ReplaceImage(PictureBox2, ClipImage)
 
                 WebBrowser2.Width = PictureBox2.Image.Width + 10
                 WebBrowser2.Height = PictureBox2.Image.Height + 10
@@ -541,11 +537,9 @@ Public Class frmIPCam
                     .execCommand("Copy")                                                       'modify the html = copy the image to the clipboard
                 End With
                 Dim ClipImage As Image = Clipboard.GetImage
-                Dim OldImage As Image = PictureBox3.Image
                 PictureBox3.Height = ClipImage.Height
                 PictureBox3.Width = ClipImage.Width
-                PictureBox3.Image = ClipImage
-                If OldImage IsNot Nothing Then OldImage.Dispose()
+                ReplaceImage(PictureBox3, ClipImage)
 
                 WebBrowser3.Width = PictureBox3.Image.Width + 10
                 WebBrowser3.Height = PictureBox3.Image.Height + 10
@@ -571,11 +565,9 @@ Public Class frmIPCam
                     .execCommand("Copy")                                                       'modify the html = copy the image to the clipboard
                 End With
                 Dim ClipImage As Image = Clipboard.GetImage
-                Dim OldImage As Image = PictureBox4.Image
                 PictureBox4.Height = ClipImage.Height
                 PictureBox4.Width = ClipImage.Width
-                PictureBox4.Image = ClipImage
-                If OldImage IsNot Nothing Then OldImage.Dispose()
+                ReplaceImage(PictureBox4, ClipImage)
 
                 WebBrowser4.Width = PictureBox4.Image.Width + 10
                 WebBrowser4.Height = PictureBox4.Image.Height + 10
@@ -600,11 +592,9 @@ Public Class frmIPCam
                     .execCommand("Copy")                                                       'modify the html = copy the image to the clipboard
                 End With
                 Dim ClipImage As Image = Clipboard.GetImage
-                Dim OldImage As Image = PictureBox5.Image
                 PictureBox5.Height = ClipImage.Height
                 PictureBox5.Width = ClipImage.Width
-                PictureBox5.Image = ClipImage
-                If OldImage IsNot Nothing Then OldImage.Dispose()
+                ReplaceImage(PictureBox5, ClipImage)
 
                 WebBrowser5.Width = PictureBox5.Image.Width + 10
                 WebBrowser5.Height = PictureBox5.Image.Height + 10
@@ -695,11 +685,9 @@ Public Class frmIPCam
                     .execCommand("Copy")                                                       'modify the html = copy the image to the clipboard
                 End With
                 Dim ClipImage As Image = Clipboard.GetImage
-                Dim OldImage As Image = PictureBox6.Image
                 PictureBox6.Height = ClipImage.Height
                 PictureBox6.Width = ClipImage.Width
-                PictureBox6.Image = ClipImage
-                If OldImage IsNot Nothing Then OldImage.Dispose()
+                ReplaceImage(PictureBox6, ClipImage)
 
                 WebBrowser6.Width = PictureBox6.Image.Width + 10
                 WebBrowser6.Height = PictureBox6.Image.Height + 10

@@ -269,9 +269,7 @@ Public Class frmWebCam
                 mPen.Dispose()
                 ' PictureBox2 keeps the stamped bitmap, and AddUserInfo and SavePhoto work on it
                 ' later.
-                Dim oldImage As Image = PictureBox2.Image
-                PictureBox2.Image = bmap
-                If oldImage IsNot Nothing Then oldImage.Dispose()
+                ReplaceImage(PictureBox2, bmap)
                 PictureBox2.Width = bmap.Width
                 PictureBox2.Height = bmap.Height
             End If
@@ -310,9 +308,7 @@ Public Class frmWebCam
                 graph.Dispose()
                 tPen.Dispose()
                 mPen.Dispose()
-                Dim oldImage As Image = PictureBox2.Image
-                PictureBox2.Image = bmap
-                If oldImage IsNot Nothing Then oldImage.Dispose()
+                ReplaceImage(PictureBox2, bmap)
                 PictureBox2.Width = bmap.Width
                 PictureBox2.Height = bmap.Height
                 bmap.Save(gCamSavePath & fName & ".jpg", ImageFormat.Jpeg)
@@ -350,9 +346,7 @@ Public Class frmWebCam
                 graph.Dispose()
                 tPen.Dispose()
                 mPen.Dispose()
-                Dim oldImage As Image = PictureBox2.Image
-                PictureBox2.Image = bmap
-                If oldImage IsNot Nothing Then oldImage.Dispose()
+                ReplaceImage(PictureBox2, bmap)
                 PictureBox2.Width = bmap.Width
                 PictureBox2.Height = bmap.Height
             End If
