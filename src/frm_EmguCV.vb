@@ -14,7 +14,7 @@ Public Class frm_EmguCV
 #Region "AMC 來源"
     ''' <summary>
     ''' Each Capture is created on that camera's EmguThread and raises ImageGrabbed on the capture's
-    ''' own thread, not the UI thread.
+    ''' own thread, not the UI thread; each ProcessFrame hands itself on to the UI thread.
     ''' </summary>
     Private _capture As Capture = Nothing
     Private _captureInProgress As Boolean
@@ -120,6 +120,7 @@ Public Class frm_EmguCV
     ''' </summary>
     Private Sub ProcessFrame(ByVal sender As Object, ByVal arg As EventArgs)
         Try
+            If InvokeRequired Then Invoke(New EventHandler(AddressOf ProcessFrame), sender, arg) : Exit Sub
             _capture.Retrieve(frame, 0)
             ImageBox1.Image = frame
             ' Only a delivered frame refreshes this, so a stalled stream lets it age until Timer2
@@ -168,6 +169,7 @@ Public Class frm_EmguCV
     ''' </summary>
     Private Sub ProcessFrame_2(ByVal sender As Object, ByVal arg As EventArgs)
         Try
+            If InvokeRequired Then Invoke(New EventHandler(AddressOf ProcessFrame_2), sender, arg) : Exit Sub
             _capture_2.Retrieve(frame_2, 0)
             ImageBox2.Image = frame_2
             GetFrameTime_2 = Now()
@@ -208,6 +210,7 @@ Public Class frm_EmguCV
     ''' </summary>
     Private Sub ProcessFrame_3(ByVal sender As Object, ByVal arg As EventArgs)
         Try
+            If InvokeRequired Then Invoke(New EventHandler(AddressOf ProcessFrame_3), sender, arg) : Exit Sub
             _capture_3.Retrieve(frame_3, 0)
             ImageBox3.Image = frame_3
             GetFrameTime_3 = Now()
@@ -246,6 +249,7 @@ Public Class frm_EmguCV
     ''' </summary>
     Private Sub ProcessFrame_4(ByVal sender As Object, ByVal arg As EventArgs)
         Try
+            If InvokeRequired Then Invoke(New EventHandler(AddressOf ProcessFrame_4), sender, arg) : Exit Sub
             _capture_4.Retrieve(frame_4, 0)
             ImageBox4.Image = frame_4
             GetFrameTime_4 = Now()
@@ -284,6 +288,7 @@ Public Class frm_EmguCV
     ''' </summary>
     Private Sub ProcessFrame_5(ByVal sender As Object, ByVal arg As EventArgs)
         Try
+            If InvokeRequired Then Invoke(New EventHandler(AddressOf ProcessFrame_5), sender, arg) : Exit Sub
             _capture_5.Retrieve(frame_5, 0)
             ImageBox5.Image = frame_5
             GetFrameTime_5 = Now()
@@ -322,6 +327,7 @@ Public Class frm_EmguCV
     ''' </summary>
     Private Sub ProcessFrame_6(ByVal sender As Object, ByVal arg As EventArgs)
         Try
+            If InvokeRequired Then Invoke(New EventHandler(AddressOf ProcessFrame_6), sender, arg) : Exit Sub
             _capture_6.Retrieve(frame_6, 0)
             ImageBox6.Image = frame_6
             GetFrameTime_6 = Now()

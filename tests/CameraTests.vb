@@ -111,6 +111,13 @@ Public Class CameraTests
             Assert.False(gCapNow_2)
             Assert.True(WaitForFile(PhotoIn(exitName)))
             Assert.True(IO.File.Exists(PhotoIn(entry)))
+
+            ' The test shot is saved from the next frame; Timer1 then ticks once (1 s) and stops.
+            _written.Add(Application.StartupPath & "\TestIPCam_Image.jpg")
+            OnUi(Sub() f.Button1.PerformClick())
+            Assert.True(WaitForFile(Application.StartupPath & "\TestIPCam_Image.jpg"))
+            Threading.Thread.Sleep(2500)
+            OnUi(Sub() Assert.False(f.Timer1.Enabled))
             Assert.Empty(Shown)
         Finally
             ' The window leaves its streams running when it closes (it has no FormClosing).
