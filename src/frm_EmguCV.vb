@@ -868,7 +868,7 @@ Public Class frm_EmguCV
                     ' The timestamp is reset before reconnecting, so the new connection gets
                     ' another full 30 s before the next reconnect.
                     GetFrameTime = Now()
-                    _capture.Stop()
+                    If Not _capture Is Nothing Then _capture.Stop()
 
                     Try
                         ' Exceptions from aborting the previous connect thread are swallowed, so
@@ -963,7 +963,7 @@ Public Class frm_EmguCV
             Try
                 If DateDiff(DateInterval.Second, GetFrameTime_2, Now()) >= 30 Then
                     GetFrameTime_2 = Now()
-                    _capture_2.Stop()
+                    If Not _capture_2 Is Nothing Then _capture_2.Stop()
 
                     Try
                         EmguThread_2.Abort()
@@ -1007,7 +1007,7 @@ Public Class frm_EmguCV
             Try
                 If DateDiff(DateInterval.Second, GetFrameTime_3, Now()) >= 30 Then
                     GetFrameTime_3 = Now()
-                    _capture_3.Stop()
+                    If Not _capture_3 Is Nothing Then _capture_3.Stop()
 
                     Try
                         EmguThread_3.Abort()
@@ -1051,7 +1051,7 @@ Public Class frm_EmguCV
             Try
                 If DateDiff(DateInterval.Second, GetFrameTime_4, Now()) >= 30 Then
                     GetFrameTime_4 = Now()
-                    _capture_4.Stop()
+                    If Not _capture_4 Is Nothing Then _capture_4.Stop()
 
                     Try
                         EmguThread_4.Abort()
@@ -1212,7 +1212,7 @@ Public Class frm_EmguCV
             Try
                 If DateDiff(DateInterval.Second, GetFrameTime_5, Now()) >= 30 Then
                     GetFrameTime_5 = Now()
-                    _capture_5.Stop()
+                    If Not _capture_5 Is Nothing Then _capture_5.Stop()
 
                     Try
                         EmguThread_5.Abort()
@@ -1256,7 +1256,7 @@ Public Class frm_EmguCV
             Try
                 If DateDiff(DateInterval.Second, GetFrameTime_6, Now()) >= 30 Then
                     GetFrameTime_6 = Now()
-                    _capture_6.Stop()
+                    If Not _capture_6 Is Nothing Then _capture_6.Stop()
 
                     Try
                         EmguThread_6.Abort()
