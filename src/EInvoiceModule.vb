@@ -306,7 +306,8 @@ Module EInvoiceModule
     End Structure
 
     ''' <summary>
-    ''' Builds a D0401 allowance against one earlier invoice. It always has exactly one ProductItem,
+    ''' Builds a D0401 allowance against one earlier invoice and saves it as
+    ''' sSavePath\D0401\SRC\&lt;AllowanceNumber&gt;.XML. It always has exactly one ProductItem,
     ''' so quantity, price, amount and tax describe that single line and also serve as the totals.
     ''' It returns an empty string on success or the error text.
     ''' </summary>
@@ -438,13 +439,11 @@ Module EInvoiceModule
             xChild.AppendChild(xTemp)
 
 
-            ' The file is named by the original invoice number, not the allowance number, so a
-            ' second allowance against the same invoice replaces the first allowance's file.
-            If IO.File.Exists(sSavePath & "\" & "D0401" & "\SRC\" & MainInvoice.sOriginalInvoiceNumber & ".XML") = True Then
-                IO.File.Delete(sSavePath & "\" & "D0401" & "\SRC\" & MainInvoice.sOriginalInvoiceNumber & ".XML")
+            If IO.File.Exists(sSavePath & "\" & "D0401" & "\SRC\" & MainInvoice.sAllowanceNumber & ".XML") = True Then
+                IO.File.Delete(sSavePath & "\" & "D0401" & "\SRC\" & MainInvoice.sAllowanceNumber & ".XML")
 
             End If
-            xdoc.Save(sSavePath & "\" & "D0401" & "\SRC\" & MainInvoice.sOriginalInvoiceNumber & ".XML")
+            xdoc.Save(sSavePath & "\" & "D0401" & "\SRC\" & MainInvoice.sAllowanceNumber & ".XML")
             gXML_D0401 = "" ' True
         Catch ex As Exception
             gXML_D0401 = "D0401 Error = " & ex.Message.ToString() ' False

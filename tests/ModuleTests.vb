@@ -86,8 +86,12 @@ Public Class ModuleTests
             .sBuyerIdentifier = "0000000000", .sOriginalInvoiceDate = "20260314", .sOriginalInvoiceNumber = "AB12345678",
             .sOriginalDescription = "Parking", .sQuantity = "1", .sUnitPrice = "20", .sAmount = "20", .sTax = "1"}
         Assert.Equal("", gXML_D0401(allowance, _inv))
-        Dim d0401 As XDocument = Load(_inv & "\D0401\SRC\AB12345678.XML", "Allowance", "D0401")
+        Dim d0401 As XDocument = Load(_inv & "\D0401\SRC\AL0001.XML", "Allowance", "D0401")
         Assert.Equal({"2", "1", "1", "1", "20"}, {Values(d0401, "AllowanceType")(0), Values(d0401, "TaxType")(0), Values(d0401, "AllowanceSequenceNumber")(0), Values(d0401, "TaxAmount")(0), Values(d0401, "TotalAmount")(0)})
+        ' A second allowance against the same invoice gets its own file beside the first.
+        allowance.sAllowanceNumber = "AL0002"
+        Assert.Equal("", gXML_D0401(allowance, _inv))
+        Assert.Equal({"AL0001", "AL0002"}, {Values(ReadXml(_inv & "\D0401\SRC\AL0001.XML"), "AllowanceNumber")(0), Values(ReadXml(_inv & "\D0401\SRC\AL0002.XML"), "AllowanceNumber")(0)})
 
         Dim cancel As New CancelInvoice0501 With {.sCancelInvoiceNumber = "AB12345678", .sInvoiceDate = "20260314", .sBuyerIdentifier = "0000000000",
             .sSellerIdentifier = "12345678", .sCancelDate = "20260316", .sCancelTime = "09:00:00", .sCancelReason = "Wrong fee"}
