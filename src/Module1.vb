@@ -373,7 +373,7 @@ Module Module1
     Public gIgnorePlate(5) As Integer
 
     Public gMC_Array_List As New Hashtable
-    Public gMC_Login_Time(32) As String
+    Public gMC_Login_Time(64) As String
     Public gMC_Update_SQL As New Queue
     Public gMC_PayDone As New Queue
     Public gMC_PayDone_Temp As New Hashtable

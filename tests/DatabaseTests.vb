@@ -38,10 +38,11 @@ Public Class DatabaseTests
         Execute("DELETE FROM UserData WHERE UserID LIKE 'MC%'")
         Add_MC_Data()
         Assert.Equal(64, CInt(Scalar("SELECT COUNT(*) FROM UserData WHERE UserID LIKE 'MC%'")))
-        Execute("UPDATE UserData SET LogInTime = @p0 WHERE UserID = 'MC05'", New Date(2026, 3, 4, 5, 6, 7))
+        Execute("UPDATE UserData SET LogInTime = @p0 WHERE UserID IN ('MC05', 'MC64')", New Date(2026, 3, 4, 5, 6, 7))
         Load_MC_Data()
         Assert.Equal("2000-01-01 00:00:00", gMC_Login_Time(1))
         Assert.Equal("2026-03-04 05:06:07", gMC_Login_Time(5))
+        Assert.Equal("2026-03-04 05:06:07", gMC_Login_Time(64))
     End Sub
 
     ' Add_WaWa_QRCode_Detail stores the member's encrypted QR code and returns it.
