@@ -1453,13 +1453,14 @@ Public Class frm_EmguCV
 #Region "讀取檔案不鎖定"
     ''' <summary>
     ''' Loads an image through a FileStream closed by Using, so no open handle is left on the file
-    ''' and Draw1 can delete or overwrite it next time. Returns Nothing if the file cannot be opened
+    ''' and Draw1 can delete or overwrite it next time. The decoded image is copied into a new
+    ''' Bitmap, which needs no stream after the Using. Returns Nothing if the file cannot be opened
     ''' or decoded.
     ''' </summary>
     Public Shared Function SafeImageFromFile(path As String) As Image
         Try
-            Using fileStream As New FileStream(path, FileMode.Open, FileAccess.Read)
-                Dim ans = Image.FromStream(fileStream)
+            Using fileStream As New FileStream(path, FileMode.Open, FileAccess.Read), decoded As Image = Image.FromStream(fileStream)
+                Dim ans = New Bitmap(decoded)
                 SafeImageFromFile = ans
                 Exit Function
             End Using
