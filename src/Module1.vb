@@ -1632,6 +1632,8 @@ Module Module1
             Dim srReadData As New IO.StreamReader(HwebResponse.GetResponseStream)
             Dim sTemp As String
             sTemp = srReadData.ReadToEnd()
+            srReadData.Close()
+            HwebResponse.Close()
             Return sTemp
         Catch ex As Exception
             Return ex.Message.ToString
